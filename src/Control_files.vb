@@ -1,0 +1,2 @@
+Partial Public Class Control_files
+End Class

@@ -1,0 +1,4 @@
+Partial Class FormAlreNoMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FormPurchaseOrders
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

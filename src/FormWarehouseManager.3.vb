@@ -1,0 +1,403 @@
+Imports System.Data.SqlClient
+Imports Excel = Microsoft.Office.Interop.Excel
+Imports System.ComponentModel
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.DXErrorProvider
+Partial Public Class FormWarehouseManager
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart6()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Me.textstocknumber.Properties.Appearance.Options.UseFont = True
+        Me.textstocknumber.Properties.MaxLength = 25
+        Me.textstocknumber.Properties.ReadOnly = True
+        Me.textstocknumber.Size = New System.Drawing.Size(195, 23)
+        Me.textstocknumber.StyleController = Me.StyleController1
+        Me.textstocknumber.TabIndex = 0
+        Me.textstocknumber.TabStop = False
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.DxValidationProvider1.SetValidationRule(Me.textstocknumber, ConditionValidationRule1)
+        Me.LabelControl34.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl34.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl34.Appearance.Options.UseFont = True
+        Me.LabelControl34.Appearance.Options.UseForeColor = True
+        Me.LabelControl34.Location = New System.Drawing.Point(13, 402)
+        Me.LabelControl34.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl34.Name = "LabelControl34"
+        Me.LabelControl34.Size = New System.Drawing.Size(104, 16)
+        Me.LabelControl34.TabIndex = 142
+        Me.LabelControl34.Text = "Suppl. Quantity"
+        Me.LabelControl33.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl33.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl33.Appearance.Options.UseFont = True
+        Me.LabelControl33.Appearance.Options.UseForeColor = True
+        Me.LabelControl33.Location = New System.Drawing.Point(13, 373)
+        Me.LabelControl33.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl33.Name = "LabelControl33"
+        Me.LabelControl33.Size = New System.Drawing.Size(94, 16)
+        Me.LabelControl33.TabIndex = 141
+        Me.LabelControl33.Text = "Suppl. Weight"
+        Me.LabelControl32.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl32.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl32.Appearance.Options.UseFont = True
+        Me.LabelControl32.Appearance.Options.UseForeColor = True
+        Me.LabelControl32.Location = New System.Drawing.Point(108, 345)
+        Me.LabelControl32.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl32.Name = "LabelControl32"
+        Me.LabelControl32.Size = New System.Drawing.Size(28, 16)
+        Me.LabelControl32.TabIndex = 140
+        Me.LabelControl32.Text = "/Net"
+        Me.LabelControl31.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl31.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl31.Appearance.Options.UseFont = True
+        Me.LabelControl31.Appearance.Options.UseForeColor = True
+        Me.LabelControl31.Location = New System.Drawing.Point(13, 343)
+        Me.LabelControl31.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl31.Name = "LabelControl31"
+        Me.LabelControl31.Size = New System.Drawing.Size(96, 16)
+        Me.LabelControl31.TabIndex = 139
+        Me.LabelControl31.Text = "Weight: Gross"
+        Me.LabelControl27.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl27.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl27.Appearance.Options.UseFont = True
+        Me.LabelControl27.Appearance.Options.UseForeColor = True
+        Me.LabelControl27.Location = New System.Drawing.Point(386, 302)
+        Me.LabelControl27.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl27.Name = "LabelControl27"
+        Me.LabelControl27.Size = New System.Drawing.Size(64, 16)
+        Me.LabelControl27.TabIndex = 136
+        Me.LabelControl27.Text = "CIF Value"
+        Me.LabelControl26.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl26.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl26.Appearance.Options.UseFont = True
+        Me.LabelControl26.Appearance.Options.UseForeColor = True
+        Me.LabelControl26.Location = New System.Drawing.Point(386, 246)
+        Me.LabelControl26.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl26.Name = "LabelControl26"
+        Me.LabelControl26.Size = New System.Drawing.Size(63, 16)
+        Me.LabelControl26.TabIndex = 135
+        Me.LabelControl26.Text = "Xch. Rate"
+        Me.LabelControl25.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl25.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl25.Appearance.Options.UseFont = True
+        Me.LabelControl25.Appearance.Options.UseForeColor = True
+        Me.LabelControl25.Location = New System.Drawing.Point(386, 273)
+        Me.LabelControl25.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl25.Name = "LabelControl25"
+        Me.LabelControl25.Size = New System.Drawing.Size(62, 16)
+        Me.LabelControl25.TabIndex = 134
+        Me.LabelControl25.Text = "Currency"
+        Me.LabelControl24.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl24.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl24.Appearance.Options.UseFont = True
+        Me.LabelControl24.Appearance.Options.UseForeColor = True
+        Me.LabelControl24.Location = New System.Drawing.Point(115, 433)
+        Me.LabelControl24.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl24.Name = "LabelControl24"
+        Me.LabelControl24.Size = New System.Drawing.Size(8, 16)
+        Me.LabelControl24.TabIndex = 133
+        Me.LabelControl24.Text = "/ "
+        Me.LabelControl23.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl23.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl23.Appearance.Options.UseFont = True
+        Me.LabelControl23.Appearance.Options.UseForeColor = True
+        Me.LabelControl23.Location = New System.Drawing.Point(13, 508)
+        Me.LabelControl23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl23.Name = "LabelControl23"
+        Me.LabelControl23.Size = New System.Drawing.Size(82, 16)
+        Me.LabelControl23.TabIndex = 132
+        Me.LabelControl23.Text = "Original Qty"
+        Me.LabelControl22.Appearance.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl22.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl22.Appearance.Options.UseFont = True
+        Me.LabelControl22.Appearance.Options.UseForeColor = True
+        Me.LabelControl22.Location = New System.Drawing.Point(14, 78)
+        Me.LabelControl22.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Size = New System.Drawing.Size(80, 16)
+        Me.LabelControl22.TabIndex = 131
+        Me.LabelControl22.Text = "Stock # (F4)"
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl45)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleprice)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl44)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclebill)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclevin)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl66)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl68)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclemake)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl67)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclecolor)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl84)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleLicense)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl69)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleyear)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclepaxCapacity)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl83)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleengine)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl77)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl82)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl73)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleClass)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclemileage)
+        Me.XtraTabPage5.Controls.Add(Me.textvehicleEngCapacity)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl72)
+        Me.XtraTabPage5.Controls.Add(Me.LabelControl71)
+        Me.XtraTabPage5.Controls.Add(Me.textvehiclegvw)
+        Me.XtraTabPage5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage5.Name = "XtraTabPage5"
+        Me.XtraTabPage5.PageVisible = False
+        Me.XtraTabPage5.Size = New System.Drawing.Size(1247, 691)
+        Me.XtraTabPage5.Text = "Vehicle Details / Information"
+        Me.LabelControl45.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl45.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl45.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl45.Appearance.Options.UseFont = True
+        Me.LabelControl45.Appearance.Options.UseForeColor = True
+        Me.LabelControl45.Location = New System.Drawing.Point(12, 310)
+        Me.LabelControl45.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl45.Name = "LabelControl45"
+        Me.LabelControl45.Size = New System.Drawing.Size(100, 17)
+        Me.LabelControl45.TabIndex = 66
+        Me.LabelControl45.Text = "Purchase Price"
+        Me.textvehicleprice.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleprice.Location = New System.Drawing.Point(161, 307)
+        Me.textvehicleprice.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleprice.Name = "textvehicleprice"
+        Me.textvehicleprice.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleprice.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleprice.Properties.Mask.EditMask = "n"
+        Me.textvehicleprice.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.textvehicleprice.Size = New System.Drawing.Size(129, 25)
+        Me.textvehicleprice.TabIndex = 65
+        Me.LabelControl44.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl44.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl44.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl44.Appearance.Options.UseFont = True
+        Me.LabelControl44.Appearance.Options.UseForeColor = True
+        Me.LabelControl44.Location = New System.Drawing.Point(12, 282)
+        Me.LabelControl44.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl44.Name = "LabelControl44"
+        Me.LabelControl44.Size = New System.Drawing.Size(84, 17)
+        Me.LabelControl44.TabIndex = 64
+        Me.LabelControl44.Text = "Bill of Sale #"
+        Me.textvehiclebill.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclebill.Location = New System.Drawing.Point(161, 274)
+        Me.textvehiclebill.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclebill.Name = "textvehiclebill"
+        Me.textvehiclebill.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclebill.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclebill.Properties.Mask.EditMask = "n"
+        Me.textvehiclebill.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.textvehiclebill.Properties.MaxLength = 20
+        Me.textvehiclebill.Size = New System.Drawing.Size(261, 25)
+        Me.textvehiclebill.TabIndex = 63
+        Me.textvehiclevin.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclevin.Location = New System.Drawing.Point(161, 8)
+        Me.textvehiclevin.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclevin.Name = "textvehiclevin"
+        Me.textvehiclevin.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclevin.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclevin.Size = New System.Drawing.Size(261, 25)
+        Me.textvehiclevin.TabIndex = 0
+        Me.textvehiclevin.ToolTip = "Double click here to display search screen"
+        Me.LabelControl66.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl66.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl66.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl66.Appearance.Options.UseFont = True
+        Me.LabelControl66.Appearance.Options.UseForeColor = True
+        Me.LabelControl66.Location = New System.Drawing.Point(12, 10)
+        Me.LabelControl66.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl66.Name = "LabelControl66"
+        Me.LabelControl66.Size = New System.Drawing.Size(133, 17)
+        Me.LabelControl66.TabIndex = 52
+        Me.LabelControl66.Text = "VIN/Serial Number"
+        Me.LabelControl68.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl68.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl68.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl68.Appearance.Options.UseFont = True
+        Me.LabelControl68.Appearance.Options.UseForeColor = True
+        Me.LabelControl68.Location = New System.Drawing.Point(12, 248)
+        Me.LabelControl68.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl68.Name = "LabelControl68"
+        Me.LabelControl68.Size = New System.Drawing.Size(82, 17)
+        Me.LabelControl68.TabIndex = 54
+        Me.LabelControl68.Text = "Vehicle year"
+        Me.textvehiclemake.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclemake.Location = New System.Drawing.Point(161, 41)
+        Me.textvehiclemake.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclemake.Name = "textvehiclemake"
+        Me.textvehiclemake.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclemake.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclemake.Size = New System.Drawing.Size(261, 25)
+        Me.textvehiclemake.TabIndex = 1
+        Me.textvehiclemake.ToolTip = "Double click here to display search screen"
+        Me.LabelControl67.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl67.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl67.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl67.Appearance.Options.UseFont = True
+        Me.LabelControl67.Appearance.Options.UseForeColor = True
+        Me.LabelControl67.Location = New System.Drawing.Point(12, 44)
+        Me.LabelControl67.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl67.Name = "LabelControl67"
+        Me.LabelControl67.Size = New System.Drawing.Size(106, 17)
+        Me.LabelControl67.TabIndex = 53
+        Me.LabelControl67.Text = "Make of Vehicle"
+        Me.textvehiclecolor.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclecolor.Location = New System.Drawing.Point(161, 141)
+        Me.textvehiclecolor.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclecolor.Name = "textvehiclecolor"
+        Me.textvehiclecolor.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclecolor.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclecolor.Size = New System.Drawing.Size(261, 25)
+        Me.textvehiclecolor.TabIndex = 4
+        Me.textvehiclecolor.ToolTip = "Double click here to display search screen"
+        Me.LabelControl84.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl84.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl84.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl84.Appearance.Options.UseFont = True
+        Me.LabelControl84.Appearance.Options.UseForeColor = True
+        Me.LabelControl84.Location = New System.Drawing.Point(12, 111)
+        Me.LabelControl84.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl84.Name = "LabelControl84"
+        Me.LabelControl84.Size = New System.Drawing.Size(69, 17)
+        Me.LabelControl84.TabIndex = 62
+        Me.LabelControl84.Text = "License  #"
+        Me.textvehicleLicense.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleLicense.Location = New System.Drawing.Point(161, 107)
+        Me.textvehicleLicense.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleLicense.Name = "textvehicleLicense"
+        Me.textvehicleLicense.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleLicense.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleLicense.Size = New System.Drawing.Size(261, 25)
+        Me.textvehicleLicense.TabIndex = 3
+        Me.textvehicleLicense.ToolTip = "Double click here to display search screen"
+        Me.LabelControl69.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl69.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl69.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl69.Appearance.Options.UseFont = True
+        Me.LabelControl69.Appearance.Options.UseForeColor = True
+        Me.LabelControl69.Location = New System.Drawing.Point(12, 144)
+        Me.LabelControl69.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl69.Name = "LabelControl69"
+        Me.LabelControl69.Size = New System.Drawing.Size(107, 17)
+        Me.LabelControl69.TabIndex = 55
+        Me.LabelControl69.Text = "Color of Vehicle"
+        Me.textvehicleyear.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleyear.Location = New System.Drawing.Point(161, 240)
+        Me.textvehicleyear.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleyear.Name = "textvehicleyear"
+        Me.textvehicleyear.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleyear.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleyear.Properties.Mask.EditMask = "n"
+        Me.textvehicleyear.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.textvehicleyear.Size = New System.Drawing.Size(129, 25)
+        Me.textvehicleyear.TabIndex = 7
+        Me.textvehicleyear.ToolTip = "Double click here to display search screen"
+        Me.textvehiclepaxCapacity.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclepaxCapacity.Location = New System.Drawing.Point(161, 174)
+        Me.textvehiclepaxCapacity.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclepaxCapacity.Name = "textvehiclepaxCapacity"
+        Me.textvehiclepaxCapacity.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclepaxCapacity.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclepaxCapacity.Properties.Mask.EditMask = "n0"
+        Me.textvehiclepaxCapacity.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.textvehiclepaxCapacity.Size = New System.Drawing.Size(129, 25)
+        Me.textvehiclepaxCapacity.TabIndex = 5
+        Me.textvehiclepaxCapacity.ToolTip = "Double click here to display search screen"
+        Me.LabelControl83.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl83.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl83.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl83.Appearance.Options.UseFont = True
+        Me.LabelControl83.Appearance.Options.UseForeColor = True
+        Me.LabelControl83.Location = New System.Drawing.Point(12, 177)
+        Me.LabelControl83.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl83.Name = "LabelControl83"
+        Me.LabelControl83.Size = New System.Drawing.Size(88, 17)
+        Me.LabelControl83.TabIndex = 61
+        Me.LabelControl83.Text = "Pax Capacity"
+        Me.textvehicleengine.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleengine.Location = New System.Drawing.Point(634, 74)
+        Me.textvehicleengine.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleengine.Name = "textvehicleengine"
+        Me.textvehicleengine.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleengine.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleengine.Properties.MaxLength = 15
+        Me.textvehicleengine.Size = New System.Drawing.Size(90, 25)
+        Me.textvehicleengine.TabIndex = 10
+        Me.textvehicleengine.ToolTip = "The number of cylinders in the engine"
+        Me.LabelControl77.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl77.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl77.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl77.Appearance.Options.UseFont = True
+        Me.LabelControl77.Appearance.Options.UseForeColor = True
+        Me.LabelControl77.Location = New System.Drawing.Point(12, 77)
+        Me.LabelControl77.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl77.Name = "LabelControl77"
+        Me.LabelControl77.Size = New System.Drawing.Size(87, 17)
+        Me.LabelControl77.TabIndex = 59
+        Me.LabelControl77.Text = "Vehicle Class"
+        Me.LabelControl82.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl82.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl82.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl82.Appearance.Options.UseFont = True
+        Me.LabelControl82.Appearance.Options.UseForeColor = True
+        Me.LabelControl82.Location = New System.Drawing.Point(12, 210)
+        Me.LabelControl82.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl82.Name = "LabelControl82"
+        Me.LabelControl82.Size = New System.Drawing.Size(51, 17)
+        Me.LabelControl82.TabIndex = 60
+        Me.LabelControl82.Text = "Mileage"
+        Me.LabelControl73.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl73.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl73.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl73.Appearance.Options.UseFont = True
+        Me.LabelControl73.Appearance.Options.UseForeColor = True
+        Me.LabelControl73.Location = New System.Drawing.Point(507, 11)
+        Me.LabelControl73.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl73.Name = "LabelControl73"
+        Me.LabelControl73.Size = New System.Drawing.Size(110, 17)
+        Me.LabelControl73.TabIndex = 58
+        Me.LabelControl73.Text = "Engine Capacity"
+        Me.textvehicleClass.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleClass.Location = New System.Drawing.Point(161, 74)
+        Me.textvehicleClass.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleClass.Name = "textvehicleClass"
+        Me.textvehicleClass.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleClass.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleClass.Size = New System.Drawing.Size(261, 25)
+        Me.textvehicleClass.TabIndex = 2
+        Me.textvehicleClass.ToolTip = "Double click here to display search screen"
+        Me.textvehiclemileage.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehiclemileage.Location = New System.Drawing.Point(161, 207)
+        Me.textvehiclemileage.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehiclemileage.Name = "textvehiclemileage"
+        Me.textvehiclemileage.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehiclemileage.Properties.Appearance.Options.UseFont = True
+        Me.textvehiclemileage.Properties.Mask.EditMask = "n"
+        Me.textvehiclemileage.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.textvehiclemileage.Size = New System.Drawing.Size(129, 25)
+        Me.textvehiclemileage.TabIndex = 6
+        Me.textvehiclemileage.ToolTip = "Double click here to display search screen"
+        Me.textvehicleEngCapacity.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.textvehicleEngCapacity.Location = New System.Drawing.Point(634, 8)
+        Me.textvehicleEngCapacity.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.textvehicleEngCapacity.Name = "textvehicleEngCapacity"
+        Me.textvehicleEngCapacity.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textvehicleEngCapacity.Properties.Appearance.Options.UseFont = True
+        Me.textvehicleEngCapacity.Size = New System.Drawing.Size(90, 25)
+        Me.textvehicleEngCapacity.TabIndex = 8
+        Me.textvehicleEngCapacity.ToolTip = "How many Liters"
+        Me.LabelControl72.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LabelControl72.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl72.Appearance.ForeColor = System.Drawing.Color.DarkGreen
+        Me.LabelControl72.Appearance.Options.UseFont = True
+        Me.LabelControl72.Appearance.Options.UseForeColor = True
+        Me.LabelControl72.Location = New System.Drawing.Point(507, 44)
+        Me.LabelControl72.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl72.Name = "LabelControl72"
+        Me.LabelControl72.Size = New System.Drawing.Size(34, 17)
+    End Sub
+
+End Class

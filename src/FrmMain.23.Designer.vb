@@ -1,0 +1,728 @@
+Partial Class FrmMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart26()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
+        Me.btnaddcharge.Size = New System.Drawing.Size(113, 37)
+        Me.btnaddcharge.TabIndex = 171
+        Me.btnaddcharge.Text = "Add Charge"
+        Me.XtraTabPage1.Controls.Add(Me.btn)
+        Me.XtraTabPage1.Controls.Add(Me.GridAuditHeader)
+        Me.XtraTabPage1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage1.Name = "XtraTabPage1"
+        Me.XtraTabPage1.Size = New System.Drawing.Size(1363, 705)
+        Me.XtraTabPage1.Text = "Audit Trail (Header)"
+        Me.btn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn.Appearance.Options.UseFont = True
+        Me.btn.Location = New System.Drawing.Point(1222, 660)
+        Me.btn.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btn.Name = "btn"
+        Me.btn.Size = New System.Drawing.Size(136, 33)
+        Me.btn.TabIndex = 1
+        Me.btn.Text = "Print"
+        Me.GridAuditHeader.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GridAuditHeader.EmbeddedNavigator.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GridAuditHeader.Location = New System.Drawing.Point(0, 4)
+        Me.GridAuditHeader.MainView = Me.GridView14
+        Me.GridAuditHeader.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GridAuditHeader.Name = "GridAuditHeader"
+        Me.GridAuditHeader.Size = New System.Drawing.Size(1361, 649)
+        Me.GridAuditHeader.TabIndex = 0
+        Me.GridAuditHeader.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView14})
+        Me.GridView14.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn118, Me.GridColumn119, Me.GridColumn120, Me.GridColumn121, Me.GridColumn122, Me.GridColumn123, Me.GridColumn124, Me.GridColumn125, Me.GridColumn126, Me.GridColumn129, Me.GridColumn130, Me.GridColumn131, Me.GridColumn132, Me.GridColumn133, Me.GridColumn134, Me.GridColumn144, Me.GridColumn145, Me.GridColumn146, Me.GridColumn147, Me.GridColumn148, Me.GridColumn149, Me.GridColumn150, Me.GridColumn151, Me.GridColumn152})
+        Me.GridView14.GridControl = Me.GridAuditHeader
+        Me.GridView14.Name = "GridView14"
+        Me.GridView14.OptionsBehavior.Editable = False
+        Me.GridView14.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridColumn118.Caption = "Activity"
+        Me.GridColumn118.FieldName = "operation"
+        Me.GridColumn118.Name = "GridColumn118"
+        Me.GridColumn118.Visible = True
+        Me.GridColumn118.VisibleIndex = 0
+        Me.GridColumn119.Caption = "Username"
+        Me.GridColumn119.FieldName = "performed_by"
+        Me.GridColumn119.Name = "GridColumn119"
+        Me.GridColumn119.Visible = True
+        Me.GridColumn119.VisibleIndex = 1
+        Me.GridColumn120.Caption = "Date Performed"
+        Me.GridColumn120.FieldName = "date_performed"
+        Me.GridColumn120.Name = "GridColumn120"
+        Me.GridColumn120.Visible = True
+        Me.GridColumn120.VisibleIndex = 2
+        Me.GridColumn121.Caption = "Country"
+        Me.GridColumn121.FieldName = "country_origin"
+        Me.GridColumn121.Name = "GridColumn121"
+        Me.GridColumn121.Visible = True
+        Me.GridColumn121.VisibleIndex = 3
+        Me.GridColumn122.Caption = "Importer"
+        Me.GridColumn122.FieldName = "importer_code"
+        Me.GridColumn122.Name = "GridColumn122"
+        Me.GridColumn122.Visible = True
+        Me.GridColumn122.VisibleIndex = 4
+        Me.GridColumn123.Caption = "Supplier"
+        Me.GridColumn123.FieldName = "supplier_code"
+        Me.GridColumn123.Name = "GridColumn123"
+        Me.GridColumn123.Visible = True
+        Me.GridColumn123.VisibleIndex = 5
+        Me.GridColumn124.Caption = "Currency"
+        Me.GridColumn124.FieldName = "default_currency"
+        Me.GridColumn124.Name = "GridColumn124"
+        Me.GridColumn124.Visible = True
+        Me.GridColumn124.VisibleIndex = 6
+        Me.GridColumn125.Caption = "Dec. Type"
+        Me.GridColumn125.FieldName = "declaration_type"
+        Me.GridColumn125.Name = "GridColumn125"
+        Me.GridColumn125.Visible = True
+        Me.GridColumn125.VisibleIndex = 7
+        Me.GridColumn126.Caption = "Delivery Term"
+        Me.GridColumn126.FieldName = "delivery_term"
+        Me.GridColumn126.Name = "GridColumn126"
+        Me.GridColumn129.Caption = "Bank Branch"
+        Me.GridColumn129.FieldName = "bank_branch"
+        Me.GridColumn129.Name = "GridColumn129"
+        Me.GridColumn130.Caption = "Pay / Term"
+        Me.GridColumn130.FieldName = "payment_term"
+        Me.GridColumn130.Name = "GridColumn130"
+        Me.GridColumn130.Visible = True
+        Me.GridColumn130.VisibleIndex = 8
+        Me.GridColumn131.Caption = "Good Loc."
+        Me.GridColumn131.FieldName = "goods_location"
+        Me.GridColumn131.Name = "GridColumn131"
+        Me.GridColumn132.Caption = "Office"
+        Me.GridColumn132.FieldName = "customs_office"
+        Me.GridColumn132.Name = "GridColumn132"
+        Me.GridColumn132.Visible = True
+        Me.GridColumn132.VisibleIndex = 9
+        Me.GridColumn133.Caption = "Declarant"
+        Me.GridColumn133.FieldName = "declarant_code"
+        Me.GridColumn133.Name = "GridColumn133"
+        Me.GridColumn133.Visible = True
+        Me.GridColumn133.VisibleIndex = 10
+        Me.GridColumn134.Caption = "Load Port"
+        Me.GridColumn134.FieldName = "Loading_port"
+        Me.GridColumn134.Name = "GridColumn134"
+        Me.GridColumn144.Caption = "Discharge Place"
+        Me.GridColumn144.FieldName = "Discharge_place"
+        Me.GridColumn144.Name = "GridColumn144"
+        Me.GridColumn145.Caption = "Man. Ref"
+        Me.GridColumn145.FieldName = "Manifest_reference"
+        Me.GridColumn145.Name = "GridColumn145"
+        Me.GridColumn145.Visible = True
+        Me.GridColumn145.VisibleIndex = 12
+        Me.GridColumn146.Caption = "Invoice #"
+        Me.GridColumn146.FieldName = "invoice_number"
+        Me.GridColumn146.Name = "GridColumn146"
+        Me.GridColumn146.Visible = True
+        Me.GridColumn146.VisibleIndex = 13
+        Me.GridColumn147.Caption = "Tracking #"
+        Me.GridColumn147.FieldName = "reference_number"
+        Me.GridColumn147.Name = "GridColumn147"
+        Me.GridColumn148.Caption = "Arrival Date"
+        Me.GridColumn148.FieldName = "arrival_date"
+        Me.GridColumn148.Name = "GridColumn148"
+        Me.GridColumn149.Caption = "Document Date"
+        Me.GridColumn149.FieldName = "document_date"
+        Me.GridColumn149.Name = "GridColumn149"
+        Me.GridColumn150.Caption = "Status"
+        Me.GridColumn150.FieldName = "entry_status"
+        Me.GridColumn150.Name = "GridColumn150"
+        Me.GridColumn151.Caption = "Agreement"
+        Me.GridColumn151.FieldName = "agreement_code"
+        Me.GridColumn151.Name = "GridColumn151"
+        Me.GridColumn151.Visible = True
+        Me.GridColumn151.VisibleIndex = 11
+        Me.GridColumn152.Caption = "Representative"
+        Me.GridColumn152.FieldName = "representative"
+        Me.GridColumn152.Name = "GridColumn152"
+        Me.PrintingSystem1.Links.AddRange(New Object() {Me.PrintableComponentLink1})
+        Me.PrintableComponentLink1.Component = Me.mainsearchcontrolgrid
+        Me.PrintableComponentLink1.CustomPaperSize = New System.Drawing.Size(0, 0)
+        Me.PrintableComponentLink1.ImageStream = CType(resources.GetObject("PrintableComponentLink1.ImageStream"), DevExpress.Utils.ImageCollectionStreamer)
+        Me.PrintableComponentLink1.PrintingSystem = Me.PrintingSystem1
+        Me.PrintableComponentLink1.VerticalContentSplitting = DevExpress.XtraPrinting.VerticalContentSplitting.Smart
+        Me.PrintableComponentLink2.Component = Me.CostSheetItemsControl
+        Me.PrintableComponentLink2.CustomPaperSize = New System.Drawing.Size(0, 0)
+        Me.PrintableComponentLink2.ImageStream = CType(resources.GetObject("PrintableComponentLink2.ImageStream"), DevExpress.Utils.ImageCollectionStreamer)
+        Me.PrintableComponentLink2.Landscape = True
+        Me.PrintableComponentLink2.PaperKind = System.Drawing.Printing.PaperKind.Legal
+        Me.PrintableComponentLink2.PrintingSystem = Me.PrintingSystem1
+        Me.PrintableComponentLink2.VerticalContentSplitting = DevExpress.XtraPrinting.VerticalContentSplitting.Smart
+        Me.View_cost_sheet_itemsTableAdapter.ClearBeforeFill = True
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.View_purchase_ordersTableAdapter.ClearBeforeFill = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1372, 789)
+        Me.Controls.Add(Me.PanelControl4)
+        Me.Controls.Add(Me.hideContainerTop)
+        Me.Controls.Add(Me.BarDockControl3)
+        Me.Controls.Add(Me.BarDockControl4)
+        Me.Controls.Add(Me.BarDockControl2)
+        Me.Controls.Add(Me.BarDockControl1)
+        Me.Controls.Add(Me.BarDockControl7)
+        Me.Controls.Add(Me.BarDockControl8)
+        Me.Controls.Add(Me.BarDockControl6)
+        Me.Controls.Add(Me.BarDockControl5)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Controls.Add(Me.BarDockControl11)
+        Me.Controls.Add(Me.BarDockControl12)
+        Me.Controls.Add(Me.BarDockControl10)
+        Me.Controls.Add(Me.BarDockControl9)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Name = "FrmMain"
+        Me.Tag = "entries_screen"
+        Me.Text = "AlreNo Customs Entry"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.RepositoryItemCheckEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.StyleController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PopupReports, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PopupCostPrint, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ImageCollection2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PopupUtilities, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DockManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.hideContainerTop.ResumeLayout(False)
+        Me.EntrySearch.ResumeLayout(False)
+        Me.DockPanel1_Container.ResumeLayout(False)
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.textassessment.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttracking.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvessel.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ComboBoxEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdeclaration.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textImporter.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplier.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.checkclosed.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        CType(Me.Datestartdate.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Datestartdate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateEndDate.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateEndDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckDateRange.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit12.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.mainsearchcontrolgrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryTracking, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LineItems.ResumeLayout(False)
+        Me.ControlContainer2.ResumeLayout(False)
+        Me.ControlContainer2.PerformLayout()
+        CType(Me.cboGridView.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LineItemGridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryInsert, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EntrySummary.ResumeLayout(False)
+        Me.ControlContainer3.ResumeLayout(False)
+        CType(Me.XtraTabControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabControl2.ResumeLayout(False)
+        Me.EntryDetails.ResumeLayout(False)
+        Me.EntryHeader.ResumeLayout(False)
+        Me.ControlContainer1.ResumeLayout(False)
+        CType(Me.HeaderPanel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PurchaseItems.ResumeLayout(False)
+        Me.ControlContainer6.ResumeLayout(False)
+        CType(Me.PanelControl12, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl12.ResumeLayout(False)
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PopupAdmin, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl4.ResumeLayout(False)
+        CType(Me.XtraTab, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTab.ResumeLayout(False)
+        Me.XtraTabPage9.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        CType(Me.texttransactionid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkinventory.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PopupCreateEntry, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        CType(Me.texttariffnumber_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrepacking_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textnetweight_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbocountryofOrigin_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpackages_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgrossweight_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textprocedure_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpackinglist_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrptunits_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpreceeding_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textregime_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsuppvalue.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcpc_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        CType(Me.textsuppl_qty_unit_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplementaryqty_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplWeight_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textinvoicequantity_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textitemname_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboagreementB_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbopackages_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textimportlicense_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttariffdescription_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsuppl_weight_unit_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplDescription_sum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        CType(Me.textprocessingstage.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlockedby.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textmanifest_reference.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_regimes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_offices.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtArrival_Date.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtArrival_Date.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        CType(Me.texttotalex.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotallanding.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextAllDuties.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalgst.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalrrd.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalet.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textTotalsocialfee.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextTotalAdminfee.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        CType(Me.textentryratio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textbzratio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalcif.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalweight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        CType(Me.texttotal_weight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcontainercount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotal_packages.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupfreights.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookuptypes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupnatures.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textprefix_sequence.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textprefix.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateDeparted.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateDeparted.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvoyage.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dateactualdropoff.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dateactualdropoff.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextConsignment.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textstatus.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdescription.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlossrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textInvoice_number.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtDocument_received.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtDocument_received.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dt_duedate.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dt_duedate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdocumentnumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textreference_number.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_documenttype.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtInvoice_date.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtInvoice_date.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcontainer.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel6.ResumeLayout(False)
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_Cat_countries.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_deliveryTerms.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_destinationcountry.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_currencies.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexchrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textPreviousPort.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpreviousname.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textloadingPort.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textloadingname.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.textsupplierscity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplieraddress.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_suppliers.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        CType(Me.textconsigneescity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textconsigneeaddress.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_importers.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        CType(Me.TextTransportMode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_vessel.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_agreements.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdischargePlace.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_goodsLocations.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        CType(Me.cbo_cat_declarants.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrepresentative.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        CType(Me.textbranchid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_paymentterms.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_banks.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textfinancials.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsubclassification.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage8.ResumeLayout(False)
+        CType(Me.XtraTabControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabControl1.ResumeLayout(False)
+        Me.XtraItemsTab.ResumeLayout(False)
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        CType(Me.XtraTariff, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTariff.ResumeLayout(False)
+        Me.XtraTabPage5.ResumeLayout(False)
+        CType(Me.PanelControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl3.ResumeLayout(False)
+        Me.PanelControl3.PerformLayout()
+        Me.XtraTabPage6.ResumeLayout(False)
+        CType(Me.PanelControl6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl6.ResumeLayout(False)
+        CType(Me.cpcgrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage4.ResumeLayout(False)
+        CType(Me.GridControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage7.ResumeLayout(False)
+        CType(Me.gridTariff, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ratesview, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel11.ResumeLayout(False)
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        CType(Me.textadditional.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textitemcost.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdiscount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textitemfob.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textExchangeRate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbocurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        CType(Me.textbondingnumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsourceentry.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_item_supplier.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentrynumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrowid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlinenumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textmultiple.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentrygroup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpurchaseorder.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateItemInvoiceDate.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateItemInvoiceDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textItemInvoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpagenumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textstocknumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        CType(Me.textinventorydescription.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttariffdescription.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textitemname.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textimportlicense.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textinvoicequantity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbopackages.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplWeight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplementaryqty.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplDescription.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsuppl_weight_unit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboagreementB.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        CType(Me.texttariffnumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbocountryofOrigin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcpc.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblBankNo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textregime.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textprocedure.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpreceeding.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkBond.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgrossweight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textnetweight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrptunits.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpackages.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textpackinglist.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrepacking.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcifvalue.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl7.ResumeLayout(False)
+        Me.PanelControl7.PerformLayout()
+        CType(Me.textadminfeecode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsocialfeecode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkPkgDefault.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexcise_divisor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textex_symbol.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkautolookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.checkrefresh.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookuprrdtax.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupexcisetax.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexcise.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexciseexemption.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcostings.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textinsurance.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textfobvalue.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textfreight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textidexemptrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textidrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrrdrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrrdexemptrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcifBase.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textenvironmental.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textimport.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgst.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textetexemptrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrrd.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgstexemptrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textetrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgstrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrrdcalculationMode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcalculationMode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textunit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textothercost.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraVehicleTab.ResumeLayout(False)
+        Me.XtraVehicleTab.PerformLayout()
+        CType(Me.textvehiclebill.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleprice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_vehicletype.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclevin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclemake.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclecolor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleLicense.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleyear.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclepaxCapacity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleengine.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleClass.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclemileage.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehicleEngCapacity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textvehiclegvw.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage13.ResumeLayout(False)
+        CType(Me.GridControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemHyperLinkEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage11.ResumeLayout(False)
+        Me.XtraTabPage11.PerformLayout()
+        CType(Me.cbogroupingmode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XtraTabControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabControl4.ResumeLayout(False)
+        Me.XtraTabPage14.ResumeLayout(False)
+        CType(Me.GridControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textexcisetaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkdelete.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlastgrouping.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotaltaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlandingtaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textrrdtaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textettaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textgsttaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textidtaxes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlanrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textothrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdrarate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textinsrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textfrtrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textfobrate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_lancurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_othcurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_dracurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_inscurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_frtcurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbo_cat_fobcurrency.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textcalculatedratio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textlanding.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textother.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textdrayage.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsummaryinsurance.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsummaryfreight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttotalfob.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage10.ResumeLayout(False)
+        CType(Me.PictureEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XtraTabControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabControl3.ResumeLayout(False)
+        Me.XtraEntryItems.ResumeLayout(False)
+        CType(Me.GroupControl12, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl12.ResumeLayout(False)
+        CType(Me.chkLockItemPg.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl11, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl11.ResumeLayout(False)
+        Me.GroupControl11.PerformLayout()
+        CType(Me.datelimit.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datelimit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupwarehouse.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datedelivered.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datedelivered.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datepaid.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datepaid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textassessmentnumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dateassessment.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dateassessment.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridSummaryItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage3.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        CType(Me.cboentrypaymentcode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboentrycurrencycode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupsum_country.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentrydocumentnumber.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentryexchangerate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboentrydocumenttype.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthsupplweight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthsupplquantity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textHLineItems.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textHGrossWeight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthnetweight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthPackages.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        CType(Me.textsuppliercode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsuppliercity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsupplierstreet.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textsuppliername.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        CType(Me.textmarks1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Textmarks2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        CType(Me.GroupControl10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textconsigneename.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textconsigneeCity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textconsigneeStreet.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl13, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl13.ResumeLayout(False)
+        CType(Me.chkLockHeader.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl8, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl8.ResumeLayout(False)
+        Me.GroupControl8.PerformLayout()
+        CType(Me.TexthExcise.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit25.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthadminfee.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthsocialfee.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthfreight.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthcifvalue.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthet.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthrrd.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthgst.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthimportduty.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthdiscount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthadditional.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texthinvoiceamount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        Me.PanelControl2.PerformLayout()
+        CType(Me.texttopmessage.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentrypackages.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentryitemcount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboentrycustomsoffice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textEntryPageCount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentrycode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textentryregime.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraEntryDocuments.ResumeLayout(False)
+        CType(Me.attachmentpanel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.attachmentpanel.ResumeLayout(False)
+        Me.attachmentpanel.PerformLayout()
+        CType(Me.dateAttacheddocumentdate.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dateAttacheddocumentdate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textattacheddocument.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lookupattachmenttypes.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        CType(Me.GridControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView8, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraEntryCertificates.ResumeLayout(False)
+        CType(Me.PanelControl9, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl9.ResumeLayout(False)
+        Me.PanelControl9.PerformLayout()
+        CType(Me.checkapplyall.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Lookupcertificates.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Memocertificate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttemplatedescription.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.texttemplateid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        CType(Me.GridCertificate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl4.ResumeLayout(False)
+        CType(Me.Gridtemplates, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.EntryHeaderGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        Me.GroupControl3.PerformLayout()
+        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit5.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage12.ResumeLayout(False)
+        Me.PanelCostButtons.ResumeLayout(False)
+        Me.PanelCostButtons.PerformLayout()
+        CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextFlagVariation.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textselectedinvoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl14, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl14.ResumeLayout(False)
+        CType(Me.CostSheetItemsControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CostingPanel.ResumeLayout(False)
+        Me.ControlContainer5.ResumeLayout(False)
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl7.ResumeLayout(False)
+        Me.GroupControl7.PerformLayout()
+        CType(Me.textcostingmode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textchargedetails.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textchargetype.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.textchargeamount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage1.ResumeLayout(False)
+        CType(Me.GridAuditHeader, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxValidationProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxValidationProvider2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxValidationProvider3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PrintingSystem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PrintingSystem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxValidationProvider4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxAssessmentValidator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

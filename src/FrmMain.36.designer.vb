@@ -1,0 +1,49 @@
+Partial Class FrmMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblentryInvPage As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarStaticItem7 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BEISelectedEntry As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit6 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents texttotalgst As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarStaticItem8 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem9 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents LabelControl189 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl190 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents barerrorchecker As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents textex_symbol As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl191 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textexcise_divisor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarConsolidated As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarInvoiceSequence As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarWSheetSummary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarResetRates As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn210 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LabelControl192 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridColumn211 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LabelControl195 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl194 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents GridColumn212 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnelectronic As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents barinitializeItems As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVehicleGrid As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents bbtnProcedures As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelControl197 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl196 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textImporter As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl198 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl199 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textvessel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnload As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents texttracking As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GridColumn216 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn217 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

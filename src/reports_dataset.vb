@@ -1,0 +1,3 @@
+Partial Class reports_dataset
+
+End Class
