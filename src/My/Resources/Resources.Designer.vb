@@ -39,6 +39,16 @@ Namespace My.Resources
         End Property
         
         '<summary>
+        '  Looks up a localized resource of type System.Drawing.Icon.
+        '</summary>
+        Friend ReadOnly Property AID() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("AID", resourceCulture)
+                Return CType(obj,System.Drawing.Icon)
+            End Get
+        End Property
+        
+        '<summary>
         '  Looks up a localized resource of type System.Drawing.Bitmap.
         '</summary>
         Friend ReadOnly Property asylogo() As System.Drawing.Bitmap
