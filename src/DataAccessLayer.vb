@@ -1,4 +1,7 @@
 Public Class DataAccessLayer
+    ' Command types that generic_dataset and its kin cast to CommandType: a procedure name, or SQL text.
+    Public Const InsertUpdate As Integer = CommandType.StoredProcedure
+    Public Const [ReadOnly] As Integer = CommandType.Text
     ''' <summary>
     ''' Holds one duty of an entry line. calculate_line_duties keeps one of these for each duty
     ''' type.
@@ -432,4 +435,12 @@ Public Class DataAccessLayer
         End Using
 
     End Function
+End Class
+Public Enum SQLTYPES
+    GENERAL = CommandType.StoredProcedure
+End Enum
+Public Class MyEnums
+    Public Enum DatabaseName
+        Entries = CommandType.StoredProcedure
+    End Enum
 End Class

@@ -372,8 +372,7 @@ Partial Public Class FormAlreNoMain
 
             If docOpen.ShowDialog = Windows.Forms.DialogResult.OK Then
                 file_name = docOpen.FileName
-                ' The chosen file is imported in ADDITION mode.
-                import_tariff(file_name, "ADDITION")
+                import_tariff(file_name, "IMPORT_SADAC")
             End If
 
             MessageBox.Show("Data has been stored in the Remote Base Tariff.", "Process Completed.", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -204,9 +204,6 @@ Partial Public Class FrmMain
     Friend WithEvents GridColumn241 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents texttotal_weight As DevExpress.XtraEditors.TextEdit
 
-    Private mfinal_destination As String
-    Private mget_vin As String
-    Private mtransaction_type As String
     ''' <summary>
     ''' These three DataTables are Nothing until assigned. Reading Rows or calling Select on one
     ''' before it is filled throws NullReferenceException.

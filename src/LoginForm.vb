@@ -4,7 +4,7 @@ Public Class LoginForm
         Dim mHostName As String
         Dim megastring = System.Web.Security.FormsAuthentication.HashPasswordForStoringInConfigFile(PasswordTextBox.Text.ToUpper, "MD5")
         mHostName = System.Net.Dns.GetHostName()
-        musercode = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName()).AddressList(1).ToString()
+        musercode = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName()).AddressList.Take(2).Last().ToString()
         SecuritySystem.sp_security_attempts("ADDITION", UsernameTextBox.Text.ToUpper, Date.Today, Date.Today, musercode, mHostName)
         Dim dsResult = SecuritySystem.sp_get_useraccount("USER_ACCOUNT", UsernameTextBox.Text.ToUpper())
         If dsResult.Tables(0).Rows.Count > 0 Then

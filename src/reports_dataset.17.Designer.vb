@@ -4,7 +4,6 @@ Partial Public Class reports_dataset
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class view_data_entry_performanceRow
         Inherits Global.System.Data.DataRow
         

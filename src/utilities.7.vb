@@ -181,28 +181,6 @@ Partial Module utilities
     ''' Each of the five duties has a full amount, an exemption and a due amount, where due is full
     ''' minus exemption. The admin and social fees have only the full amount.
     ''' </summary>
-    Structure duties_array
-        Dim mimport_duty As Double
-        Dim menvironmental_tax As Double
-        Dim mexcise_duties As Double
-        Dim mrevenue_replacement_duties As Double
-        Dim mgross_sales_tax As Double
-        Dim madmin_fee As Double
-        Dim msocial_fee As Double
-
-        Dim mimport_duty_exemptions As Double
-        Dim menvironmental_tax_exemptions As Double
-        Dim mexcise_duties_exemptions As Double
-        Dim mrevenue_replacement_exemptions As Double
-        Dim mgross_sales_tax_exemptions As Double
-
-        Dim mimport_duty_due As Double
-        Dim menvironmental_tax_due As Double
-        Dim mexcise_duties_due As Double
-        Dim mrevenue_replacement_due As Double
-        Dim mgross_sales_tax_due As Double
-
-    End Structure
     Function calculate_customs_duties(ByVal entry_line_item As DataRow) As utilities.duties_array
         Dim mtax_due_array As duties_array
         Dim mGST_BASE As Double = 0
