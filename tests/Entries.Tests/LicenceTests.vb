@@ -1,0 +1,31 @@
+Imports System.Configuration
+
+Public Class LicenceTests
+    <Fact>
+    Public Sub Registry_values_round_trip_and_a_wrong_phrase_does_not_open_them()
+        Dim hidden As String = Entries.License.Encrypt("phrase one", "15")
+        Assert.NotEqual("15", hidden)
+        Assert.Equal("15", Entries.License.Decrypt("phrase one", hidden))
+        Assert.NotEqual("15", Entries.License.Decrypt("phrase two", hidden))
+    End Sub
+
+    <Fact>
+    Public Sub Settings_provider_hands_back_the_decrypted_connection_string()
+        Dim provider As New EncryptedSettingsProvider
+        Dim context As New SettingsContext From {{"GroupName", "Entries.My.MySettings"}}
+        Dim properties As New SettingsPropertyCollection From {New SettingsProperty("entriesConnectionString") With {.PropertyType = GetType(String)}}
+        Dim value As String = provider.GetPropertyValues(context, properties)("entriesConnectionString").PropertyValue
+        Assert.StartsWith("server=localhost;", value)
+        Assert.Equal("entries", Entries.License.connection_utilities.split_server_string_Catalog(value))
+    End Sub
+
+    <Fact>
+    Public Sub Trial_status_counts_the_days_left_and_expires()
+        Dim started As Date = Date.Today.AddDays(-10)
+        Dim used As Integer = Entries.License.DiffDate(started.Day.ToString, started.Month.ToString, started.Year.ToString)
+        Assert.Equal(10, used)
+        Assert.Equal("You have 20 days remaining in your free trial period.", Entries.License.DisplayApplicationStatus(used, 30))
+        Assert.Equal("Your trial has expired!", Entries.License.DisplayApplicationStatus(30, 30))
+        Assert.Equal(0, Entries.License.DiffDate("", "", ""))
+    End Sub
+End Class

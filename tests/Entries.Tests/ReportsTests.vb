@@ -1,0 +1,47 @@
+Imports System.Reflection
+Public Class ReportsTests
+    Private Shared Function rows(ByVal cols As String, ParamArray values As Object()()) As DataTable
+        Dim t As New DataTable
+        For Each c In cols.Split(","c)
+            t.Columns.Add(c, values(0)(t.Columns.Count).GetType())
+        Next
+        For Each v In values
+            t.Rows.Add(v)
+        Next
+        Return t
+    End Function
+
+    Private Shared Function text_of(ByVal r As DevExpress.XtraReports.UI.XtraReport) As String
+        r.CreateDocument()
+        Return String.Join(vbLf, r.Pages.SelectMany(Function(p) p.Lines))
+    End Function
+
+    ' Reports ▾ Worksheet Summary: one line per tariff group of SUMMARIZE and the totals of each duty.
+    <Fact>
+    Public Sub Worksheet_summary_prints_each_group_and_the_totals()
+        Dim r As New Entries.XtraWorksheetSummary
+        r.DataSource = rows("tariff_no,tariff_description,cif_value,id_taxes,et_taxes,rrd_taxes,excise_taxes,gst_taxes",
+            {"8471.30", "Computers", 1100D, 0D, 0D, 0D, 0D, 137.5D}, {"6109.10", "T-shirts", 550D, 110D, 5.5D, 0D, 0D, 82.5D})
+        Dim mlines = text_of(r).Split(vbLf(0))
+        Assert.Contains(mlines, Function(l) l.StartsWith("8471.30") AndAlso l.Contains("1,100.00") AndAlso l.Contains("137.50"))
+        Dim mtotal = mlines.Single(Function(l) l.StartsWith("Totals")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal({"Totals", "1,650.00", "110.00", "5.50", "0.00", "0.00", "220.00"}, mtotal)
+    End Sub
+
+    ' Reports ▾ Worksheet (EPZ): the expense and duties subreports print with their totals; revenue loss only once the caller shows it.
+    <Fact>
+    Public Sub Cmz_worksheet_prints_its_subreports()
+        Dim r As New Entries.XtraCMZWorksheet
+        Dim member = Function(n As String) r.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(r)
+        r.DataSource = rows("line_number,tariff_no,description,quantity,invoice_amount,cif_value,id_taxes,gst_taxes", {1, "8471.30", "Laptop", 2D, 1000D, 1100D, 0D, 137.5D})
+        member("XrSubreport1").ReportSource.DataSource = rows("description,amount", {"Freight", 120D}, {"Insurance", 30D})
+        member("XrSubreport2").ReportSource.DataSource = rows("description,amount", {"Import Duty", 0D}, {"GST", 137.5D})
+        member("XrSubreport3").ReportSource.DataSource = rows("description,line_total", {"Import Duty", 50D})
+        Dim mtext = text_of(r)
+        Assert.Matches("Total Expenses +150\.00", mtext)
+        Assert.Matches("Total Duties and Taxes +137\.50", mtext)
+        Assert.DoesNotContain("Revenue Loss", mtext)
+        member("XrSubreport3").Visible = True
+        Assert.Matches("Total Revenue Loss +50\.00", text_of(r))
+    End Sub
+End Class
