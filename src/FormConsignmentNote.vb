@@ -159,13 +159,13 @@ Public Class FormConsignmentNote
         Dim mfields As String() = {"moperation", "mcode", "mname", "mstreet", "mcity", _
                                        "mdistrict", "mpobox", "mphone", "mfax", "memail", _
                                         "mcontact", "minactive", "mcpc_dutyfree", "mcpc_dutypaid", "mtin_number", _
-                                        "mdefault_account", "mcellular", "mwebsite", "mperformed_by", "mticker"}
+                                        "mdefault_account", "mcellular", "mwebsite", "mperformed_by", "mticker", "mcountry_code"}
         ' Only the importer code, the user and the ticker carry values for UPDATE_TICKER. Every
         ' other field is sent blank.
         Dim mdata_row As String() = {"UPDATE_TICKER", mimporter_code, "", "", "", _
                                      "", "", "", "", "", _
                                     "", "", "", "", "", _
-                                    "", "", "", main.musername, textinitials.EditValue}
+                                    "", "", "", main.musername, textinitials.EditValue, ""}
         Dim mdataset As DataSet = DataAccessLayer.generic_dataset(4, "sp_cat_importers", mfields, mdata_row)
         ' Once saved, the initials cannot be edited again on this form, and the note fields become
         ' editable.
