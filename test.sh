@@ -14,7 +14,7 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 mkdir -p tests/out
 set +e
 MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/Entries.Tests/bin/Debug/Entries.Tests.dll -noshadow -nologo -xml tests/out/results.xml
+  tests/Entries.Tests/bin/Debug/Entries.Tests.dll -noshadow -nologo -parallel none -xml tests/out/results.xml
 status=$?
 set -e
 python3 - <<'PY'

@@ -78,7 +78,7 @@ Partial Public Class BrokerageDBImport
             mbank_account = ""
 
             cnDB.Open()
-            For x = 0 To GridView1.RowCount - 1
+            For x As Integer = 0 To GridView1.RowCount - 1
                 myrow = GridView1.GetDataRow(x)
                 With myrow
 

@@ -309,13 +309,13 @@ Public Class DataAccessLayer
         Dim total_taxes As Decimal
         Dim parameterNames As String() = {"moperation", "morder_number", "mstock_no", "mquantity", "mprice", "musername", "mimport_duty", _
                                           "mgst", "mrrd", "met", "mreceived", "mtariff_no", "mrowid", "mbonded", "mexcise", "mpackage_code", "magreement_code", _
-                                          "mgross_weight", "mnet_weight"}
+                                          "mgross_weight", "mnet_weight", "mline_no"}
         Dim parameterValues As String()
         total_taxes = 0
 
-        ' The 19 values line up with the 19 names above. Apart from the operation, the order
+        ' The 20 values line up with the 20 names above. Apart from the operation, the order
         ' number and the user name, they are placeholders the procedure signature requires.
-        parameterValues = {"SUMMARIZE", mpurchase_order, "", 0, 0, main.musername, 0, 0, 0, 0, 0, "", 0, "N", 0, "", "", 0, 0}
+        parameterValues = {"SUMMARIZE", mpurchase_order, "", 0, 0, main.musername, 0, 0, 0, 0, 0, "", 0, "N", 0, "", "", 0, 0, 0}
         get_total_purchase_order = generic_dataset(CommandType.StoredProcedure, "sp_data_purchase_order_items", parameterNames, parameterValues)
         parameterNames = Nothing
         parameterValues = Nothing

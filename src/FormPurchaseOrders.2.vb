@@ -73,7 +73,7 @@ Partial Public Class FormPurchaseOrders
     ''' <summary>
     ''' Marks every grid row as included.
     ''' </summary>
-    Private Sub btninclude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btninclude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btninclude.Click
         For i As Integer = 0 To GridView1.RowCount - 1
             Dim dr As System.Data.DataRow
             dr = GridView1.GetDataRow(i)
@@ -84,5 +84,141 @@ Partial Public Class FormPurchaseOrders
 
         Next
 
+    End Sub
+
+    Private Sub FormPurchaseOrders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim ds As DataSet = generic_dataset(4, "sp_entry_controls", New String() {"moperation", "mcurrent_user", "mentry_no"}, New String() {"ENTRIES", musername, "0"})
+        bind_lookup(lookupcountry, ds.Tables(0), "description", "code")
+        bind_lookup(LookUpSupplier, ds.Tables(2), "name", "code")
+        bind_lookup(lookupcurrency, ds.Tables(3), "description", "code")
+        bind_lookup(cbo_cat_regimes, ds.Tables(4), "description", "code")
+        bind_lookup(lookuppackages, ds.Tables(12), "description", "code")
+        bind_lookup(lookupvessels, ds.Tables(13), "vessel_name", "vessel_code")
+        bind_lookup(cboagreement, ds.Tables(17), "description", "code")
+        bind_lookup(cbo_cat_agreements, ds.Tables(17), "description", "code")
+        bind_lookup(cbo_cat_document_type, ds.Tables(18), "description", "code")
+        RepositoryPackages.DataSource = ds.Tables(12)
+        With ds.Tables(24).Rows(0)
+            mcustomername = .Item("CustomerName").ToString
+            maddress = .Item("BusinessAddress").ToString
+            mcity = .Item("City").ToString
+        End With
+        BtnAttach.Enabled = (mcalled_by = "ENTRY")
+        btninclude.Enabled = BtnAttach.Enabled
+        GridControl2.DataSource = update_order_header("ACTIVES", 0, "N", musername, "", 0, 0, 0, 0, "", "", "", 0, 0, "", "", 0, "", "", "", "", "", "").Tables(0)
+    End Sub
+
+    Private Sub bind_lookup(ByVal mlookup As LookUpEdit, ByVal mtable As DataTable, ByVal mdisplay As String, ByVal mvalue As String)
+        mlookup.Properties.DataSource = mtable
+        mlookup.Properties.DisplayMember = mdisplay
+        mlookup.Properties.ValueMember = mvalue
+    End Sub
+
+    ''' <summary>
+    ''' Maintains the order header (sp_data_purchase_orders): ADDITION issues the order number, MODIFY and CLOSE
+    ''' update it; each returns the order (SELECTION the same), ACTIVES the open orders.
+    ''' </summary>
+    Function update_order_header(ByVal moperation As String, ByVal morder_number As Integer, ByVal mclosed As String, ByVal musername As String, _
+            ByVal mcomments As String, ByVal mfreight As Decimal, ByVal mxchrate As Decimal, ByVal mentry_ratio As Decimal, ByVal mfob_value As Decimal, _
+            ByVal msupplier_code As String, ByVal mcountry As String, ByVal mreference As String, ByVal minsurance_rate As Decimal, ByVal minsurance As Decimal, _
+            ByVal mexpected_arrival As String, ByVal mexpected_vessel As String, ByVal mentry_number As Integer, ByVal mcurrency_code As String, _
+            ByVal magreement_code As String, ByVal mdocument_type As String, ByVal mdocument_number As String, ByVal minvoice_number As String, _
+            ByVal mregime_code As String) As DataSet
+        Dim mselectedparameter() As String = {"moperation", "morder_number", "mclosed", "musername", "mcomments", "mfreight", "mxchrate", "mentry_ratio", _
+            "mfob_value", "msupplier_code", "mcountry", "mreference", "minsurance_rate", "minsurance", "mexpected_arrival", "mexpected_vessel", "mentry_number", _
+            "mcurrency_code", "magreement_code", "mdocument_type", "mdocument_number", "minvoice_number", "mregime_code"}
+        Dim mselectedvalue() As String = {moperation, morder_number, mclosed, musername, mcomments, mfreight, mxchrate, mentry_ratio, mfob_value, _
+            msupplier_code, mcountry, mreference, minsurance_rate, minsurance, mexpected_arrival, mexpected_vessel, mentry_number, mcurrency_code, _
+            magreement_code, mdocument_type, mdocument_number, minvoice_number, mregime_code}
+        Return generic_dataset(4, "sp_data_purchase_orders", mselectedparameter, mselectedvalue)
+    End Function
+
+    Private Sub btnneworder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnneworder.Click
+        mpurchase_order = 0
+        mclosed = "N"
+        textordernumber.EditValue = 0
+        dateissued.EditValue = Date.Today
+        textreference.Text = ""
+        memocomments.Text = ""
+        textfreight.EditValue = 0
+        textinsurancerate.EditValue = 0
+        GridControl1.DataSource = Nothing
+        btnsaveorder.Enabled = True
+        LookUpSupplier.Focus()
+    End Sub
+
+    Private Sub btnsaveorder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaveorder.Click
+        Dim mdataset As DataSet
+        mdataset = update_order_header(IIf(mpurchase_order = 0, "ADDITION", "MODIFY"), mpurchase_order, mclosed, musername, memocomments.Text, _
+                  Val(textfreight.EditValue & ""), Val(textxchrate.EditValue & ""), 0, 0, LookUpSupplier.EditValue & "", lookupcountry.EditValue & "", textreference.Text, 0, _
+                  Val(textinsurancerate.EditValue & ""), convert_date_to_string(IIf(IsDate(dateexpected.EditValue), dateexpected.EditValue, Date.Today)), _
+                  lookupvessels.EditValue & "", mentry_number, lookupcurrency.EditValue & "", cboagreement.EditValue & "", cbo_cat_document_type.EditValue & "", _
+                  textdocumentnumber.Text, textinvoicenumber.Text, cbo_cat_regimes.EditValue & "")
+        load_order(mdataset.Tables(0).Rows(0).Item("order_number"))
+    End Sub
+
+    Private Sub GridControl2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl2.DoubleClick
+        If GridView3.RowCount = 0 Then Exit Sub
+        load_order(GridView3.GetDataRow(GridView3.FocusedRowHandle).Item("order_number"))
+        PurchaseOrderPanels.HideImmediately()
+    End Sub
+
+    ''' <summary>
+    ''' Shows one order's header and items, and opens the buttons that work on it.
+    ''' </summary>
+    Private Sub load_order(ByVal morder_number As Integer)
+        With update_order_header("SELECTION", morder_number, "N", musername, "", 0, 0, 0, 0, "", "", "", 0, 0, "", "", 0, "", "", "", "", "", "").Tables(0).Rows(0)
+            mpurchase_order = .Item("order_number")
+            textordernumber.EditValue = mpurchase_order
+            dateissued.EditValue = .Item("date_issued")
+            mclosed = IIf(.Item("current_status").ToString = "CLOSED", "Y", "N")
+            checkclosed.Checked = (mclosed = "Y")
+            memocomments.Text = .Item("comments").ToString
+            textfreight.EditValue = .Item("freight")
+            LookUpSupplier.EditValue = .Item("supplier_code").ToString
+            lookupcountry.EditValue = .Item("country").ToString
+            textreference.Text = .Item("reference").ToString
+            textinsurancerate.EditValue = .Item("insurance")
+            dateexpected.EditValue = .Item("expected_arrival")
+            lookupvessels.EditValue = .Item("expected_vessel").ToString
+            lookupcurrency.EditValue = .Item("currency_code").ToString
+            textxchrate.EditValue = .Item("xchrate")
+            cboagreement.EditValue = .Item("agreement_code").ToString
+            cbo_cat_document_type.EditValue = .Item("document_type").ToString
+            textdocumentnumber.Text = .Item("document_number").ToString
+            textinvoicenumber.Text = .Item("invoice_number").ToString
+            cbo_cat_regimes.EditValue = .Item("regime_code").ToString
+        End With
+        GridControl1.DataSource = update_order_item("SELECTION", mpurchase_order, "", 0, 0, musername, 0, 0, 0, 0, 0, "", 0, "N", 0, "", "", 0, 0, 0).Tables(0)
+        btnsaveorder.Enabled = (mclosed = "N")
+        btncloseorder.Enabled = btnsaveorder.Enabled
+        btnaddItem.Enabled = btnsaveorder.Enabled
+        btnreceiveall.Enabled = btnsaveorder.Enabled
+        btnimport.Enabled = btnsaveorder.Enabled
+        btnmodifyitems.Enabled = True
+        btnPrintOrder.Enabled = True
+        btncalculatetaxes.Enabled = True
+    End Sub
+
+    Private Sub btnaddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaddItem.Click
+        Dim frmSelection As New FrmInventory
+        frmSelection.magreement_type = cboagreement.EditValue & ""
+        frmSelection.mcalling_mode = "ORDER"
+        frmSelection.mponumber = textordernumber.Text
+        frmSelection.msupplier_code = LookUpSupplier.EditValue & ""
+        frmSelection.mcurrency_code = lookupcurrency.EditValue & ""
+        frmSelection.mdefault_rate = Val(textxchrate.EditValue & "")
+        frmSelection.StartPosition = FormStartPosition.CenterParent
+        Me.AddOwnedForm(frmSelection)
+        frmSelection.ShowDialog()
+        GridControl1.DataSource = update_order_item("SELECTION", mpurchase_order, "", 0, 0, musername, 0, 0, 0, 0, 0, "", 0, "N", 0, "", "", 0, 0, 0).Tables(0)
+    End Sub
+
+    Private Sub btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclear.Click
+        PurchaseOrderPanels.HideImmediately()
+    End Sub
+
+    Private Sub lookupcurrency_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lookupcurrency.EditValueChanged
+        textxchrate.EditValue = get_exchange_rate(lookupcurrency.EditValue & "")
     End Sub
 End Class

@@ -507,7 +507,7 @@ Partial Public Class FormPurchaseOrders
     
 
 #Region "attach PO to / create Import"
-    Private Sub BtnAttach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnAttach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAttach.Click
 
         If Not SecuritySystem.check_rights("CREATE_FROMPO", main.musergroup, main.permissions_table) Then Exit Sub
 

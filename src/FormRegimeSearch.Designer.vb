@@ -63,8 +63,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn1.Caption = "Regime"
         Me.GridColumn1.FieldName = "regime"
-        Me.GridColumn1.Name = "GridColumn1"
-        Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 0
         Me.GridColumn1.Width = 80
         '
@@ -72,8 +70,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn2.Caption = "CPC Code"
         Me.GridColumn2.FieldName = "code"
-        Me.GridColumn2.Name = "GridColumn2"
-        Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 1
         Me.GridColumn2.Width = 100
         '
@@ -81,8 +77,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn3.Caption = "Description / Details of Customs Procedure Code (CPC)"
         Me.GridColumn3.FieldName = "description"
-        Me.GridColumn3.Name = "GridColumn3"
-        Me.GridColumn3.Visible = True
         Me.GridColumn3.VisibleIndex = 2
         Me.GridColumn3.Width = 500
         '
@@ -108,8 +102,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn4.Caption = "Exemption Code"
         Me.GridColumn4.FieldName = "code"
-        Me.GridColumn4.Name = "GridColumn4"
-        Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 0
         Me.GridColumn4.Width = 120
         '
@@ -117,8 +109,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn5.Caption = "Description"
         Me.GridColumn5.FieldName = "description"
-        Me.GridColumn5.Name = "GridColumn5"
-        Me.GridColumn5.Visible = True
         Me.GridColumn5.VisibleIndex = 1
         Me.GridColumn5.Width = 560
         '
@@ -144,8 +134,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn6.Caption = "ID"
         Me.GridColumn6.FieldName = "financial_id"
-        Me.GridColumn6.Name = "GridColumn6"
-        Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 0
         Me.GridColumn6.Width = 60
         '
@@ -153,8 +141,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn7.Caption = "Financial Transaction"
         Me.GridColumn7.FieldName = "financial_description"
-        Me.GridColumn7.Name = "GridColumn7"
-        Me.GridColumn7.Visible = True
         Me.GridColumn7.VisibleIndex = 1
         Me.GridColumn7.Width = 380
         '
@@ -162,8 +148,6 @@ Partial Class FormRegimeSearch
         '
         Me.GridColumn8.Caption = "Sub-classification"
         Me.GridColumn8.FieldName = "subtransaction"
-        Me.GridColumn8.Name = "GridColumn8"
-        Me.GridColumn8.Visible = True
         Me.GridColumn8.VisibleIndex = 2
         Me.GridColumn8.Width = 240
         '

@@ -2,7 +2,7 @@ Public Class FormRegimeSearch
     ''' <summary>
     ''' Set before showing the form: "REGIME" picks from GridControl1 (filled by the caller with
     ''' its regime / CPC table), "EXEMPTION" from GridControl2 (filled by the caller with its
-    ''' procedure codes), "TRANSACTION" from GridControl3 (loaded here). Owner must be a FrmMain.
+    ''' procedure codes), "TRANSACTION" from GridControl3 (loaded here). Owner is a FrmMain, or FrmDefaultValues for TRANSACTION.
     ''' </summary>
     Public mcurrent_mode As String = ""
 
@@ -47,7 +47,7 @@ Public Class FormRegimeSearch
         End Select
         If mview Is Nothing OrElse mview.RowCount = 0 Then Exit Sub
         Dim currentrow As DataRow = mview.GetDataRow(mview.FocusedRowHandle)
-        Dim mowner As FrmMain = CType(Owner, FrmMain)
+        Dim mowner As Object = Owner
 
         Select Case mcurrent_mode
             Case "REGIME"

@@ -16,9 +16,9 @@ Public Class FormXMLImporter
         End If
         Try
             Me.Cursor = Cursors.WaitCursor
-            AsycudaXmlExporter.import_generic_xml(textfilename.Text.Trim)
+            Dim mentry_number As Integer = AsycudaXmlExporter.import_generic_xml(textfilename.Text.Trim)
             Me.Cursor = Cursors.Default
-            MessageBox.Show("The file " & textfilename.Text.Trim & " has been imported as a new entry.", "XML Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("The file " & textfilename.Text.Trim & " has been imported as Entry No. " & mentry_number & ".", "XML Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch
             Me.Cursor = Cursors.Default
             MessageBox.Show("Errors were encountered while importing the XML file: " & Err.Description, "XML Importation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

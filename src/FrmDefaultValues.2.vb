@@ -344,5 +344,51 @@ Partial Public Class FrmDefaultValues
         loader.ShowDialog(Me)
     End Sub
 
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        sp_cat_default_values(moperation, textcustomername.Text, textbusinessaddress.Text, textcity.Text, texttelephone.Text, textcellular.Text, _
+            textemailaddress.Text, cboentryType.Text, cbo_Cat_countries.EditValue & "", cbo_cat_importers.EditValue & "", cbo_cat_suppliers.EditValue & "", _
+            cbo_cat_currencies.EditValue & "", cbo_cat_regimes.EditValue & "", textloadingPort.Text, textPreviousPort.Text, cbo_cat_deliveryTerms.EditValue & "", _
+            cbo_cat_banks.EditValue & "", cbo_cat_paymentterms.EditValue & "", cbo_cat_goodslocations.EditValue & "", cbo_cat_offices.EditValue & "", _
+            cbo_cat_declarants.EditValue & "", cbogroupingmode.Text, Textfilter.Text, cbo_cat_vehicletype.EditValue & "", cbodestination.EditValue & "", _
+            textcustomsname.Text, Val(textloss.EditValue & ""), Val(texttransactionid.EditValue & ""), cbo_cat_vessels.EditValue & "", textdischargePlace.Text, _
+            textcpccode.Text, cbo_cat_departments.EditValue & "", cbo_cat_packagetype.EditValue & "", texteccode.Text, textgeneralprocedure.Text, _
+            cbo_cat_category.EditValue & "", Val(textnetweight.EditValue & ""), Val(textgrossweight.EditValue & ""), texttariffnumber.Text, _
+            cbo_cat_regimes.EditValue & "", cbo_cat_warehouses.EditValue & "", cbo_cat_agreements.EditValue & "", cbo_cat_documents.EditValue & "", _
+            textasycudapath.Text, textalrenopath.Text, Val(textlinelength.EditValue & ""), lookupFromBondSupplier.EditValue & "", lookupfrombondvessel.EditValue & "", _
+            TextShipmentpath.Text, musername, Val(textlanexchange.EditValue & ""), Val(textschedule.EditValue & ""), Val(textwhlimit.EditValue & ""), _
+            lookuptypes.EditValue & "", lookupnatures.EditValue & "", lookupfreights.EditValue & "", LookUpSocialFee.EditValue & "", _
+            IIf(checkincludeLanding.Checked, "Y", "N"), lookupadminfee.EditValue & "")
+        btnSave.Enabled = False
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        XtraTabControl1.Enabled = True
+        btnSave.Enabled = True
+        textcustomername.Focus()
+    End Sub
+
+    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogo.Click, btnImage.Click, btncoat.Click
+        Dim mimage As New Formdocuments
+        mimage.called_by = IIf(sender Is btnImage, "STOCKIMAGE", IIf(sender Is btncoat, "COAT_OF_ARMS", "DEFAULT_VALUES"))
+        mimage.muser_id = musername
+        mimage.ShowDialog(Me)
+    End Sub
+
+    Private Sub btnwarehouses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnwarehouses.Click
+        Dim war_frm As New frmControlsGeneric
+        war_frm.control_mode = "WAREHOUSES"
+        war_frm.Text = "Control Files:WAREHOUSES"
+        war_frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub textfinancials_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textfinancials.DoubleClick
+        Dim obj As New FormRegimeSearch
+        obj.mcurrent_mode = "TRANSACTION"
+        obj.ShowDialog(Me)
+    End Sub
 
 End Class

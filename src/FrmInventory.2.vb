@@ -176,7 +176,7 @@ Partial Public Class FrmInventory
             mtariff = ""
             mreorder_no = ""
             msql = "insert into data_searches (stock_no, item, package_code, "
-            msql &= " department_code, warehouse_code, country_code, current_user) values "
+            msql &= " department_code, warehouse_code, country_code, `current_user`) values "
             msql &= "(@mstock_no, @mitem_name, @mpackage_code, @mdepartment_code, @mwarehouse_code, @mcountry_code, " _
                  & " @mcurrent_user); "
             mstock_query = "SELECT i.* FROM view_cat_inventory i where stock_no is not null "

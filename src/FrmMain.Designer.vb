@@ -302,6 +302,7 @@ Partial Class FrmMain
         Me.btngeneric = New DevExpress.XtraBars.BarButtonItem
         Me.bbtnGenericFromExcel = New DevExpress.XtraBars.BarButtonItem
         Me.barbtnacehardware = New DevExpress.XtraBars.BarButtonItem
+        Me.barbtnvellerex = New DevExpress.XtraBars.BarButtonItem
         Me.BarConsolidated = New DevExpress.XtraBars.BarButtonItem
         Me.btnAsycudaImport = New DevExpress.XtraBars.BarButtonItem
         Me.BarManager4 = New DevExpress.XtraBars.BarManager(Me.components)

@@ -36,7 +36,7 @@ Partial Class XtraCMZWorksheet
             lbl("XrLabel20", 610, 140, 90, "Duties"), lbl("XrLabel21", 700, 140, 90, "GST")})
         Me.Detail.Controls.AddRange({col(0, 0, 40, "line_number", "", Nothing), col(40, 0, 100, "tariff_no", "", Nothing),
             col(140, 0, 200, "description", "", Nothing), col(340, 0, 70, "quantity", "{0:n2}", Nothing),
-            col(410, 0, 100, "invoice_amount", "{0:n2}", Nothing), col(510, 0, 100, "cif_value", "{0:n2}", Nothing),
+            col(410, 0, 100, "line_fob", "{0:n2}", Nothing), col(510, 0, 100, "cif_value", "{0:n2}", Nothing),
             col(610, 0, 90, "id_taxes", "{0:n2}", Nothing), col(700, 0, 90, "gst_taxes", "{0:n2}", Nothing)})
         Me.XtraExpenseSummary1 = New Entries.XtraExpenseSummary
         Me.XtraDutiesSummary1 = New Entries.xtradutiesSummary
@@ -44,7 +44,7 @@ Partial Class XtraCMZWorksheet
         Me.XrSubreport1 = New XRSubreport With {.Name = "XrSubreport1", .Location = New Point(0, 30), .Size = New Size(350, 20), .ReportSource = Me.XtraExpenseSummary1}
         Me.XrSubreport2 = New XRSubreport With {.Name = "XrSubreport2", .Location = New Point(400, 30), .Size = New Size(350, 20), .ReportSource = Me.XtraDutiesSummary1}
         Me.XrSubreport3 = New XRSubreport With {.Name = "XrSubreport3", .Location = New Point(0, 70), .Size = New Size(350, 20), .ReportSource = Me.XtraRevenueLoss1, .Visible = False}
-        Me.ReportFooter.Controls.AddRange({lbl("XrLabel22", 0, 5, 140, "Totals"), col(410, 5, 100, "invoice_amount", "{0:n2}", total()),
+        Me.ReportFooter.Controls.AddRange({lbl("XrLabel22", 0, 5, 140, "Totals"), col(410, 5, 100, "line_fob", "{0:n2}", total()),
             col(510, 5, 100, "cif_value", "{0:n2}", total()), col(610, 5, 90, "id_taxes", "{0:n2}", total()), col(700, 5, 90, "gst_taxes", "{0:n2}", total()),
             Me.XrSubreport1, Me.XrSubreport2, Me.XrSubreport3})
         Me.Bands.AddRange({Me.PageHeader, Me.Detail, Me.ReportFooter})

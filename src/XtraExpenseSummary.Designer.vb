@@ -5,30 +5,26 @@ Partial Class XtraExpenseSummary
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Private Sub InitializeComponent()
-        Dim XrSummary1 As New XRSummary With {.Running = SummaryRunning.Report, .FormatString = "{0:n2}"}
+        Dim lbl = Function(n As String, x As Integer, y As Integer, w As Integer, t As String) New XRLabel With {.Name = n, .Location = New Point(x, y), .Size = New Size(w, 18), .Text = t}
+        Dim col = Function(x As Integer, y As Integer, w As Integer, m As String, f As String, s As XRSummary)
+                      Dim l = lbl("xr" & m & If(s Is Nothing, "", "_total"), x, y, w, "")
+                      l.DataBindings.Add(New XRBinding("Text", Nothing, m, f))
+                      l.Summary = s
+                      If f.Contains(":n") Then l.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+                      Return l
+                  End Function
         Me.ReportHeader = New ReportHeaderBand With {.Name = "ReportHeader", .Height = 20}
         Me.Detail = New DetailBand With {.Name = "Detail", .Height = 18}
         Me.ReportFooter = New ReportFooterBand With {.Name = "ReportFooter", .Height = 20}
-        Me.XrLabel1 = New XRLabel With {.Name = "XrLabel1", .Location = New Point(0, 0), .Size = New Size(250, 18), .Text = "Summary of Expenses"}
-        Me.xrdescription = New XRLabel With {.Name = "xrdescription", .Location = New Point(0, 0), .Size = New Size(250, 18)}
-        Me.xrdescription.DataBindings.Add(New XRBinding("Text", Nothing, "description", ""))
-        Me.xramount = New XRLabel With {.Name = "xramount", .Location = New Point(250, 0), .Size = New Size(100, 18), .TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight}
-        Me.xramount.DataBindings.Add(New XRBinding("Text", Nothing, "amount", "{0:n2}"))
-        Me.XrLabel2 = New XRLabel With {.Name = "XrLabel2", .Location = New Point(0, 2), .Size = New Size(250, 18), .Text = "Total Expenses"}
-        Me.xrtotal = New XRLabel With {.Name = "xrtotal", .Location = New Point(250, 2), .Size = New Size(100, 18), .TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight, .Summary = XrSummary1}
-        Me.xrtotal.DataBindings.Add(New XRBinding("Text", Nothing, "amount", "{0:n2}"))
-        Me.ReportHeader.Controls.Add(Me.XrLabel1)
-        Me.Detail.Controls.AddRange({Me.xrdescription, Me.xramount})
-        Me.ReportFooter.Controls.AddRange({Me.XrLabel2, Me.xrtotal})
+        Me.ReportHeader.Controls.Add(lbl("XrLabel1", 0, 0, 350, "Summary of Expenses"))
+        Me.Detail.Controls.AddRange({col(0, 0, 130, "description", "", Nothing), col(130, 0, 40, "currency", "", Nothing),
+            col(170, 0, 90, "insurance", "{0:n2}", Nothing), col(260, 0, 90, "local_value", "{0:n2}", Nothing)})
+        Me.ReportFooter.Controls.AddRange({lbl("XrLabel2", 0, 2, 170, "Total Expenses"),
+            col(260, 2, 90, "local_value", "{0:n2}", New XRSummary With {.Running = SummaryRunning.Report})})
         Me.Bands.AddRange({Me.ReportHeader, Me.Detail, Me.ReportFooter})
         Me.Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)
     End Sub
     Friend WithEvents ReportHeader As ReportHeaderBand
     Friend WithEvents Detail As DetailBand
     Friend WithEvents ReportFooter As ReportFooterBand
-    Friend WithEvents XrLabel1 As XRLabel
-    Friend WithEvents XrLabel2 As XRLabel
-    Friend WithEvents xrdescription As XRLabel
-    Friend WithEvents xramount As XRLabel
-    Friend WithEvents xrtotal As XRLabel
 End Class

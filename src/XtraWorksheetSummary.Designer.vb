@@ -20,7 +20,7 @@ Partial Class XtraWorksheetSummary
         Me.PageHeader.Controls.AddRange({lbl("XrLabel1", 0, 0, 700, "WORKSHEET SUMMARY"), lbl("XrLabel2", 0, 25, 100, "Tariff #"),
             lbl("XrLabel3", 100, 25, 200, "Description"), lbl("XrLabel4", 300, 25, 90, "CIF Value"), lbl("XrLabel5", 390, 25, 80, "Import Duty"),
             lbl("XrLabel6", 470, 25, 70, "ET"), lbl("XrLabel7", 540, 25, 70, "RRD"), lbl("XrLabel8", 610, 25, 70, "Excise"), lbl("XrLabel9", 680, 25, 80, "GST")})
-        Me.Detail.Controls.AddRange({col(0, 0, 100, "tariff_no", "", Nothing), col(100, 0, 200, "tariff_description", "", Nothing),
+        Me.Detail.Controls.AddRange({col(0, 0, 100, "tariff_no", "", Nothing), col(100, 0, 200, "description", "", Nothing),
             col(300, 0, 90, "cif_value", "{0:n2}", Nothing), col(390, 0, 80, "id_taxes", "{0:n2}", Nothing), col(470, 0, 70, "et_taxes", "{0:n2}", Nothing),
             col(540, 0, 70, "rrd_taxes", "{0:n2}", Nothing), col(610, 0, 70, "excise_taxes", "{0:n2}", Nothing), col(680, 0, 80, "gst_taxes", "{0:n2}", Nothing)})
         Me.ReportFooter.Controls.AddRange({lbl("XrLabel10", 0, 5, 100, "Totals"), col(300, 5, 90, "cif_value", "{0:n2}", total()),

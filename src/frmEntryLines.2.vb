@@ -6,7 +6,7 @@ Imports DevExpress.XtraPrinting
 Partial Public Class frmEntryLines
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' GetChanges returns Nothing when nothing changed, so this guard keeps the loop below from
         ' running on Nothing.
         If gridds.HasChanges = False Then
@@ -62,7 +62,7 @@ Partial Public Class frmEntryLines
         GridView2.SetRowCellValue(e.RowHandle, Me.GridView2.Columns.Item("valid_pkg"), Valid)
     End Sub
 
-    Private Sub btnremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnremove.Click
         Dim result As DialogResult = MessageBox.Show("Please confirm that you want to remove all items from the Holding Area.", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If result = System.Windows.Forms.DialogResult.No Then

@@ -452,8 +452,8 @@ Partial Public Class FrmMain
         If SecuritySystem.check_rights(msecurity_name, musergroup, permissions_table) = False Then Exit Sub
         If GridView1.RowCount = 0 Then MessageBox.Show("Cannot generate this report.  No items have been added to this declaration", "Missing line items", MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
 
-        Dim paramater() As String = {"mentry_number"}
-        Dim paramatervalues() As String = {mentryNumber}
+        Dim paramater() As String = {"mentry_number", "mentry_code"}
+        Dim paramatervalues() As String = {mentryNumber, "0"}
 
         ' The procedure must return at least six result sets: 0 items, 1 expenses, 2 duties, 4
         ' revenue loss and 5 the ratio row read below; set 3 is not used here.

@@ -92,8 +92,6 @@ Partial Class frmlocodes
         '
         Me.GridColumn1.Caption = "UN/LOCODE"
         Me.GridColumn1.FieldName = "code"
-        Me.GridColumn1.Name = "GridColumn1"
-        Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 0
         Me.GridColumn1.Width = 100
         '
@@ -101,8 +99,6 @@ Partial Class frmlocodes
         '
         Me.GridColumn2.Caption = "Port / Location"
         Me.GridColumn2.FieldName = "description"
-        Me.GridColumn2.Name = "GridColumn2"
-        Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 1
         Me.GridColumn2.Width = 320
         '
@@ -110,8 +106,6 @@ Partial Class frmlocodes
         '
         Me.GridColumn3.Caption = "Country"
         Me.GridColumn3.FieldName = "country"
-        Me.GridColumn3.Name = "GridColumn3"
-        Me.GridColumn3.Visible = True
         Me.GridColumn3.VisibleIndex = 2
         Me.GridColumn3.Width = 220
         '

@@ -204,7 +204,7 @@ Partial Public Class FrmMain
         msql += "reference_number, inventory_mode, vessel_code as Transport, created_by,"
         msql += " (select count(entry_no) from data_entry_items i"
         msql += " where i.entry_no = d.entry_no) as items,  used_by, d.agreement_code as agreement_code"
-        msql += " from data_entryheader d, cat_importers i, Cat_suppliers s"
+        msql += " from data_entryheader d, cat_importers i, cat_suppliers s"
         msql += " where d.importer_code = i.code and d.supplier_code = s.code "
 
         If textdeclaration.Text.Trim.Length > 0 Then

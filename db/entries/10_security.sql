@@ -206,6 +206,13 @@ INSERT INTO security_modules (module_name, module_description, module_type, page
 
 INSERT INTO cat_companies (company_code, company_name, database_name) VALUES ('ENTRIES', 'Entries Customs Brokerage', 'entries');
 
-INSERT INTO cat_default_values (CustomerName, BusinessAddress, City, transactiontype, currency_code, local_currency,
-  local_landing_currency, cpc_code, tariff_number, performed_by, date_performed)
-  VALUES ('Entries Customs Brokerage', '', '', 'IMPORT', 'USD', 'USD', 'USD', '4000', '0000.0000', 'ADMIN', NOW());
+-- The settings row, its codes taken from the control tables' seed rows (20_controls.sql, 25_forms.sql).
+INSERT INTO cat_default_values (CustomerName, BusinessAddress, City, transactiontype, country_code, importer_code, supplier_code,
+  currency_code, local_currency, local_landing_currency, declaration_code, regime_code, loading_code, loading_description,
+  loading_country, lastport_code, previous_description, previous_country, delivery_code, branch_code, payment_code,
+  goods_location_code, office_code, declarant_code, grouping_mode, vehicletype_code, destination, financial_id, vessel_code,
+  cpc_code, tariff_number, warehouse_code, agreement_code, shipment_docs, inv_department_code, inv_package_code,
+  inv_catalogue_code, bol_type_code, bol_nature_code, bol_freight_code, social_fee_code, admin_fee_code, performed_by, date_performed)
+  VALUES ('Entries Customs Brokerage', '', '', 'ORIGINAL', 'US', 'IMP001', 'SUP001', 'USD', 'USD', 'BZD', 'IM4', 'IM4', 'USMIA',
+  'MIAMI', 'UNITED STATES', 'USMIA', 'MIAMI', 'UNITED STATES', 'FOB', 'BNK-01', 'CASH', 'PORT', 'OF1', 'D01', 'TARIFF GROUPING',
+  'NONE', 'BZ', 1, 'V001', '4000', '0000.0000', 'WH1', 'MFN', 'BL', 'GEN', 'CT', 'GEN', '714', '23', 'PP', 'SF', 'AF', 'ADMIN', NOW());

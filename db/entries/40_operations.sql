@@ -24,7 +24,8 @@ CREATE TABLE data_purchase_orders (order_number INT PRIMARY KEY, date_issued DAT
   supplier_code VARCHAR(10) NOT NULL DEFAULT '', country VARCHAR(2) NOT NULL DEFAULT '', reference VARCHAR(15) NOT NULL DEFAULT '',
   insurance_rate DECIMAL(12,4) NOT NULL DEFAULT 0, insurance DECIMAL(14,2) NOT NULL DEFAULT 0, expected_arrival DATETIME NULL,
   expected_vessel VARCHAR(45) NOT NULL DEFAULT '', entry_number INT NOT NULL DEFAULT 0, currency_code VARCHAR(10) NOT NULL DEFAULT '',
-  agreement_code VARCHAR(10) NOT NULL DEFAULT '');
+  agreement_code VARCHAR(10) NOT NULL DEFAULT '', document_type VARCHAR(10) NOT NULL DEFAULT '', document_number VARCHAR(25) NOT NULL DEFAULT '',
+  invoice_number VARCHAR(25) NOT NULL DEFAULT '', regime_code VARCHAR(10) NOT NULL DEFAULT '');
 CREATE TABLE data_purchase_orders_items (line_no INT AUTO_INCREMENT PRIMARY KEY, order_number INT NOT NULL, stock_no VARCHAR(20) NOT NULL DEFAULT '',
   quantity INT NOT NULL DEFAULT 0, price DECIMAL(14,4) NOT NULL DEFAULT 0, date_added DATETIME NULL, username VARCHAR(15) NOT NULL DEFAULT '',
   import_duty DECIMAL(8,2) NOT NULL DEFAULT 0, gst DECIMAL(8,2) NOT NULL DEFAULT 0, rrd DECIMAL(8,2) NOT NULL DEFAULT 0, et DECIMAL(8,2) NOT NULL DEFAULT 0,
@@ -93,7 +94,7 @@ CREATE TABLE data_transfers (record_number INT PRIMARY KEY, server_name VARCHAR(
 CREATE TABLE data_transfer_queries (query_name VARCHAR(100) PRIMARY KEY, server_name VARCHAR(100) NOT NULL DEFAULT '',
   database_name VARCHAR(64) NOT NULL DEFAULT '', user_name VARCHAR(64) NOT NULL DEFAULT '', query_string TEXT, date_modified DATETIME NULL);
 
-INSERT INTO cat_counters VALUES ('BATCH', 0), ('BONDING', 0);
+INSERT INTO cat_counters VALUES ('BATCH', 0), ('BONDING', 0), ('PURCHASE_ORDER', 0);
 INSERT INTO cat_cost_calculation_modes VALUES ('CIF', 'IN PROPORTION TO CIF VALUE'), ('WEIGHT', 'IN PROPORTION TO GROSS WEIGHT');
 INSERT INTO cat_cost_sheet_defaults VALUES (0, 1);
 INSERT INTO cat_billing_defaults VALUES (12.5);

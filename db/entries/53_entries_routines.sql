@@ -413,7 +413,7 @@ END //
 CREATE OR REPLACE PROCEDURE sp_get_entry_line(moperation VARCHAR(255), mrecord_number VARCHAR(255), mline_number VARCHAR(255),
   minvoice_number VARCHAR(255), mentry_no VARCHAR(255))
   SELECT a.entry_no, a.entry_line_number, a.fee_amount, a.fee_scope, a.invoice_no FROM view_data_entry_additional a
-  WHERE a.entry_no = fn_entries_num(mentry_no) AND (a.entry_line_number = fn_entries_num(mline_number) OR a.invoice_no = minvoice_number) //
+  WHERE a.entry_no = fn_entries_num(mentry_no) AND a.entry_line_number = fn_entries_num(mrecord_number) //
 
 CREATE OR REPLACE PROCEDURE sp_entry_items_selection(mentry_no VARCHAR(255))
 BEGIN

@@ -13,7 +13,8 @@ END //
 
 -- Costs spread over the entry lines: CIF plus duties, then the local costs the costings put on each line.
 CREATE OR REPLACE VIEW view_cost_lines AS
-  SELECT i.*, i.cif_value + i.id_taxes + i.et_taxes + i.rrd_taxes + i.excise_taxes AS duty_paid,
+  SELECT i.*, i.cif_value + IFNULL(i.id_taxes, 0) + IFNULL(i.et_taxes, 0) + IFNULL(i.rrd_taxes, 0) + IFNULL(i.excise_taxes, 0) AS duty_paid,
+    IFNULL(i.gst_taxes, 0) AS gst_paid,
     i.local_cost_global + i.local_cost_item AS added_cost,
     IF(IFNULL(t.price_controlled, 'N') = 'Y' OR IFNULL(v.control_retail, 0) + IFNULL(v.control_wholesale, 0) > 0, 'Y', 'N') AS third_schedule,
     IFNULL(v.control_retail, 0) AS control_retail, IFNULL(v.control_wholesale, 0) AS control_wholesale,
@@ -33,16 +34,16 @@ CREATE OR REPLACE VIEW view_additional_charges AS
 CREATE OR REPLACE VIEW view_cost_sheet AS
   SELECT entry_no, stock_no, quantity, description, packages, invoice_amount, additional_charge AS addl_chg, discount, freight, insurance,
     invoice_amount + additional_charge - discount + freight + insurance AS us_cif, exchange_rate, cif_value AS cif_local,
-    id_taxes + et_taxes + rrd_taxes + excise_taxes + gst_taxes AS taxes, added_cost AS local_cost, duty_paid + gst_taxes + added_cost AS total_cost,
-    ROUND((duty_paid + gst_taxes + added_cost) / IF(quantity = 0, 1, quantity), 4) AS unit_cost, duty_paid + added_cost AS ex_gst,
+    duty_paid - cif_value + gst_paid AS taxes, added_cost AS local_cost, duty_paid + gst_paid + added_cost AS total_cost,
+    ROUND((duty_paid + gst_paid + added_cost) / IF(quantity = 0, 1, quantity), 4) AS unit_cost, duty_paid + added_cost AS ex_gst,
     cif_value + added_cost AS duty_free
   FROM view_cost_lines //
 
 CREATE OR REPLACE VIEW view_cost_sheet_items AS
   SELECT l.entry_no, l.quantity, l.description, l.units_per_pack AS stock_quantity, l.stock_no, l.invoice_amount AS fob_value, l.exchange_rate, l.freight,
     l.insurance, l.drayage, l.cif_value, l.id_taxes, l.gst_taxes, l.et_taxes, l.rrd_taxes, l.local_cost_global, l.local_cost_item, l.id_rate,
-    l.rrd_rate, l.duty_paid + l.gst_taxes + l.added_cost AS shipment_cost,
-    ROUND((l.duty_paid + l.gst_taxes + l.added_cost) / IF(l.quantity = 0, 1, l.quantity), 4) AS unit_cost,
+    l.rrd_rate, l.duty_paid + l.gst_paid + l.added_cost AS shipment_cost,
+    ROUND((l.duty_paid + l.gst_paid + l.added_cost) / IF(l.quantity = 0, 1, l.quantity), 4) AS unit_cost,
     IF(l.gst_rate = 0, l.cif_value, 0) AS gst_exempt, l.suppl_qty, l.suppl_weight_unit, l.entry_group, l.entry_code, l.tariff_no,
     l.gross_weight, l.net_weight, l.additional_charge, l.discount, l.invoice_amount, l.et_rate, l.gst_rate, l.excise_taxes,
     IFNULL(e.description, '') AS excise_description, l.line_number, l.invoice_number, l.bond, l.packages, l.vin_number, l.package_code,
@@ -202,7 +203,7 @@ BEGIN
       GROUP BY h.entry_no, m.name, h.importer_code, h.invoice_number, v.vessel_name, h.vessel_code, h.loss_rate, h.reference_number, h.arrival_date;
     SELECT l.record_number AS entry_line_number, l.stock_no, l.description AS item_name, l.quantity, l.invoice_amount AS value_fob, l.cif_value,
       l.id_rate, l.id_taxes, l.gst_taxes, l.et_taxes, l.rrd_taxes, l.excise_taxes, l.added_cost AS additional, IFNULL(t.amount, 0) AS loss_of_exchange,
-      l.duty_paid + l.gst_taxes + l.added_cost AS shipment_cost, l.duty_paid + l.gst_taxes + l.added_cost + IFNULL(t.amount, 0) AS adjusted,
+      l.duty_paid + l.gst_paid + l.added_cost AS shipment_cost, l.duty_paid + l.gst_paid + l.added_cost + IFNULL(t.amount, 0) AS adjusted,
       ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity), 4) AS unit_cost,
       ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * (1 + IFNULL(t.wholesale_rate, 0) / 100), 2) AS suggested,
       ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * IFNULL(t.inbond_rate, 1), 2) AS inbond,
@@ -264,6 +265,39 @@ BEGIN
       FROM data_purchase_orders_items i LEFT JOIN cat_inventory v ON v.stock_no = i.stock_no LEFT JOIN cat_tariff_book t ON t.tariff_no = i.tariff_no
       WHERE (moperation = 'SELECTION' AND r <> 0 AND i.line_no = r) OR ((moperation <> 'SELECTION' OR r = 0) AND i.order_number = o)
       ORDER BY i.line_no;
+  END IF;
+END //
+
+-- FormPurchaseOrders.update_order_header: ADDITION issues the number, MODIFY/CLOSE update; all but ACTIVES return the order.
+CREATE OR REPLACE PROCEDURE sp_data_purchase_orders(moperation VARCHAR(255), morder_number VARCHAR(255), mclosed VARCHAR(255), musername VARCHAR(255),
+  mcomments VARCHAR(255), mfreight VARCHAR(255), mxchrate VARCHAR(255), mentry_ratio VARCHAR(255), mfob_value VARCHAR(255), msupplier_code VARCHAR(255),
+  mcountry VARCHAR(255), mreference VARCHAR(255), minsurance_rate VARCHAR(255), minsurance VARCHAR(255), mexpected_arrival VARCHAR(255),
+  mexpected_vessel VARCHAR(255), mentry_number VARCHAR(255), mcurrency_code VARCHAR(255), magreement_code VARCHAR(255), mdocument_type VARCHAR(255),
+  mdocument_number VARCHAR(255), minvoice_number VARCHAR(255), mregime_code VARCHAR(255))
+BEGIN
+  DECLARE o INT DEFAULT fn_controls_num(morder_number);
+  IF moperation = 'ADDITION' THEN
+    SET o = fn_ops_next('PURCHASE_ORDER');
+    INSERT INTO data_purchase_orders (order_number, date_issued, username) VALUES (o, NOW(), IFNULL(musername, ''));
+  END IF;
+  IF moperation IN ('ADDITION', 'MODIFY') THEN
+    UPDATE data_purchase_orders SET username = IFNULL(musername, ''), comments = IFNULL(mcomments, ''), freight = fn_controls_num(mfreight),
+      xchrate = IF(fn_controls_num(mxchrate) = 0, 1, fn_controls_num(mxchrate)), supplier_code = IFNULL(msupplier_code, ''), country = IFNULL(mcountry, ''),
+      reference = IFNULL(mreference, ''), insurance_rate = fn_controls_num(minsurance_rate), insurance = fn_controls_num(minsurance),
+      expected_arrival = fn_ops_date(mexpected_arrival), expected_vessel = IFNULL(mexpected_vessel, ''), entry_number = fn_controls_num(mentry_number),
+      currency_code = IFNULL(mcurrency_code, ''), agreement_code = IFNULL(magreement_code, ''), document_type = IFNULL(mdocument_type, ''),
+      document_number = IFNULL(mdocument_number, ''), invoice_number = IFNULL(minvoice_number, ''), regime_code = IFNULL(mregime_code, '')
+      WHERE order_number = o;
+  ELSEIF moperation = 'CLOSE' THEN
+    UPDATE data_purchase_orders SET current_status = 'CLOSED', comments = IFNULL(mcomments, comments) WHERE order_number = o;
+  END IF;
+  IF moperation = 'ACTIVES' THEN
+    SELECT p.order_number, p.date_issued, p.reference, p.expected_arrival, p.expected_vessel, IFNULL(c.description, p.country) AS country_name, p.username,
+      (SELECT COUNT(*) FROM data_purchase_orders_items i WHERE i.order_number = p.order_number) AS items, p.comments,
+      IF(p.current_status = 'CLOSED', 'Y', 'N') AS closed
+      FROM data_purchase_orders p LEFT JOIN cat_countries c ON c.code = p.country WHERE p.current_status <> 'CLOSED' ORDER BY p.order_number DESC;
+  ELSE
+    SELECT * FROM data_purchase_orders WHERE order_number = o;
   END IF;
 END //
 
@@ -348,6 +382,12 @@ CREATE OR REPLACE PROCEDURE sp_update_inventory(moperation VARCHAR(255), mstock_
 CREATE OR REPLACE VIEW master_warehouse AS
   SELECT l.*, l.quantity - l.quantity_out AS balance FROM data_warehouse_ledger l //
 
+-- FormWarehouseManager.display_ledger (utilities.select_warehouse_records): the bond ledger with balances; mstock_no '' = every item.
+CREATE OR REPLACE PROCEDURE sp_select_warehouse_records(moperation VARCHAR(255), mstock_no VARCHAR(255))
+  SELECT * FROM master_warehouse WHERE (IFNULL(mstock_no, '') = '' OR stock_no = mstock_no)
+    AND CASE moperation WHEN 'CONFIRMED' THEN bonding_number > 0 WHEN 'UNCONFIRMED' THEN bonding_number = 0 WHEN 'BALANCES' THEN balance > 0 ELSE TRUE END
+  ORDER BY record_number //
+
 CREATE OR REPLACE PROCEDURE sp_update_bonded_warehouse(moperation VARCHAR(255), mentry_number VARCHAR(255), mrecord_number VARCHAR(255),
   mtransaction_number VARCHAR(255), mquantity_out VARCHAR(255))
 BEGIN
@@ -364,8 +404,8 @@ BEGIN
       suppl_weight, suppl_desc, suppl_qty, vin_number, alternate_group, supplier_code, warehouse_code, created_by, date_created)
       SELECT i.bonding_number, i.entry_no, i.entry_code, i.line_number, i.record_number, i.stock_no, i.tariff_no, i.description, i.quantity, i.packages,
         i.gross_weight, i.net_weight, i.package_code, i.invoice_number, i.invoice_date, i.invoice_amount, i.additional_charge, i.discount, i.freight, i.insurance,
-        i.cif_value, i.currency_code, i.regime_code, i.cpc_code, i.procedure_code, i.country_code, i.id_rate, i.gst_rate, i.et_rate, i.rrd_rate, i.id_taxes,
-        i.gst_taxes, i.et_taxes, i.rrd_taxes, i.suppl_weight, i.suppl_desc, i.suppl_qty, i.vin_number, i.alternate_group, i.supplier_code,
+        i.cif_value, i.currency_code, i.regime_code, i.cpc_code, i.procedure_code, i.country_code, i.id_rate, i.gst_rate, i.et_rate, i.rrd_rate, IFNULL(i.id_taxes, 0),
+        IFNULL(i.gst_taxes, 0), IFNULL(i.et_taxes, 0), IFNULL(i.rrd_taxes, 0), i.suppl_weight, i.suppl_desc, i.suppl_qty, IFNULL(i.vin_number, ''), i.alternate_group, i.supplier_code,
         IFNULL((SELECT warehouse_code FROM cat_inventory WHERE stock_no = i.stock_no), ''), '', NOW()
       FROM data_entry_items i WHERE i.record_number = r;
     INSERT IGNORE INTO data_master_warehouse VALUES (e, NOW());
@@ -375,6 +415,10 @@ BEGIN
     UPDATE data_warehouse_ledger SET quantity_out = quantity_out + q WHERE bonding_number = r;
     INSERT INTO data_warehouse_withdrawals (bonding_number, entry_no, quantity_out, date_created) VALUES (r, e, q, NOW());
     SELECT bonding_number, quantity, quantity_out, quantity - quantity_out AS balance FROM data_warehouse_ledger WHERE bonding_number = r;
+  ELSEIF moperation = 'CONFIRM' THEN
+    -- FormWarehouseManager "Conf. Receipt": mrecord_number is the ledger row, mtransaction_number the bonding number just issued
+    UPDATE data_warehouse_ledger SET bonding_number = fn_controls_num(mtransaction_number) WHERE record_number = r AND bonding_number = 0;
+    SELECT bonding_number, quantity FROM data_warehouse_ledger WHERE record_number = r;
   ELSE
     SELECT bonding_number, quantity, record_number, stock_no FROM data_entry_items WHERE entry_no = e AND bonding_number > 0 ORDER BY record_number;
   END IF;
@@ -410,7 +454,7 @@ BEGIN
   DECLARE e INT DEFAULT fn_controls_num(mentry_no);
   DECLARE b BIGINT DEFAULT fn_controls_num(mbonding_number);
   IF moperation = 'ADDITION' THEN
-    IF b = 0 THEN SET b = fn_ops_next('BONDING'); END IF;
+    -- bonding number as passed: 0 = received, unconfirmed until "Conf. Receipt" (sp_update_bonded_warehouse CONFIRM) issues one
     INSERT INTO data_warehouse_ledger (bonding_number, entry_no, entry_code, line_number, stock_no, tariff_no, description, quantity, quantity_out, packages,
       gross_weight, net_weight, package_code, invoice_number, invoice_date, invoice_amount, additional_charge, discount, freight, insurance, cif_value,
       currency_code, regime_code, cpc_code, procedure_code, country_code, id_rate, gst_rate, et_rate, rrd_rate, id_taxes, gst_taxes, et_taxes, rrd_taxes,
@@ -486,8 +530,8 @@ BEGIN
       FROM data_bills WHERE DATE(date_created) BETWEEN DATE(fn_ops_date(mstarting_date)) AND DATE(fn_ops_date(mending_date)) ORDER BY bill_no DESC;
   WHEN 'GET_VIEW' THEN
     SELECT * FROM view_data_bills WHERE bill_no = b ORDER BY line_number, record_number;
-    SELECT COUNT(*) AS entries, IFNULL(MAX(gst_taxes), 0) AS gst_taxes, IFNULL(MAX(invoice_total + gst_taxes), 0) AS grand_total
-      FROM data_bills WHERE bill_no = b;
+    SELECT (SELECT COUNT(*) FROM data_bill_entries WHERE bill_no = b) AS entries, IFNULL(MAX(gst_taxes), 0) AS gst_taxes,
+      IFNULL(MAX(invoice_total + gst_taxes), 0) AS grand_total FROM data_bills WHERE bill_no = b;
     SELECT g AS gst_rate;
   ELSE
     -- SELECTED
@@ -505,16 +549,16 @@ END //
 CREATE OR REPLACE VIEW view_payment_statistics AS
   SELECT h.entry_no, i.entry_code, h.supplier_code, IFNULL(s.name, h.supplier_code) AS supplier, h.importer_code, IFNULL(m.name, h.importer_code) AS importer,
     i.invoice_number, i.stock_no, i.description AS item_name, i.tariff_no, i.regime_code, i.regime_code AS regime, i.cif_value, i.id_taxes, i.rrd_taxes,
-    i.et_taxes, i.gst_taxes, i.excise_taxes, h.landing_charge, i.id_taxes + i.rrd_taxes + i.et_taxes + i.gst_taxes + i.excise_taxes AS total_taxes,
+    i.et_taxes, i.gst_taxes, i.excise_taxes, h.landing_charge, IFNULL(i.id_taxes, 0) + IFNULL(i.rrd_taxes, 0) + IFNULL(i.et_taxes, 0) + IFNULL(i.gst_taxes, 0) + IFNULL(i.excise_taxes, 0) AS total_taxes,
     h.payment_date, h.arrival_date, h.declaration_date, h.cargo_delivery, h.entry_assessed
   FROM data_entryheader h JOIN data_entry_items i ON i.entry_no = h.entry_no LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
     LEFT JOIN cat_importers m ON m.code = h.importer_code //
 
 CREATE OR REPLACE VIEW view_import_statistics AS
   SELECT h.entry_no, i.entry_code, IFNULL(s.name, h.supplier_code) AS supplier, h.invoice_number, IFNULL(MAX(i.purchase_order), '') AS purchase_order,
-    MAX(i.regime_code) AS regime, SUM(i.cif_value) AS cif_value, SUM(i.id_taxes) AS id_taxes, SUM(i.rrd_taxes) AS rrd_taxes, SUM(i.et_taxes) AS et_taxes,
-    SUM(i.gst_taxes) AS gst_taxes, SUM(i.excise_taxes) AS excise_taxes, h.landing_charge,
-    SUM(i.id_taxes + i.rrd_taxes + i.et_taxes + i.gst_taxes + i.excise_taxes) AS total_taxes, h.payment_date, h.arrival_date, h.declaration_date,
+    MAX(i.regime_code) AS regime, SUM(i.cif_value) AS cif_value, SUM(IFNULL(i.id_taxes, 0)) AS id_taxes, SUM(IFNULL(i.rrd_taxes, 0)) AS rrd_taxes, SUM(IFNULL(i.et_taxes, 0)) AS et_taxes,
+    SUM(IFNULL(i.gst_taxes, 0)) AS gst_taxes, SUM(IFNULL(i.excise_taxes, 0)) AS excise_taxes, h.landing_charge,
+    SUM(IFNULL(i.id_taxes, 0) + IFNULL(i.rrd_taxes, 0) + IFNULL(i.et_taxes, 0) + IFNULL(i.gst_taxes, 0) + IFNULL(i.excise_taxes, 0)) AS total_taxes, h.payment_date, h.arrival_date, h.declaration_date,
     h.cargo_delivery, h.entry_assessed
   FROM data_entryheader h JOIN data_entry_items i ON i.entry_no = h.entry_no LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
   GROUP BY h.entry_no, i.entry_code //

@@ -61,12 +61,12 @@ END //
 -- FormVerifyPartEntry: a part entry's summary lines with the bond flag of their regime / CPC, then what the warehouse ledger holds for it.
 CREATE OR REPLACE PROCEDURE sp_verify_part_entry(mentry_no VARCHAR(255), mentry_code VARCHAR(255))
 BEGIN
-  SELECT s.tariff_no, s.description, s.regime_code, s.cpc_code, s.quantity, s.packages, s.package_code, s.cif_value,
+  SELECT s.tariff_no, s.description, s.regime_code, s.cpc_code, s.quantity, s.packages,
     IF(IFNULL(r.bond, 'N') = 'Y' OR IFNULL(c.bond, 'N') = 'Y', 'Y', 'N') AS bond
   FROM data_entry_summary s LEFT JOIN cat_regimes r ON r.code = s.regime_code
     LEFT JOIN cat_cpcs c ON c.regime = s.regime_code AND c.code = s.cpc_code
   WHERE s.entry_no = mentry_no AND s.entry_code = mentry_code ORDER BY s.record_number;
-  SELECT bonding_number, tariff_no, description, quantity, quantity_out, packages, warehouse_code, assessment_number
+  SELECT bonding_number, tariff_no, description, quantity, quantity_out, warehouse_code
   FROM data_warehouse_ledger WHERE entry_no = mentry_no AND entry_code = mentry_code ORDER BY bonding_number;
 END //
 

@@ -20,8 +20,10 @@ Public Class ReportsTests
     <Fact>
     Public Sub Worksheet_summary_prints_each_group_and_the_totals()
         Dim r As New Entries.XtraWorksheetSummary
-        r.DataSource = rows("tariff_no,tariff_description,cif_value,id_taxes,et_taxes,rrd_taxes,excise_taxes,gst_taxes",
-            {"8471.30", "Computers", 1100D, 0D, 0D, 0D, 0D, 137.5D}, {"6109.10", "T-shirts", 550D, 110D, 5.5D, 0D, 0D, 82.5D})
+        Dim ds As New DataSet
+        ds.Tables.Add(rows("tariff_no,description,cif_value,id_taxes,et_taxes,rrd_taxes,excise_taxes,gst_taxes",
+            {"8471.30", "Computers", 1100D, 0D, 0D, 0D, 0D, 137.5D}, {"6109.10", "T-shirts", 550D, 110D, 5.5D, 0D, 0D, 82.5D}))
+        r.DataSource = ds
         Dim mlines = text_of(r).Split(vbLf(0))
         Assert.Contains(mlines, Function(l) l.StartsWith("8471.30") AndAlso l.Contains("1,100.00") AndAlso l.Contains("137.50"))
         Dim mtotal = mlines.Single(Function(l) l.StartsWith("Totals")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
@@ -33,10 +35,10 @@ Public Class ReportsTests
     Public Sub Cmz_worksheet_prints_its_subreports()
         Dim r As New Entries.XtraCMZWorksheet
         Dim member = Function(n As String) r.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(r)
-        r.DataSource = rows("line_number,tariff_no,description,quantity,invoice_amount,cif_value,id_taxes,gst_taxes", {1, "8471.30", "Laptop", 2D, 1000D, 1100D, 0D, 137.5D})
-        member("XrSubreport1").ReportSource.DataSource = rows("description,amount", {"Freight", 120D}, {"Insurance", 30D})
+        r.DataSource = rows("line_number,tariff_no,description,quantity,line_fob,cif_value,id_taxes,gst_taxes", {1, "8471.30", "Laptop", 2D, 1000D, 1100D, 0D, 137.5D})
+        member("XrSubreport1").ReportSource.DataSource = rows("description,currency,insurance,local_value", {"FREIGHT", "USD", 60D, 120D}, {"INSURANCE", "USD", 15D, 30D})
         member("XrSubreport2").ReportSource.DataSource = rows("description,amount", {"Import Duty", 0D}, {"GST", 137.5D})
-        member("XrSubreport3").ReportSource.DataSource = rows("description,line_total", {"Import Duty", 50D})
+        member("XrSubreport3").ReportSource.DataSource = rows("line_total,original_taxes,taxes", {50D, 187.5D, 137.5D})
         Dim mtext = text_of(r)
         Assert.Matches("Total Expenses +150\.00", mtext)
         Assert.Matches("Total Duties and Taxes +137\.50", mtext)

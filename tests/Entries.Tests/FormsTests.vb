@@ -1,0 +1,41 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Public Class FormsTests
+    ' The forms' controls and handlers are Friend / Private: reached by reflection.
+    Private Shared Function member(ByVal f As Object, ByVal n As String) As Object
+        Return f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+    Private Shared Sub handler(ByVal f As Object, ByVal n As String)
+        f.GetType().GetMethod(n, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    ' Ribbon Countries: New, a code and a name, Save adds the row, and the list shows it.
+    <Fact>
+    Public Sub Control_files_save_adds_a_country()
+        Dim mcode As String = "T" & (DateTime.Now.Ticks Mod 100000000).ToString
+        Dim f As New Entries.frmControlsGeneric With {.control_mode = "COUNTRY CODES"}
+        f.Show()
+        member(f, "btnnew").PerformClick()
+        member(f, "textcode").EditValue = mcode
+        member(f, "textdescription").EditValue = "TESTLAND"
+        member(f, "btnsave").PerformClick()
+        Dim mrows As DataTable = Entries.DataAccessLayer.generic_dataset(1, "select description from cat_countries where code = @mcode", {"@mcode"}, {mcode}).Tables(0)
+        Assert.Equal("TESTLAND", mrows.Rows(0)(0))
+        Assert.Single(CType(member(f, "GridControl1").DataSource, DataTable).Select("code = '" & mcode & "'"))
+        f.Close()
+    End Sub
+
+    ' Default Values' loading port '...': a port found by name lands in the owner's code and name fields.
+    <Fact>
+    Public Sub Port_picker_fills_the_owners_loading_port()
+        Dim owner As New Entries.FrmDefaultValues
+        Dim f As New Entries.frmlocodes With {.mloading_mode = "DEFAULT_ORIGINAL", .Owner = owner}
+        f.Show()
+        member(f, "textsearch").Text = "MIAMI"
+        member(f, "btnsearch").PerformClick()
+        handler(f, "GridView1_DoubleClick")
+        Assert.Equal("USMIA", member(owner, "textloadingPort").Text)
+        Assert.Equal("MIAMI, UNITED STATES", member(owner, "textLoadingName").Text)
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class

@@ -1,0 +1,37 @@
+Imports Entries
+Public Class XmlExportTests
+    ' Every column of the selection but the row ids and the creation time, one line per row.
+    Private Shared Function entry_text(ByVal mentry As Integer) As String
+        Dim mskip() As String = {"entry_no", "record_number", "attachment_id", "date_created"}
+        Return String.Join(vbLf, utilities.sp_generic_xml_selection(mentry).Tables.Cast(Of DataTable).SelectMany(
+            Function(t) t.Rows.Cast(Of DataRow).Select(Function(r) t.TableName & ": " & String.Join(", ",
+                t.Columns.Cast(Of DataColumn).Where(Function(c) Not mskip.Contains(c.ColumnName)).Select(Function(c) c.ColumnName & "=" & r(c).ToString)))))
+    End Function
+
+    ' Utilities ▾ Alreno Entry Sharing, then Create Entry ▾ Alreno XML: the file read back gives the same entry under a new number.
+    <Fact>
+    Public Sub Generic_xml_read_back_gives_the_same_entry()
+        main.musername = "XMLTEST"
+        Dim mentry As Integer = DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", {}, {}).Rows(0).Item(0)
+        DataAccessLayer.generic_dataset(1, "insert into data_entryheader (entry_no, transaction_type, importer_code, supplier_code, default_currency," &
+            " frt_xch_currency, ins_xch_currency, dra_xch_currency, oth_xch_currency, invoice_number, arrival_date, invoice_date, document_date, due_date," &
+            " actual_dropoff, departure_date, fob_xch_rate, voyage, total_weight, created_by, used_by, line_count)" &
+            " values (@e, 'ORIGINAL', 'IMP1', 'SUP1', 'USD', 'USD', 'USD', 'USD', 'USD', 'INV-77', '2024-03-01', '2024-02-20', '2024-03-02', '2024-03-30'," &
+            " '2024-03-03', '2024-02-25', 2.000000, 'V12', 120.500, 'XMLTEST', 'XMLTEST', 2);" &
+            " insert into data_entry_items (entry_no, line_number, invoice_number, stock_no, tariff_no, quantity, description, invoice_amount," &
+            " currency_code, exchange_rate, gross_weight, cpc_code, id_rate, gst_rate, cif_value, vin_number, created_by) values" &
+            " (@e, 1, 'INV-77', 'ST-1', '8471.30', 2, 'Laptop', 1000, 'USD', 2, 10.5, '4000', 0, 12.5, 2100, null, 'XMLTEST')," &
+            " (@e, 2, 'INV-77', 'ST-2', '6109.10', 12, 'T-shirts', 240, 'USD', 2, 3.25, '4000', 20, 12.5, 500, 'VIN9', 'XMLTEST');" &
+            " insert into data_entry_attachments (entry_no, entry_code, code, reference, document_date, created_by) values (@e, 1, 'INV', 'R-1', '2024-03-01', 'XMLTEST')",
+            {"@e"}, {mentry})
+        Dim mdir As String = IO.Path.Combine(IO.Path.GetTempPath(), "xmlexport" & mentry)
+        IO.Directory.CreateDirectory(mdir)
+
+        AsycudaXmlExporter.Generic_XML_Exporter(mentry, utilities.sp_generic_xml_selection(mentry), main.musername, mdir & "\Entry_")
+        Dim mcopy As Integer = AsycudaXmlExporter.import_generic_xml(mdir & "\Entry_" & mentry & ".xml")
+
+        Assert.NotEqual(mentry, mcopy)
+        Assert.Equal(entry_text(mentry), entry_text(mcopy))
+        IO.Directory.Delete(mdir, True)
+    End Sub
+End Class
