@@ -206,6 +206,11 @@ INSERT INTO security_modules (module_name, module_description, module_type, page
 
 INSERT INTO cat_companies (company_code, company_name, database_name) VALUES ('ENTRIES', 'Entries Customs Brokerage', 'entries');
 
+-- FormAuditor's search modes (sp_startup_controls): search_type DATE, INTEGER or STRING names the input the user supplies.
+INSERT INTO audit_search_modes (search_mode, description, search_type, user_supplied) VALUES
+  ('ENTRIES BY DATE', 'Starting and Ending date', 'DATE', 'Y'), ('ENTRY NUMBER', 'Entry Number', 'INTEGER', 'Y'),
+  ('USER NAME', 'User Name', 'STRING', 'Y'), ('ALL CHANGES', 'All changes', 'STRING', 'N');
+
 -- The settings row, its codes taken from the control tables' seed rows (20_controls.sql, 25_forms.sql).
 INSERT INTO cat_default_values (CustomerName, BusinessAddress, City, transactiontype, country_code, importer_code, supplier_code,
   currency_code, local_currency, local_landing_currency, declaration_code, regime_code, loading_code, loading_description,

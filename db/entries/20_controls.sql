@@ -141,13 +141,15 @@ INSERT INTO cat_declarants (code, description) VALUES ('D01','FIRST DECLARANT');
 INSERT INTO cat_case_conversions (description, multiplier, divide_by) VALUES ('LITRES TO GALLONS',1,3.785);
 INSERT INTO cat_fees_additional (fee_code, description, rate) VALUES ('SF','SOCIAL FEE',1.5);
 INSERT INTO cat_fees_admin (fee_code, description, rate) VALUES ('AF','ADMIN FEE',1.0);
-INSERT INTO cat_fees_other (fee_code, fee_description, fee_amount) VALUES ('BRK','BROKERAGE',100),('TRK','TRUCKING',50);
+INSERT INTO cat_fees_other (fee_code, fee_description, fee_amount, third_schedule) VALUES ('BRK','BROKERAGE',100,'N'),('TRK','TRUCKING',50,'N'),
+  ('TSC','THIRD SCHEDULE COST',0,'Y');
 INSERT INTO cat_tariff_chapters VALUES ('01','LIVE ANIMALS'),('84','MACHINERY'),('87','VEHICLES');
 INSERT INTO cat_excise_rates (exciserate_id, description) VALUES (0,'NO EXCISE');
 INSERT INTO cat_rrd_rates (rrdrate_id, description) VALUES (0,'NO REVENUE REPLACEMENT');
 INSERT INTO cat_tariff_book (tariff_no, item, description, rpt_unit) VALUES
+  ('0000.0000','UNCLASSIFIED','DEFAULT TARIFF (ITEMS PORTED WITHOUT A TARIFF NUMBER)','NONE'),
   ('0101.2100','HORSES','PURE-BRED BREEDING HORSES','U'),('8471.3000','COMPUTERS','PORTABLE COMPUTERS','U');
 INSERT INTO cat_rates (tariff_no, agreement_code, id_rate, gst_rate, social_fee, admin_fee) VALUES
-  ('0101.2100','MFN',0,12.5,'SF','AF'),('8471.3000','MFN',5,12.5,'SF','AF');
+  ('0000.0000','MFN',0,12.5,'SF','AF'),('0101.2100','MFN',0,12.5,'SF','AF'),('8471.3000','MFN',5,12.5,'SF','AF');
 INSERT INTO cat_importers (code, name, street, city, country_code) VALUES ('IMP001','FIRST IMPORTER','1 MAIN STREET','CITY','BZ');
 INSERT INTO cat_suppliers (code, name, street, city, country_code) VALUES ('SUP001','FIRST SUPPLIER','1 EXPORT ROAD','MIAMI','US');

@@ -250,7 +250,12 @@ BEGIN
       third_schedule = fn_controls_num(mthird_schedule), warehouse_limit_days = fn_controls_num(mwarehouse_limit_days),
       bol_type_code = mbol_type_code, bol_nature_code = mbol_nature_code, bol_freight_code = mbol_freight_code,
       social_fee_code = msocial_fee_code, Include_landing = minclude_landing, admin_fee_code = madmin_fee_code,
-      performed_by = mperformed_by, date_performed = NOW();
+      performed_by = mperformed_by, date_performed = NOW(),
+      -- the port names follow the port codes (cat_locodes, the list frmlocodes picks from)
+      loading_description = IFNULL((SELECT description FROM cat_locodes WHERE code = mloading_code), ''),
+      loading_country = IFNULL((SELECT country FROM cat_locodes WHERE code = mloading_code), ''),
+      previous_description = IFNULL((SELECT description FROM cat_locodes WHERE code = mlastport_code), ''),
+      previous_country = IFNULL((SELECT country FROM cat_locodes WHERE code = mlastport_code), '');
   END IF;
   SELECT * FROM cat_default_values ORDER BY record_number LIMIT 1;
   SELECT financial_id, financial_description, subtransaction FROM cat_financial_transactions ORDER BY financial_id;

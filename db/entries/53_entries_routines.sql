@@ -127,8 +127,15 @@ BEGIN
     SELECT * FROM data_entryheader WHERE entry_no = mentry;
   ELSEIF moperation_type = 'AUDIT_HEADER' THEN
     SELECT * FROM data_entryheader_audit WHERE entry_no = mentry ORDER BY rowid;
+  ELSEIF moperation_type = 'BILLING_STARTUP' THEN
+    -- FormBills: T0 the entries not yet billed (data_bill_entries), T1 payment terms, T2 charge items, T3 the company row.
+    SELECT * FROM view_entry_searches WHERE entry_no NOT IN (SELECT entry_no FROM data_bill_entries) ORDER BY entry_no DESC;
+    SELECT code, description FROM cat_payment_terms;
+    SELECT fee_code AS code, fee_description AS description, fee_amount FROM cat_fees_other WHERE fee_status = 'ACTIVE' ORDER BY fee_description;
+    SELECT CustomerName AS customername, BusinessAddress AS businessaddress, City AS city, OfficeTelephone AS officetelephone,
+      Cellular AS cellular, EmailAddress AS emailaddress FROM cat_default_values ORDER BY record_number LIMIT 1;
   ELSEIF moperation_type <> 'UPDATE_PROCESS' THEN
-    -- STARTUP / BILLING_STARTUP / REFRESH: the lookups of FrmMain, in the order it binds them.
+    -- STARTUP / REFRESH: the lookups of FrmMain, in the order it binds them.
     SELECT code, description FROM cat_countries ORDER BY description;                                        -- T0
     SELECT code, name, name AS description FROM cat_importers WHERE inactive <> 'Y' ORDER BY name;            -- T1
     SELECT code, name, name AS description FROM cat_suppliers WHERE inactive <> 'Y' ORDER BY name;            -- T2
@@ -544,15 +551,20 @@ END //
 
 -- Each line's CIF is its FOB (invoice amount + additional - discount, entry currency) times the BZ ratio; its freight,
 -- insurance, drayage and other charges are its FOB in local money times that charge's ratio (utilities.calculate_ratio).
+-- PURCHASES (FormPurchaseOrders): mentry_number is the order, each order line's CIF its quantity times price times the BZ ratio.
 CREATE OR REPLACE PROCEDURE sp_update_cif_value(mbz_ratio VARCHAR(255), mfreight_ratio VARCHAR(255), minsurance_ratio VARCHAR(255),
   mdrayage_ratio VARCHAR(255), mother_ratio VARCHAR(255), mentry_number VARCHAR(255), mdocument_type VARCHAR(255))
+BEGIN
+  UPDATE data_purchase_orders_items SET cif_value = ROUND(quantity * price * fn_entries_num(mbz_ratio), 2)
+  WHERE order_number = fn_entries_num(mentry_number) AND mdocument_type = 'PURCHASES';
   UPDATE data_entry_items i JOIN data_entryheader h ON h.entry_no = i.entry_no
   SET i.cif_value = ROUND((i.invoice_amount + i.additional_charge - i.discount) * fn_entries_num(mbz_ratio), 2),
     i.freight = ROUND((i.invoice_amount + i.additional_charge - i.discount) * h.fob_xch_rate * fn_entries_num(mfreight_ratio), 2),
     i.insurance = ROUND((i.invoice_amount + i.additional_charge - i.discount) * h.fob_xch_rate * fn_entries_num(minsurance_ratio), 2),
     i.drayage = ROUND((i.invoice_amount + i.additional_charge - i.discount) * h.fob_xch_rate * fn_entries_num(mdrayage_ratio), 2),
     i.other = ROUND((i.invoice_amount + i.additional_charge - i.discount) * h.fob_xch_rate * fn_entries_num(mother_ratio), 2)
-  WHERE i.entry_no = fn_entries_num(mentry_number) AND IFNULL(mdocument_type, 'ENTRY') <> 'PURCHASES' //
+  WHERE i.entry_no = fn_entries_num(mentry_number) AND IFNULL(mdocument_type, 'ENTRY') <> 'PURCHASES';
+END //
 
 CREATE OR REPLACE PROCEDURE sp_entry_ratio(moperation VARCHAR(255), mentry_no VARCHAR(255), minvoice_number VARCHAR(255))
   SELECT entry_no, invoice_number, SUM(invoice_amount) AS invoice_amount, SUM(gross_weight) AS gross_weight, SUM(net_weight) AS net_weight,
@@ -566,6 +578,31 @@ CREATE OR REPLACE PROCEDURE sp_entry_line_taxes(mentry_number VARCHAR(255), mrec
 BEGIN
   DECLARE mid, met, mex, mrrd, mgst, mbase DECIMAL(24,8) DEFAULT 0;
   DECLARE malt VARCHAR(5);
+  IF mdocument_type = 'PURCHASES' THEN
+    -- an order line (mentry_number the order, mrecord_number its line_no): import_duty, et, gst are its rates, rrd its rrdrate_id;
+    -- the same rules with the quantity as supplementary units and sales tax on CIF plus every duty; the taxes are kept on the line
+    SELECT IF(IFNULL(t.calculation_mode, 'P') = 'P', p.cif_value * p.import_duty / 100, p.quantity * p.import_duty), p.cif_value * p.et / 100,
+      IF(IFNULL(e.ex_symbol, '%') IN ('%', 'P', ''), p.cif_value * IFNULL(e.ex_rate, 0) / 100, p.quantity * IFNULL(e.ex_rate, 0))
+      INTO mid, met, mex FROM data_purchase_orders_items p LEFT JOIN cat_tariff_book t ON t.tariff_no = p.tariff_no
+      LEFT JOIN cat_excise_rates e ON e.exciserate_id = p.exciserate_id WHERE p.line_no = fn_entries_num(mrecord_number);
+    SELECT IF(IFNULL(r.rrd_mode, 'P') = 'P', (p.cif_value + mid) * IFNULL(r.rrd_rate, 0) / 100, p.quantity * IFNULL(r.rrd_rate, 0)),
+      p.cif_value + mid + met + mex, p.gst INTO mrrd, mbase, mgst
+      FROM data_purchase_orders_items p LEFT JOIN cat_rrd_rates r ON r.rrdrate_id = p.rrd WHERE p.line_no = fn_entries_num(mrecord_number);
+    SET mgst = (mbase + mrrd) * mgst / 100;
+    UPDATE data_purchase_orders_items SET id_taxes = ROUND(mid, 2), et_taxes = ROUND(met, 2), excise_taxes = ROUND(mex, 2), gst_taxes = ROUND(mgst, 2),
+      rrd_taxes = ROUND(mrrd, 2) WHERE line_no = fn_entries_num(mrecord_number) AND order_number = fn_entries_num(mentry_number);
+    SELECT p.line_no AS record_number, 1 AS entry_code, p.tariff_no, o.regime_code, '' AS cpc_code, '' AS procedure_code, p.agreement_code AS natl_status,
+      IFNULL(t.calculation_mode, 'P') AS calculation_mode, p.cif_value, 0 AS freight, IFNULL(t.rpt_unit, '') AS rpt_unit, p.quantity AS suppl_qty,
+      IFNULL(r.rrd_mode, 'P') AS rrd_mode, IFNULL(r.rrd_units, 0) AS rrd_units, d.duty_type,
+      CASE d.duty_type WHEN 0 THEN p.import_duty WHEN 1 THEN p.et WHEN 2 THEN IFNULL(e.ex_rate, 0) WHEN 3 THEN p.gst ELSE IFNULL(r.rrd_rate, 0) END AS tax_rate,
+      0 AS id_rate_exemption, CASE d.duty_type WHEN 0 THEN p.id_taxes WHEN 1 THEN p.et_taxes WHEN 2 THEN p.excise_taxes WHEN 3 THEN p.gst_taxes
+      ELSE p.rrd_taxes END AS full_taxes
+    FROM data_purchase_orders_items p JOIN data_purchase_orders o ON o.order_number = p.order_number
+      LEFT JOIN cat_tariff_book t ON t.tariff_no = p.tariff_no LEFT JOIN cat_excise_rates e ON e.exciserate_id = p.exciserate_id
+      LEFT JOIN cat_rrd_rates r ON r.rrdrate_id = p.rrd
+      JOIN (SELECT 0 AS duty_type UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4) d
+    WHERE p.line_no = fn_entries_num(mrecord_number) AND p.order_number = fn_entries_num(mentry_number) ORDER BY d.duty_type;
+  ELSE
   SELECT IF(calculation_mode = 'P', cif_value * id_rate / 100, suppl_qty * id_rate), cif_value * et_rate / 100,
     IF(excise_mode IN ('%', 'P', ''), cif_value * excise_rate / 100, suppl_qty * excise_rate), fn_entries_alternate(procedure_code)
     INTO mid, met, mex, malt FROM data_entry_items WHERE record_number = fn_entries_num(mrecord_number);
@@ -584,6 +621,7 @@ BEGIN
     ROUND(CASE d.duty_type WHEN 0 THEN mid WHEN 1 THEN met WHEN 2 THEN mex WHEN 3 THEN mgst ELSE mrrd END, 2) AS full_taxes
   FROM data_entry_items i JOIN (SELECT 0 AS duty_type UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4) d
   WHERE i.record_number = fn_entries_num(mrecord_number) AND i.entry_no = fn_entries_num(mentry_number) ORDER BY d.duty_type;
+  END IF;
 END //
 
 CREATE OR REPLACE PROCEDURE sp_data_entry_duties(mentry_no VARCHAR(255), mline_no VARCHAR(255), mtax_code VARCHAR(255), mtax_percentage VARCHAR(255),
