@@ -458,7 +458,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub barbtnacehardware_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barbtnacehardware.ItemClick
+    Private Sub barbtnacehardware_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barbtnacehardware.ItemClick, barbtnvellerex.ItemClick
 
         mentrytype = "FROM FILE"
         msecurity_name = "CREATE_IMPORT"
