@@ -63,6 +63,9 @@ Module AsycudaXmlExporter
                     v(r, "exciserate_id"), v(r, "rrdrate_id"), v(r, "cif_value"), v(r, "id_taxes"), v(r, "gst_taxes"), v(r, "rrd_taxes"), v(r, "et_taxes"),
                     v(r, "freight"), v(r, "local_cost"), v(r, "local_cost"), v(r, "line_number"), "", v(r, "excise_mode"), v(r, "excise_divisor"),
                     v(r, "excise_rate"), v(r, "supplier_fob"), v(r, "consolidator_id"), v(r, "upc_code"), v(r, "social_fee_code"), v(r, "admin_fee_code"))
+                ' The line's taxes as the file gives them (the item procedure keeps none of them).
+                If v(r, "id_taxes") IsNot Nothing Then utilities.write_tax_line(v(r, "id_taxes"), v(r, "rrd_taxes"), v(r, "excise_taxes"), v(r, "et_taxes"), v(r, "gst_taxes"),
+                    v(r, "social_fee"), v(r, "admin_fee"), v(r, "gst_lc"), mentry, DataAccessLayer.generic_selecter(1, "select max(record_number) from data_entry_items where entry_no = @e", {"@e"}, {mentry}).Rows(0)(0))
             Next
         End If
 

@@ -1,4 +1,5 @@
 Public Class FormSourceDocuments
+    Public mselected As DataRow
     Private Sub FormSourceDocuments_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first table is bound; its column names must match the designer's FieldName
         ' values.
@@ -15,6 +16,8 @@ Public Class FormSourceDocuments
             Exit Sub
         End If
         Dim row As System.Data.DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+        mselected = row
+        Me.Close()
 
     End Sub
 End Class

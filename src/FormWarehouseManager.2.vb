@@ -67,6 +67,7 @@ Partial Public Class FormWarehouseManager
         Next
         mlocal_currency = ds.Tables(24).Rows(0).Item("currency_code").ToString
         btnattach.Enabled = (mcalling_mode = "ENTRY")
+        btnnew.Visible = (mcalling_mode = "MENU") : btnsave.Visible = btnnew.Visible : btnconfirmation.Visible = btnnew.Visible
         display_ledger("CONFIRMED")
     End Sub
 
@@ -85,6 +86,10 @@ Partial Public Class FormWarehouseManager
 
     Private Sub btnunconfirmed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnunconfirmed.Click
         display_ledger("UNCONFIRMED")
+    End Sub
+
+    Private Sub btnDisplayLedger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisplayLedger.Click, btnRefreshWse.Click
+        display_ledger(IIf(sender Is btnRefreshWse, "BALANCES", "ALL"))
     End Sub
 
     Private Sub griditems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles griditems.Click, griditems.DoubleClick
@@ -125,6 +130,7 @@ Partial Public Class FormWarehouseManager
         textquantityout.EditValue = 0
         textbalance.EditValue = 0
         lookupcurrency.EditValue = mlocal_currency
+        textinvoicequantity.Properties.ReadOnly = False
         btnsave.Enabled = True
         InventoryPanel.Show()
     End Sub
@@ -176,6 +182,7 @@ Partial Public Class FormWarehouseManager
             lookupsupplier.EditValue & "", Val(textrepacking.EditValue & ""))
         moperation = ""
         btnsave.Enabled = False
+        textinvoicequantity.Properties.ReadOnly = True
         display_ledger("UNCONFIRMED")
     End Sub
 
@@ -223,6 +230,7 @@ Partial Public Class FormWarehouseManager
     Private Sub textentryno_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textentryno.DoubleClick
         Dim msource As New FormSourceDocuments
         msource.ShowDialog(Me)
+        If msource.mselected IsNot Nothing Then textentryno.EditValue = msource.mselected("entry_no") : textinvoicenumber.Text = msource.mselected("invoice_number").ToString
     End Sub
 
     Private Sub btnhide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhide.Click

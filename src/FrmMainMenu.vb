@@ -332,7 +332,7 @@ Partial Public Class FrmMain
                       cbo_cat_vehicletype.EditValue, textvehicleengine.Text, _
                      mbonded, mentryNumber, mrecord_number, textpackages.EditValue, _
     textpackinglist.EditValue, mdate, textrepresentative.Text, musername, _
-    cbo_cat_suppliers.EditValue, CLng(textbondingnumber.Text), textexciseexemption.EditValue, lookupexcisetax.EditValue, lookuprrdtax.EditValue, textcifvalue.EditValue, 0, 0, 0, 0, 0, 0, 0, mline, "N", textex_symbol.Text, textexcise_divisor.EditValue, textexrate.EditValue, CDec(midrate), 0, "", textsocialfeecode.Text, textadminfeecode.Text)
+    cbo_cat_suppliers.EditValue, CLng(Val(textbondingnumber.Text)), textexciseexemption.EditValue, lookupexcisetax.EditValue, Val(lookuprrdtax.EditValue), textcifvalue.EditValue, 0, 0, 0, 0, 0, 0, 0, mline, "N", textex_symbol.Text, Val(textexcise_divisor.EditValue), textexrate.EditValue, CDec(midrate), 0, "", textsocialfeecode.Text, textadminfeecode.Text)
 
         'if this is a modify action update data grid
         If moperation = "MODIFY" Then

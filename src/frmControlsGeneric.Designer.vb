@@ -106,6 +106,8 @@ Partial Class frmControlsGeneric
         Me.textexchangerate.Name = "textexchangerate"
         Me.textexchangerate.Size = New System.Drawing.Size(130, 22)
         Me.textexchangerate.TabIndex = 5
+        Me.textexchangerate.Properties.Mask.EditMask = "f6"
+        Me.textexchangerate.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         '
         'btnnew
         '

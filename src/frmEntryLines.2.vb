@@ -49,7 +49,7 @@ Partial Public Class frmEntryLines
         MsgBox("Changes have been Saved to Database", MsgBoxStyle.Information, "Changes")
     End Sub
 
-    Private Sub RepositoryItemLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RepositoryItemLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemLookUpEdit1.EditValueChanged
         btnSave.Enabled = True
     End Sub
 

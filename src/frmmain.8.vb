@@ -356,6 +356,7 @@ Partial Public Class FrmMain
         Else
             MessageBox.Show("Entry Header Record has been " & mreturn_message, "Updated")
         End If
+        Return mentry_saved
     End Function
 
 End Class

@@ -213,7 +213,7 @@ Partial Module utilities
             .Item("rrd_mode"), .Item("suppl_desc"), .Item("suppl_weight_unit"), .Item("quantity"), .Item("packages"), .Item("gross_weight"),
             .Item("net_weight"), .Item("invoice_amount"), .Item("additional_charge"), .Item("discount"), .Item("insurance"), .Item("suppl_weight"),
             .Item("suppl_qty"), .Item("packing_list"), .Item("id_taxes"), .Item("gst_taxes"), .Item("et_taxes"), .Item("rrd_taxes"),
-            .Item("cif_value"), .Item("freight"), .Item("description"), .Item("agreement_code"), .Item("excise_taxes"), .Item("rrdrate_id"), .Item("exciserate_id"), .Item("vin_number"),
+            .Item("cif_value"), .Item("freight"), .Item("description"), .Item("agreement_code"), .Item("excise_taxes"), .Item("rrdrate_id"), .Item("exciserate_id"), .Item("vin_number") & "",
             .Item("id_rate_exemption"), .Item("excise_rate"), .Item("excise_rate_exemption"), .Item("excise_mode"), .Item("excise_divisor"), .Item("rrd_rate_exemption"), .Item("rrd_unit"), .Item("consolidator_id"),
             .Item("et_rate_exemption"), .Item("gst_rate_exemption"), .Item("social_fee"), .Item("admin_fee")}
 

@@ -167,6 +167,8 @@ INSERT INTO security_groupdefinition (group_code, description, inactive) VALUES 
 INSERT INTO security_officers (login_name, fullname, password, group_code, comments, created_by, date_created)
   VALUES ('ADMIN', 'System Administrator', '6566AA9D8126189FDB3218082AA68385', 'ADMINISTRATOR', '', 'ADMIN', CURDATE());
 
+INSERT INTO cat_districts VALUES ('N','NORTH DISTRICT'),('S','SOUTH DISTRICT');
+
 INSERT INTO security_pages (security_page) VALUES
   ('Customs Entries'), ('Warehouse Manager'), ('Purchase Orders'), ('Administrator'), ('Client Accounts'), ('Help');
 

@@ -76,7 +76,7 @@ CREATE TABLE data_entry_items (record_number INT AUTO_INCREMENT PRIMARY KEY, ent
   id_rate_exemption DECIMAL(7,2) NOT NULL DEFAULT 0, gst_rate_exemption DECIMAL(7,2) NOT NULL DEFAULT 0, et_rate_exemption DECIMAL(7,2) NOT NULL DEFAULT 0,
   rrd_rate_exemption DECIMAL(7,2) NOT NULL DEFAULT 0, excise_rate_exemption DECIMAL(7,2) NOT NULL DEFAULT 0,
   id_taxes DECIMAL(14,2) NULL, gst_taxes DECIMAL(14,2) NULL, et_taxes DECIMAL(14,2) NULL, rrd_taxes DECIMAL(14,2) NULL,
-  excise_taxes DECIMAL(14,2) NULL, social_fee DECIMAL(14,2) NULL, admin_fee DECIMAL(14,2) NULL, gst_lc DECIMAL(14,2) NOT NULL DEFAULT 0,
+  excise_taxes DECIMAL(14,2) NOT NULL DEFAULT 0, social_fee DECIMAL(14,2) NULL, admin_fee DECIMAL(14,2) NULL, gst_lc DECIMAL(14,2) NOT NULL DEFAULT 0,
   social_fee_code VARCHAR(10) NOT NULL DEFAULT '', admin_fee_code VARCHAR(10) NOT NULL DEFAULT '',
   cif_value DECIMAL(14,2) NOT NULL DEFAULT 0, freight DECIMAL(14,2) NOT NULL DEFAULT 0, insurance DECIMAL(14,2) NOT NULL DEFAULT 0,
   drayage DECIMAL(14,2) NOT NULL DEFAULT 0, other DECIMAL(14,2) NOT NULL DEFAULT 0, packing_list DECIMAL(12,2) NOT NULL DEFAULT 0,
@@ -144,3 +144,7 @@ CREATE TABLE cat_grouping_modes (grouping_mode VARCHAR(100) PRIMARY KEY, descrip
   check_grouping CHAR(1) NOT NULL DEFAULT 'N', sort_order INT NOT NULL DEFAULT 0);
 INSERT INTO cat_grouping_modes VALUES ('TARIFF GROUPING', 'TARIFF GROUPING', 'Y', 1), ('INVOICE SEQUENCE', 'INVOICE SEQUENCE', 'N', 2),
   ('COUNTRY GROUPING', 'COUNTRY GROUPING', 'Y', 3), ('LINE ITEM', 'LINE ITEM', 'N', 4), ('NO GROUPING', 'NO GROUPING', 'N', 5);
+
+-- Item lines held for import into an entry (frmEntryLines' Held Items grid): packed is the line's package code, valid_pkg its check.
+CREATE TABLE temp_hofius_download (record_number INT AUTO_INCREMENT PRIMARY KEY, entry_no INT NOT NULL, packed VARCHAR(10) NOT NULL DEFAULT '',
+  valid_pkg CHAR(1) NOT NULL DEFAULT 'N', KEY (entry_no));

@@ -137,8 +137,8 @@ BEGIN
   ELSEIF moperation_type <> 'UPDATE_PROCESS' THEN
     -- STARTUP / REFRESH: the lookups of FrmMain, in the order it binds them.
     SELECT code, description FROM cat_countries ORDER BY description;                                        -- T0
-    SELECT code, name, name AS description FROM cat_importers WHERE inactive <> 'Y' ORDER BY name;            -- T1
-    SELECT code, name, name AS description FROM cat_suppliers WHERE inactive <> 'Y' ORDER BY name;            -- T2
+    SELECT code, name, name AS description, street, city, tin_number FROM cat_importers WHERE inactive <> 'Y' ORDER BY name;            -- T1
+    SELECT code, name, name AS description, street, city FROM cat_suppliers WHERE inactive <> 'Y' ORDER BY name;            -- T2
     SELECT c.code, c.description, c.exchange_rate, d.CustomerName AS customername, d.BusinessAddress AS businessaddress, d.City AS city,
       d.OfficeTelephone AS officetelephone, d.Cellular AS cellular, d.EmailAddress AS emailaddress
       FROM cat_currencies c LEFT JOIN (SELECT * FROM cat_default_values LIMIT 1) d ON 1 = 1 ORDER BY c.code;   -- T3
@@ -152,7 +152,7 @@ BEGIN
     SELECT code, description FROM cat_offices;                                                                -- T10
     SELECT code, description FROM cat_declarants WHERE inactive <> 'Y';                                       -- T11
     SELECT code, description FROM cat_packages;                                                               -- T12
-    SELECT vessel_code, vessel_name FROM cat_vessels ORDER BY vessel_name;                                    -- T13
+    SELECT vessel_code, vessel_name, transport_code FROM cat_vessels ORDER BY vessel_name;                                    -- T13
     SELECT c.regime, c.code, c.description, c.cfz, c.bond, c.default_social_fee_code, c.default_admin_fee_code FROM cat_cpcs c; -- T14
     SELECT code, description FROM cat_customs_procedures;                                                     -- T15
     SELECT grouping_mode, file_filter, tariff_number, warehouse_limit_days FROM cat_default_values ORDER BY record_number LIMIT 1; -- T16
@@ -168,7 +168,7 @@ BEGIN
     SELECT code, name, description FROM cat_certificates;                                                     -- T26
     SELECT exciserate_id, description, ex_rate, excise_divisor, ex_symbol FROM cat_excise_rates;              -- T27
     SELECT rrdrate_id, description, rrd_rate, rrd_mode, rrd_units FROM cat_rrd_rates;                         -- T28
-    SELECT grouping_mode, description, check_grouping FROM cat_grouping_modes ORDER BY sort_order;            -- T29
+    SELECT grouping_mode, description, check_grouping, 'Y' AS valid FROM cat_grouping_modes ORDER BY sort_order; -- T29
     SELECT fee_code AS code, fee_description AS description, fee_amount FROM cat_fees_other;                  -- T30
     SELECT type_code, description FROM cat_bol_types;                                                         -- T31
     SELECT nature_code, description FROM cat_bol_natures;                                                    -- T32
@@ -191,9 +191,11 @@ BEGIN
       UPDATE data_entryheader SET used_by = LEFT(mcreated_by, 15) WHERE entry_no = mentry;
     END IF;
     SELECT h.*, h.consignment_description AS consign_descrip, IFNULL(f.financial_description, '') AS financial_description,
-      IFNULL(f.subtransaction, '') AS subtransaction, '' AS previous_description, '' AS previous_country, '' AS loading_description,
-      '' AS loading_country, (SELECT COUNT(*) FROM data_entry_items i WHERE i.entry_no = h.entry_no) AS record_count
-    FROM data_entryheader h LEFT JOIN cat_financial_transactions f ON f.financial_id = h.financial_id WHERE h.entry_no = mentry;  -- T0
+      IFNULL(f.subtransaction, '') AS subtransaction, IFNULL(pp.description, '') AS previous_description, IFNULL(pp.country, '') AS previous_country,
+      IFNULL(lp.description, '') AS loading_description, IFNULL(lp.country, '') AS loading_country,
+      (SELECT COUNT(*) FROM data_entry_items i WHERE i.entry_no = h.entry_no) AS record_count
+    FROM data_entryheader h LEFT JOIN cat_financial_transactions f ON f.financial_id = h.financial_id
+      LEFT JOIN cat_locodes pp ON pp.code = h.last_port LEFT JOIN cat_locodes lp ON lp.code = h.loading_port WHERE h.entry_no = mentry;  -- T0
     SELECT * FROM view_entry_item_details WHERE entry_no = mentry ORDER BY line_number;                          -- T1
     IF moperation = 'TRACKING' THEN
       SELECT * FROM data_entry_attachments WHERE entry_no = mentry;
@@ -766,7 +768,7 @@ BEGIN
     SELECT COUNT(*) AS error_count, MAX(h.grouping_mode) AS grouping_mode FROM data_entry_items i JOIN data_entryheader h ON h.entry_no = i.entry_no
       LEFT JOIN cat_countries c ON c.code = i.country_code WHERE i.entry_no = mentry AND c.code IS NULL;
   WHEN 'INITIALIZE' THEN
-    UPDATE data_entry_items SET id_taxes = NULL, gst_taxes = NULL, et_taxes = NULL, rrd_taxes = NULL, excise_taxes = NULL, social_fee = NULL,
+    UPDATE data_entry_items SET id_taxes = NULL, gst_taxes = NULL, et_taxes = NULL, rrd_taxes = NULL, excise_taxes = 0, social_fee = NULL,
       admin_fee = NULL, gst_lc = 0 WHERE entry_no = mentry;
     DELETE FROM data_entry_duties WHERE entry_no = mentry AND document_type = 'ENTRY';
     SELECT IFNULL(SUM(invoice_amount + additional_charge - discount), 0) AS totalvalue FROM data_entry_items WHERE entry_no = mentry;
@@ -855,9 +857,14 @@ CREATE OR REPLACE PROCEDURE sp_get_worksheet_items(mentry_number VARCHAR(255), m
 BEGIN
   DECLARE mentry INT DEFAULT fn_entries_num(mentry_number);
   DECLARE mcode INT DEFAULT fn_entries_num(mentry_code);
-  SELECT d.*, IFNULL(d.id_taxes, 0) + IFNULL(d.et_taxes, 0) + IFNULL(d.rrd_taxes, 0) + IFNULL(d.gst_taxes, 0) + IFNULL(d.excise_taxes, 0)
-    + IFNULL(d.social_fee, 0) + IFNULL(d.admin_fee, 0) AS total_taxes
-  FROM view_entry_item_details d WHERE d.entry_no = mentry AND (mcode = 0 OR d.entry_code = mcode) ORDER BY d.entry_code, d.entry_group, d.line_number;
+  -- the worksheet prints each rate as a fraction (Xtraworksheet: 0.125 shows 12.5%)
+  SELECT d.entry_no, d.entry_code, d.entry_group, d.line_number, d.tariff_no, d.description, d.vin_number, d.quantity, d.line_fob, d.cif_value,
+    d.calculation_mode, d.id_rate / 100 AS id_rate, d.id_taxes, d.rrd_mode, d.rrd_rate / 100 AS rrd_rate, d.rrd_taxes, IFNULL(r.description, '') AS rrd_description,
+    d.et_rate / 100 AS et_rate, d.et_taxes, d.excise_mode, d.excise_rate / 100 AS excise_rate, d.excise_taxes, IFNULL(x.description, '') AS excise_description,
+    d.gst_rate / 100 AS gst_rate, d.gst_taxes, IFNULL(d.id_taxes, 0) + IFNULL(d.et_taxes, 0) + IFNULL(d.rrd_taxes, 0) + IFNULL(d.gst_taxes, 0)
+    + IFNULL(d.excise_taxes, 0) + IFNULL(d.social_fee, 0) + IFNULL(d.admin_fee, 0) AS total_taxes
+  FROM view_entry_item_details d LEFT JOIN cat_rrd_rates r ON r.rrdrate_id = d.rrdrate_id LEFT JOIN cat_excise_rates x ON x.exciserate_id = d.exciserate_id
+  WHERE d.entry_no = mentry AND (mcode = 0 OR d.entry_code = mcode) ORDER BY d.entry_code, d.entry_group, d.line_number;
   SELECT * FROM view_entry_charges WHERE entry_no = mentry;
   SELECT t.description, t.amount FROM (
     SELECT 1 AS n, 'IMPORT DUTY' AS description, SUM(IFNULL(id_taxes, 0)) AS amount FROM data_entry_items WHERE entry_no = mentry AND (mcode = 0 OR entry_code = mcode)

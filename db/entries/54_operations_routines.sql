@@ -428,7 +428,7 @@ CREATE OR REPLACE PROCEDURE sp_warehouse_source_documents()
   SELECT h.entry_no, h.arrival_date, h.document_number, h.document_type_code, IFNULL(m.name, h.importer_code) AS importer_name, h.invoice_number,
     h.manifest_reference AS manifest, h.reference_number, IFNULL(s.name, h.supplier_code) AS supplier_name, h.transaction_type AS `transaction`
   FROM data_entryheader h LEFT JOIN cat_importers m ON m.code = h.importer_code LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
-  WHERE h.entry_no IN (SELECT entry_no FROM data_warehouse_ledger WHERE quantity > quantity_out) ORDER BY h.entry_no //
+  ORDER BY h.entry_no //
 
 CREATE OR REPLACE PROCEDURE sp_startup_controls(moperation VARCHAR(255))
   SELECT search_mode, description, search_type, user_supplied FROM audit_search_modes ORDER BY search_mode //

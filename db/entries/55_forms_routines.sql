@@ -14,6 +14,7 @@ BEGIN
   DECLARE mcolumns VARCHAR(64) DEFAULT IF(mtable = 'cat_currencies', 'code, description, exchange_rate', 'code, description');
   DECLARE mkey VARCHAR(255) DEFAULT TRIM(IFNULL(mcode, ''));
   DECLARE mtext TEXT DEFAULT TRIM(IFNULL(mdescription, ''));
+  DECLARE mrate DECIMAL(18,6) DEFAULT IF(mcontrol_mode = 'CURRENCY DEFINITION', fn_controls_num(mexchange_rate), 0);
   IF mtable IS NULL THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Unknown control table.'; END IF;
   IF moperation IN ('ADDITION', 'MODIFY', 'DELETE') THEN CALL sp_controls_require(mkey, 'Code'); END IF;
   CASE moperation
@@ -23,7 +24,7 @@ BEGIN
     ELSE BEGIN END;
   END CASE;
   IF mtable = 'cat_currencies' AND moperation IN ('ADDITION', 'MODIFY') THEN
-    UPDATE cat_currencies SET exchange_rate = fn_controls_num(mexchange_rate) WHERE code = mkey;
+    UPDATE cat_currencies SET exchange_rate = mrate WHERE code = mkey;
   END IF;
   EXECUTE IMMEDIATE CONCAT('SELECT ', mcolumns, ' FROM ', mtable, ' ORDER BY code');
 END //

@@ -4,7 +4,7 @@ Public Class OrdersAndDefaultsTests
         Return f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
-    ' Purchase Orders: Create Order, Save Order, two items added, and the order shows again (header and items) in a new window.
+    ' Purchase Orders: Create Order, Save Order, two items added, and the order shows again (header and items) in a new window; its total is 2 x 3 x 12.50.
     <Fact>
     Public Sub Purchase_order_is_saved_with_two_items_and_reopens()
         Dim mreference As String = "PO" & (DateTime.Now.Ticks Mod 100000000).ToString
@@ -29,6 +29,7 @@ Public Class OrdersAndDefaultsTests
         g.GetType().GetMethod("GridControl2_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {g, EventArgs.Empty})
         Assert.Equal(mreference, member(g, "textreference").Text)
         Assert.Equal(2, CType(member(g, "GridControl1").DataSource, DataTable).Rows.Count)
+        Assert.Equal(75D, CDec(Entries.DataAccessLayer.get_total_purchase_order(morder).Tables(0).Rows(0)("total_purchases")))
         g.Close()
     End Sub
 

@@ -21,8 +21,8 @@ Public Class SecurityTests
         Dim account As DataRow = SecuritySystem.sp_get_useraccount("USER_ACCOUNT", "ADMIN").Tables(0).Rows(0)
         Assert.NotEqual(FormsAuthentication.HashPasswordForStoringInConfigFile("ADMIN1234X", "MD5"), account("password"))
         Assert.Equal(FormsAuthentication.HashPasswordForStoringInConfigFile("ADMIN12345", "MD5"), account("password"))
-        DataAccessLayer.generic_dataset(1, "insert into security_officers (login_name, group_code) values (@mlogin, 'CLERKS');" &
-            " insert into security_rights (group_code, module_name, rights_status) values ('CLERKS', 'PRINT_WORKSHEET', 'ACTIVE'), ('CLERKS', 'DELETE_ITEMS', 'INACTIVE')",
+        DataAccessLayer.generic_dataset(1, "insert ignore into security_officers (login_name, group_code) values (@mlogin, 'CLERKS');" &
+            " insert ignore into security_rights (group_code, module_name, rights_status) values ('CLERKS', 'PRINT_WORKSHEET', 'ACTIVE'), ('CLERKS', 'DELETE_ITEMS', 'INACTIVE')",
             {"@mlogin"}, {"CLERK1"})
         Dim rights As DataTable = SecuritySystem.get_user_group("CLERK1").Tables(1)
         Assert.True(SecuritySystem.check_rights("PRINT_WORKSHEET", "CLERKS", rights))

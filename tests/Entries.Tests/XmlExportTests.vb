@@ -8,7 +8,7 @@ Public Class XmlExportTests
                 t.Columns.Cast(Of DataColumn).Where(Function(c) Not mskip.Contains(c.ColumnName)).Select(Function(c) c.ColumnName & "=" & r(c).ToString)))))
     End Function
 
-    ' Utilities ▾ Alreno Entry Sharing, then Create Entry ▾ Alreno XML: the file read back gives the same entry under a new number.
+    ' Utilities ▾ Alreno Entry Sharing, then Create Entry ▾ Alreno XML: the file read back gives the same entry (lines and their taxes) under a new number.
     <Fact>
     Public Sub Generic_xml_read_back_gives_the_same_entry()
         main.musername = "XMLTEST"
@@ -19,9 +19,10 @@ Public Class XmlExportTests
             " values (@e, 'ORIGINAL', 'IMP1', 'SUP1', 'USD', 'USD', 'USD', 'USD', 'USD', 'INV-77', '2024-03-01', '2024-02-20', '2024-03-02', '2024-03-30'," &
             " '2024-03-03', '2024-02-25', 2.000000, 'V12', 120.500, 'XMLTEST', 'XMLTEST', 2);" &
             " insert into data_entry_items (entry_no, line_number, invoice_number, stock_no, tariff_no, quantity, description, invoice_amount," &
-            " currency_code, exchange_rate, gross_weight, cpc_code, id_rate, gst_rate, cif_value, vin_number, created_by) values" &
-            " (@e, 1, 'INV-77', 'ST-1', '8471.30', 2, 'Laptop', 1000, 'USD', 2, 10.5, '4000', 0, 12.5, 2100, null, 'XMLTEST')," &
-            " (@e, 2, 'INV-77', 'ST-2', '6109.10', 12, 'T-shirts', 240, 'USD', 2, 3.25, '4000', 20, 12.5, 500, 'VIN9', 'XMLTEST');" &
+            " currency_code, exchange_rate, gross_weight, cpc_code, id_rate, gst_rate, cif_value, vin_number, created_by," &
+            " id_taxes, rrd_taxes, excise_taxes, et_taxes, gst_taxes, social_fee, admin_fee) values" &
+            " (@e, 1, 'INV-77', 'ST-1', '8471.30', 2, 'Laptop', 1000, 'USD', 2, 10.5, '4000', 0, 12.5, 2100, null, 'XMLTEST', 0, 0, 0, 0, 262.5, 0, 0)," &
+            " (@e, 2, 'INV-77', 'ST-2', '6109.10', 12, 'T-shirts', 240, 'USD', 2, 3.25, '4000', 20, 12.5, 500, 'VIN9', 'XMLTEST', 100, 0, 0, 0, 75, 0, 0);" &
             " insert into data_entry_attachments (entry_no, entry_code, code, reference, document_date, created_by) values (@e, 1, 'INV', 'R-1', '2024-03-01', 'XMLTEST')",
             {"@e"}, {mentry})
         Dim mdir As String = IO.Path.Combine(IO.Path.GetTempPath(), "xmlexport" & mentry)

@@ -56,7 +56,7 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             For Each mpanel In HiddenPanels
-                mpanel.Visibility = DockVisibility.Hidden
+                mpanel.Manager = Me : mpanel.Visibility = DockVisibility.Hidden
             Next
         End Sub
     End Class
@@ -126,6 +126,7 @@ Namespace DevExpress.XtraBars.Docking
         Private mVisibility As DockVisibility
         Private mDock As DockingStyle
         Friend HostContainer As AutoHideContainer
+        Friend Manager As DockManager
         Public ReadOnly Property Options As New DockPanelOptions
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property ID As Guid
@@ -171,6 +172,7 @@ Namespace DevExpress.XtraBars.Docking
         ' Shows the panel: docked when it is not auto-hidden, else slid out from its container over the form.
         Public Shadows Sub Show()
             If mVisibility = DockVisibility.Hidden Then mVisibility = If(HostContainer Is Nothing, DockVisibility.Visible, DockVisibility.AutoHide)
+            If Parent Is Nothing AndAlso HostContainer Is Nothing AndAlso Manager?.Form IsNot Nothing Then Manager.Form.Controls.Add(Me)
             If HostContainer IsNot Nothing AndAlso mVisibility = DockVisibility.AutoHide AndAlso HostContainer.Parent IsNot Nothing Then
                 Dim mhost As Control = HostContainer.Parent
                 If Parent IsNot mhost Then MyBase.Dock = DockStyle.None : Parent = mhost
@@ -179,6 +181,11 @@ Namespace DevExpress.XtraBars.Docking
             End If
             Visible = True
             If HostContainer IsNot Nothing Then HostContainer.Invalidate()
+        End Sub
+        ' A slid-out auto-hide panel slides back into its strip once the focus leaves it.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If HostContainer IsNot Nothing AndAlso mVisibility = DockVisibility.AutoHide Then Visible = False
         End Sub
         Public Sub HideImmediately()
             If mVisibility = DockVisibility.Visible Then mVisibility = DockVisibility.Hidden

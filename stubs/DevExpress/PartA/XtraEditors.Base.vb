@@ -26,6 +26,16 @@ Namespace DevExpress.XtraEditors
         Private mToolTip As String = ""
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property StyleController As StyleController
+        Private mForeColor As Color
+        ' Text keeps its own (or the default) colour: a parent's ForeColor does not pass down to it.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return If(mForeColor.IsEmpty, Control.DefaultForeColor, mForeColor)
+            End Get
+            Set(value As Color)
+                mForeColor = value : MyBase.ForeColor = value
+            End Set
+        End Property
         Public Property ToolTipController As ToolTipController
         Public Property ToolTip As String
             Get
@@ -62,6 +72,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Sub New()
+            Font = Control.DefaultFont ' an MDI child keeps its designed font, not the MDI parent's (which would rescale it)
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
         End Sub
     End Class

@@ -216,7 +216,9 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
             AddHandler Appearance.Changed, Sub(s, e)
-                                               Appearance.ApplyTo(Me)
+                                               If Appearance.Options.UseBackColor AndAlso Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
+                                               If Appearance.Options.UseFont AndAlso Appearance.Font IsNot Nothing Then Font = Appearance.Font
+                                               If Appearance.Options.UseImage AndAlso Appearance.Image IsNot Nothing Then BackgroundImage = Appearance.Image
                                                Invalidate()
                                            End Sub
         End Sub

@@ -139,6 +139,21 @@ Namespace DevExpress.XtraTab
             Dim mfore As Color = If(ma.Options.UseForeColor AndAlso Not ma.ForeColor.IsEmpty, ma.ForeColor, SystemColors.ControlText)
             TextRenderer.DrawText(e.Graphics, MyBase.TabPages(e.Index).Text, mfont, e.Bounds, mfore, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         End Sub
+        ' Keeps the headers in sight: a tab control not anchored to the bottom shrinks to its parent's client area (never beyond the height it was given).
+        Private mSetHeight As Integer, mFitting As Boolean
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If Not mFitting AndAlso (specified And BoundsSpecified.Height) <> 0 Then mSetHeight = Math.Max(mSetHeight, height)
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Resize, Sub(s, a) FitParent()
+        End Sub
+        Private Sub FitParent()
+            If Parent Is Nothing OrElse Dock <> DockStyle.None OrElse (Anchor And AnchorStyles.Bottom) <> 0 OrElse mSetHeight <= 0 Then Return
+            Dim mh As Integer = Math.Max(60, Math.Min(mSetHeight, Parent.ClientSize.Height - Top))
+            If mh <> Height Then mFitting = True : Height = mh : mFitting = False
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

@@ -350,6 +350,7 @@ Namespace DevExpress.XtraEditors
             AddHandler Box.DropDown, Sub(s, e) Fill()
             AddHandler Box.DrawItem, AddressOf DrawRow
             AddHandler Box.KeyDown, Sub(s, e) If e.Control AndAlso e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
+            AddHandler EditValueChanged, Sub(s, e) Properties.RaiseEditValueChanged(Me)
         End Sub
         Private ReadOnly Property Box As ComboBox
             Get

@@ -143,7 +143,7 @@ Namespace DevExpress.XtraEditors.Repository
             End If
             If NumericMask AndAlso num Then
                 Try
-                    Return CDec(value).ToString(If(Mask.EditMask = "", "g", Mask.EditMask))
+                    Return If(Mask.EditMask.StartsWith("P"), CDec(value) / 100D, CDec(value)).ToString(If(Mask.EditMask = "", "g", Mask.EditMask))
                 Catch ex As Exception
                 End Try
             End If
@@ -155,7 +155,7 @@ Namespace DevExpress.XtraEditors.Repository
             If t = "" Then Return Nothing
             Dim d As Decimal
             If Not Decimal.TryParse(t, NumberStyles.Any, nf, d) Then Return Invalid
-            Return If(Mask.EditMask.StartsWith("p", StringComparison.OrdinalIgnoreCase), d / 100D, d)
+            Return If(Mask.EditMask.StartsWith("p"), d / 100D, d)
         End Function
     End Class
 
@@ -242,6 +242,10 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemButtonEdit
         Private mSource As Object, mDisplay As String = "", mValue As String = ""
+        Public Event EditValueChanged As EventHandler
+        Friend Sub RaiseEditValueChanged(editor As Object)
+            RaiseEvent EditValueChanged(editor, EventArgs.Empty)
+        End Sub
         Public ReadOnly Property Columns As LookUpColumnInfoCollection = New LookUpColumnInfoCollection()
         Public Property DataSource As Object
             Get

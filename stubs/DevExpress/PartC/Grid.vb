@@ -57,6 +57,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CellValuePushed, Sub(s, e) View?.Grid_CellValuePushed(e)
             AddHandler Grid.CellFormatting, Sub(s, e) View?.Grid_CellFormatting(e)
             AddHandler Grid.CellBeginEdit, Sub(s, e) View?.Grid_CellBeginEdit(e)
+            AddHandler Grid.CellMouseClick, Sub(s, e) View?.Grid_CellMouseClick(e)
             AddHandler Grid.CurrentCellChanged, Sub(s, e) View?.Grid_CurrentCellChanged()
             AddHandler Grid.ColumnHeaderMouseClick, Sub(s, e) View?.Grid_HeaderClick(e)
             AddHandler Grid.Scroll, Sub(s, e) View?.CloseEditor()

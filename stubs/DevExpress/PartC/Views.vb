@@ -439,8 +439,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     g.RowCount = 0 : g.Columns.Clear()
                     mShown = ShownColumns()
                     For Each c In mShown
-                        Dim dc As New DataGridViewTextBoxColumn With {.HeaderText = c.HeaderText, .Width = Math.Max(c.Width, 20),
-                            .SortMode = DataGridViewColumnSortMode.Programmatic, .Frozen = c.Fixed = FixedStyle.Left, .ToolTipText = c.ToolTip}
+                        Dim dc As DataGridViewColumn = If(TypeOf c.ColumnEdit Is RepositoryItemCheckEdit, New DataGridViewCheckBoxColumn() With {.ReadOnly = True}, New DataGridViewTextBoxColumn())
+                        dc.HeaderText = c.HeaderText : dc.Width = Math.Max(c.Width, 20) : dc.SortMode = DataGridViewColumnSortMode.Programmatic
+                        dc.Frozen = c.Fixed = FixedStyle.Left : dc.ToolTipText = c.ToolTip
                         If c.AppearanceHeader.Font IsNot Nothing Then dc.HeaderCell.Style.Font = c.AppearanceHeader.Font
                         g.Columns.Add(dc)
                     Next
@@ -493,7 +494,19 @@ Namespace DevExpress.XtraGrid.Views.Grid
             FocusedRowHandle = g.CurrentCell.RowIndex
         End Sub
         Friend Sub Grid_CellValueNeeded(e As DataGridViewCellValueEventArgs)
-            If e.ColumnIndex < mShown.Count Then e.Value = GetRowCellDisplayText(e.RowIndex, mShown(e.ColumnIndex))
+            If e.ColumnIndex >= mShown.Count Then Return
+            Dim ci = TryCast(mShown(e.ColumnIndex).ColumnEdit, RepositoryItemCheckEdit)
+            e.Value = If(ci Is Nothing, CObj(GetRowCellDisplayText(e.RowIndex, mShown(e.ColumnIndex))), RepositoryItem.SameValue(GetRowCellValue(e.RowIndex, mShown(e.ColumnIndex)), ci.ValueChecked))
+        End Sub
+        ''' <summary>A click on a check cell ticks it: the item's events first (as the cell editor raises them), then the value is posted.</summary>
+        Friend Sub Grid_CellMouseClick(e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= mShown.Count Then Return
+            Dim c = mShown(e.ColumnIndex), ci = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
+            If ci Is Nothing OrElse Not CanEdit(c) OrElse ci.ReadOnly Then Return
+            Dim v = If(RepositoryItem.SameValue(GetRowCellValue(e.RowIndex, c), ci.ValueChecked), ci.ValueUnchecked, ci.ValueChecked)
+            ci.RaiseChanged(Me, False) : ci.RaiseChanged(Me, True)
+            If CompareValues(v, GetRowCellValue(e.RowIndex, c)) <> 0 Then SetRowCellValue(e.RowIndex, c, v)
+            GridControl.Grid.InvalidateRow(e.RowIndex)
         End Sub
         Friend Sub Grid_CellValuePushed(e As DataGridViewCellValueEventArgs)
             If e.ColumnIndex >= mShown.Count Then Return
@@ -542,6 +555,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not CanEdit(c) Then e.Cancel = True : Return
             If c.ColumnEdit Is Nothing Then Return
             e.Cancel = True
+            If TypeOf c.ColumnEdit Is RepositoryItemCheckEdit Then Return
             CloseEditor()
             Dim g = GridControl.Grid
             mEditor = c.ColumnEdit.CreateEditor()

@@ -96,7 +96,7 @@ Namespace DevExpress.XtraBars
             Return mCaption
         End Function
         Protected Overridable Sub SyncView(v As ToolStripItem)
-            v.Text = ViewText() : v.ToolTipText = If(mHint = "", Nothing, mHint) : v.Enabled = mEnabled
+            v.Text = ViewText() : v.AutoToolTip = False : v.ToolTipText = If(mHint = "", Nothing, mHint) : v.Enabled = mEnabled
             v.Available = mVisibility <> BarItemVisibility.Never AndAlso mVisibility <> BarItemVisibility.OnlyInCustomizing
             If UseOwnFont AndAlso OwnFont IsNot Nothing Then v.Font = OwnFont
         End Sub

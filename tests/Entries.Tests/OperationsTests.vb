@@ -1,0 +1,164 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Entries
+Public Class OperationsTests
+    Private Shared Function member(ByVal f As Object, ByVal n As String) As Object
+        Return f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+    Private Shared Sub handler(ByVal f As Object, ByVal n As String)
+        f.GetType().GetMethod(n, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing})
+    End Sub
+    Private Shared Function sql(ByVal q As String, ParamArray v As Object()) As DataTable
+        Return DataAccessLayer.generic_dataset(1, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
+    End Function
+    ' Mono reads application settings from the entry assembly's config (the runner's): the remote connection is taken from this test's config.
+    Shared Sub New()
+        Dim msettings As Configuration.ApplicationSettingsBase = GetType(FormAlreNoMain).Assembly.GetType("Entries.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        msettings("rotationConnectionString") = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/Entries.My.MySettings"), Configuration.ClientSettingsSection).Settings.Get("rotationConnectionString").Value.ValueXml.InnerText
+    End Sub
+    ' Closes every modal window (message boxes, print previews) as it opens; a confirmation so closed is not "No", so the job goes on.
+    Private Shared Function answer_boxes() As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                   f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+    ' An entry of two lines: CIF 100 and 300, gross weight 10 and 30, duties 10 + 12.50 and 30 + 37.50, paid today.
+    Private Shared Function new_entry() As Integer
+        Dim e As Integer = DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", {}, {}).Rows(0).Item(0)
+        sql("insert into data_entryheader (entry_no, transaction_type, importer_code, supplier_code, invoice_number, created_by, used_by, line_count, payment_date)" &
+            " values (@p0, 'ORIGINAL', 'IMP1', 'SUP1', 'INV-OP', 'OPTEST', 'OPTEST', 2, curdate());" &
+            " insert into data_entry_items (entry_no, line_number, invoice_number, stock_no, tariff_no, quantity, description, invoice_amount, currency_code," &
+            " exchange_rate, gross_weight, cif_value, id_taxes, gst_taxes, created_by) values" &
+            " (@p0, 1, 'INV-OP', 'STK001', '8471.3000', 1, 'Laptop', 100, 'BZD', 1, 10, 100, 10, 12.5, 'OPTEST')," &
+            " (@p0, 2, 'INV-OP', 'STK001', '8471.3000', 3, 'Laptop', 300, 'BZD', 1, 30, 300, 30, 37.5, 'OPTEST')", e)
+        Return e
+    End Function
+
+    ' Cost Sheet (Add Costs for the entry): 80 spread by CIF gives 20 and 60; the cost sheet adds them to each line's CIF, duties and GST.
+    <Fact>
+    Public Sub Entry_cost_is_spread_over_the_lines_by_cif()
+        Dim e = new_entry(), t = answer_boxes()
+        Dim f As New FormEntryCostings
+        f.textentrynumber.EditValue = e : f.textdocument.EditValue = e : f.textscope.EditValue = "ENTRY"
+        f.Show()
+        member(f, "lookupexpensetype").EditValue = "TRK"
+        member(f, "btnnewcostings").PerformClick()
+        member(f, "textcost").EditValue = 80D
+        member(f, "btnsavecostings").PerformClick()
+        t.Stop() : f.Close()
+        Assert.Equal({142.5D, 427.5D}, sql("select total_cost from view_cost_sheet where entry_no = @p0 order by cif_local", e).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+    End Sub
+
+    ' Statistics by payment date: the entry's taxes summed (10 + 12.50 + 30 + 37.50).
+    <Fact>
+    Public Sub Statistics_sum_the_taxes_of_an_entry_paid_today()
+        Dim e = new_entry()
+        Dim f As New FormStatistics
+        f.Show()
+        member(f, "btnpayment").PerformClick()
+        Assert.Equal(90D, CDec(CType(member(f, "GridControl2").DataSource, DataTable).Select("entry_no = " & e)(0)("total_taxes")))
+        f.Close()
+    End Sub
+
+    ' Client Invoices: the entry selected, two lines charged (a fee with GST 12.5% and one without), Issue Invoice: total and grand total with GST.
+    <Fact>
+    Public Sub Bill_for_an_entry_totals_its_lines_and_gst()
+        Dim e = new_entry(), t = answer_boxes()
+        sql("insert ignore into cat_fees_other (fee_code, fee_description, fee_amount, fee_status, apply_gst) values ('GSTT', 'HANDLING (GST)', 40, 'ACTIVE', 'Y')")
+        Dim f As New FormBills
+        f.Show()
+        member(f, "btnnew").PerformClick()
+        Dim mentries As DataTable = member(f, "mainsearchcontrolgrid").DataSource
+        mentries.Select("entry_no = " & e)(0)("selected") = "Y"
+        For Each mline In {({"GSTT", 2D}), ({"BRK", 1D})}
+            member(f, "btncontinue").PerformClick()
+            member(f, "lookupitems").EditValue = mline(0)
+            member(f, "textquantity").EditValue = mline(1)
+            member(f, "textcomments").Text = "OPTEST"
+            member(f, "btnsave").PerformClick()
+        Next
+        member(f, "btnissue").PerformClick()
+        t.Stop()
+        Dim mbill As Integer = member(f, "textinvoice").EditValue
+        f.Close()
+        Dim mtotals = utilities.sp_view_data_bills("GET_VIEW", mbill, "", "", 0, 0, 0, "", 0, "", "", "", "", "", 0, Date.Today, Date.Today).Tables(1).Rows(0)
+        Assert.Equal({1D, 10D, 190D}, {CDec(mtotals("entries")), CDec(mtotals("gst_taxes")), CDec(mtotals("grand_total"))})
+    End Sub
+
+    ' Warehouse Manager: New Item received (10 units), Conf. Receipt gives it a bonding number, Confirmed Items lists it with its balance; Warehouse Ledgers lists its search modes.
+    <Fact>
+    Public Sub Warehouse_item_is_received_confirmed_and_listed()
+        Dim mstock As String = "WH" & (DateTime.Now.Ticks Mod 100000000).ToString
+        Dim f As New FormWarehouseManager With {.mcalling_mode = "MENU"}
+        f.Show()
+        member(f, "btnnew").PerformClick()
+        member(f, "textentryno").EditValue = 1001
+        member(f, "textstocknumber").Text = mstock
+        member(f, "textitemname").Text = "BONDED ITEM"
+        member(f, "textinvoicequantity").EditValue = 10
+        member(f, "btnsave").PerformClick()
+        Dim mlist As DataTable = member(f, "griditems").DataSource
+        member(f, "GridView1").FocusedRowHandle = mlist.Rows.IndexOf(mlist.Select("stock_no = '" & mstock & "'")(0))
+        handler(f, "griditems_Click")
+        member(f, "btnconfirmation").PerformClick()
+        Dim mrow As DataRow = CType(member(f, "griditems").DataSource, DataTable).Select("stock_no = '" & mstock & "'")(0)
+        Assert.True(mrow("bonding_number") > 0)
+        Assert.Equal(10D, CDec(mrow("balance")))
+        f.Close()
+        Dim g As New FormAuditor
+        g.Show()
+        Assert.NotEmpty(CType(member(g, "lookupsearchmodes").Properties.DataSource, DataTable).Rows)
+        g.Close()
+    End Sub
+
+    ' Upload to Remote Tariff reads a sheet (CSV through the Excel stand-in) into entries_support; Load from Remote Tariff brings it into the local book.
+    <Fact>
+    Public Sub Tariff_sheet_reaches_the_remote_tariff_and_back()
+        Dim mtariff As String = "99" & (DateTime.Now.Ticks Mod 100000000).ToString("00000000")
+        Dim mfile As String = IO.Path.Combine(IO.Path.GetTempPath(), "tariff" & mtariff & ".csv")
+        IO.File.WriteAllText(mfile, "code,line,description,mfn,mfn_rate,car,epa,gua" & vbLf & """" & mtariff & """,1,""TEST GOODS"",,7.5,5,,2" & vbLf)
+        main.musername = "OPTEST"
+        utilities.import_tariff(mfile, "IMPORT_SADAC")
+        Dim mrates = DataAccessLayer.remote_dataset(1, "select agreement_code, id_rate from cat_rates where tariff_no = @t order by agreement_code", {"@t"}, {mtariff}).Tables(0)
+        Assert.Equal({"CAR:5.00", "EPA:0.00", "GUA:2.00", "MFN:7.50"}, mrates.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1).ToString))
+        Dim t = answer_boxes()
+        main.gtariff_last_updated = Date.Today
+        handler(New FormAlreNoMain, "barfromRemoteTariff_ItemClick")
+        t.Stop()
+        Assert.Equal("7.50", sql("select id_rate from cat_rates where tariff_no = @p0 and agreement_code = 'MFN'", mtariff).Rows(0)(0).ToString)
+    End Sub
+
+    ' Get Rotation reads the vessel rotation list of entries_support.
+    <Fact>
+    Public Sub Rotation_list_comes_from_entries_support()
+        Dim ds = DataAccessLayer.download_rotation_numbers("STARTUP")
+        Assert.Contains("ROT-0001", ds.Tables(2).Rows.Cast(Of DataRow).Select(Function(r) r("rotation_number").ToString))
+    End Sub
+
+    ' Port Over Data: connected to the legacy database (tests/data/legacy_brokerage.sql), its importers and inventory are imported.
+    <Fact>
+    Public Sub Port_over_data_brings_legacy_importers_and_inventory()
+        Dim mscript As String = IO.Path.GetFullPath("../../../data/legacy_brokerage.sql")
+        Process.Start("bash", "-c ""mysql -u root -e 'drop database if exists legacy_brokerage; create database legacy_brokerage;" &
+            " grant all on legacy_brokerage.* to entries@localhost' && mysql -u root legacy_brokerage < '" & mscript & "'""").WaitForExit()
+        sql("delete from cat_importers where code = 'L-IMP1'; delete from cat_inventory where stock_no = 'L-100'")
+        Dim t = answer_boxes()
+        Dim f As New BrokerageDBImport
+        f.Show()
+        member(f, "textserveraddress").Text = "localhost" : member(f, "textdatabase").Text = "legacy_brokerage"
+        member(f, "textusername").Text = "entries" : member(f, "textpassword").Text = "entries"
+        member(f, "btnconnect").PerformClick()
+        For Each mpreview In {"btmimporters", "btninventory"}
+            member(f, mpreview).PerformClick()
+            member(f, "btnImportTable").PerformClick()
+        Next
+        t.Stop() : f.Close()
+        Assert.Equal("LEGACY IMPORTER LTD", sql("select name from cat_importers where code = 'L-IMP1'").Rows(0)(0))
+        Assert.Equal("NOTEBOOK COMPUTER", sql("select item_name from cat_inventory where stock_no = 'L-100'").Rows(0)(0))
+    End Sub
+End Class
