@@ -46,6 +46,13 @@ Module AsycudaXmlExporter
             v(h, "lan_xch_rate"), v(h, "consignment_description"), v(h, "actual_dropoff"), v(h, "master_document"), v(h, "departure_date"),
             v(h, "bol_nature_code"), v(h, "bol_type_code"), v(h, "bol_freight_code"), v(h, "voyage"), v(h, "master_start_number"),
             v(h, "total_weight"), v(h, "total_packages"), v(h, "container_count"))
+        ' The header's charges, their currencies and rates, and its ratios, as Calculate Ratio / Taxes saves them.
+        Dim mcharges() As String = Split("freight frt_xch_currency frt_xch_rate insurance ins_xch_currency ins_xch_rate drayage dra_xch_currency dra_xch_rate other_charges " &
+            "oth_xch_currency oth_xch_rate landing_charge lan_xch_currency lan_xch_rate total_fob freight_ratio bz_ratio default_currency insurance_ratio drayage_ratio other_ratio fob_xch_rate")
+        DataAccessLayer.generic_selecter(4, "sp_calculate_ratio", Split("moperation mfreight mfrt_xch_currency mfrt_xch_rate minsurance minsurance_xch_currency minsurance_xch_rate mdrayage " &
+            "mdrayage_xch_currency mdrayage_xch_rate mother_charges mother_xch_currency mother_xch_rate mlanding_charges mlanding_xch_currency mlanding_xch_rate mtotal_fob " &
+            "mfreight_ratio mbz_ratio mdefault_currency minsurance_ratio mdrayage_ratio mother_ratio mdefault_currency_xch_rate mentry_no"),
+            {"ENTRY"}.Concat(mcharges.Select(Function(c) CStr(v(h, c)))).Concat({CStr(mentry)}).ToArray())
 
         If mdataset.Tables.Contains("item") Then
             For Each r As DataRow In mdataset.Tables("item").Rows

@@ -119,6 +119,7 @@ Public Class FrmImporters
             ' Save stays disabled after a successful call until New or a grid double-click enables
             ' it again. If the call throws, the button stays enabled.
             btnSave.Enabled = False
+            load_data()
             If control_mode.ToUpper = "IMPORTERS" Then
                 mSaveMessage = "The Importer record has been saved."
             Else

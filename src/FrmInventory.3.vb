@@ -23,7 +23,7 @@ Partial Public Class FrmInventory
         End If
         ' A weight that is empty or exactly "0" is rejected. This check runs before any fee code
         ' or item is touched.
-        If textgrossweight.EditValue = "" Or textnetweight.EditValue = "" Then
+        If textgrossweight.EditValue & "" = "" Or textnetweight.EditValue & "" = "" Then
             MessageBox.Show("Please provide the Gross/Net Weight then retry the operation.", "Invalid weights", _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return
@@ -108,7 +108,7 @@ Partial Public Class FrmInventory
                 Return
             End If
         End If
-        If textgrossweight.EditValue = "" Or textnetweight.EditValue = "" Then
+        If textgrossweight.EditValue & "" = "" Or textnetweight.EditValue & "" = "" Then
             MessageBox.Show("Please provide the Gross/Net Weight then retry the operation.", "Invalid weights", _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return

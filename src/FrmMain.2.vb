@@ -51,7 +51,7 @@ Partial Public Class FrmMain
     Dim mcertificate_operation As String = ""
     Dim mcostItem_rowid As Int32 = 0    'used by detail costItem form to select current record
     Dim mcostItem_operation As String = ""
-    Dim mentrytype As String = ""                 'used to store the general entry type
+    Dim mentrytype As String = "ORIGINAL"               'used to store the general entry type
     Dim mlast_supplier As String = ""        'used to store last supplier being followed
     Dim minvoice_group As String = ""
     Dim malternate_group As String = "" 'used for carrying out beneficiaries groupings during CD declarations

@@ -17,7 +17,7 @@ CREATE OR REPLACE VIEW view_tax_rates AS
     IFNULL(e.excise_divisor, 1) AS ex_divisor, IFNULL(e.ex_symbol, '%') AS ex_symbol, IFNULL(e.ex_symbol, '%') AS excise_symbol,
     IFNULL(e.excise_base, 'CIF') AS excise_base, IFNULL(d.rrd_rate, 0) AS rrd_rate, IFNULL(d.rrd_mode, 'P') AS rrd_mode,
     IFNULL(d.rrd_base, 'P') AS rrd_base, IFNULL(d.rrd_units, 0) AS rrd_units, IFNULL(d.rrd_base_mode, 'P') AS rrd_base_mode,
-    IFNULL(d.rrd_rate_applicable, 'N') AS rrd_rate_applicable, IFNULL(d.rate_type, '') AS rate_type,
+    IF(d.rrd_rate_applicable = 'Y', d.rrd_rate, 0) AS rrd_rate_applicable, IFNULL(d.rate_type, '') AS rate_type,
     t.item, t.description, t.rpt_unit, t.supplementary1, t.supplementary2, t.vin_required, t.discontinued, t.price_controlled,
     t.license_required, t.calculation_mode, t.calculation_mode AS mode
   FROM cat_rates r JOIN cat_tariff_book t ON t.tariff_no = r.tariff_no
@@ -149,12 +149,15 @@ BEGIN
   SELECT record_number, description, multiplier, divide_by FROM cat_case_conversions ORDER BY description;
 END //
 
--- The fee screen sends MODIFY (or nothing) for a new code too, so a save adds the code when it is not there yet.
+-- The fee screen sends MODIFY (or nothing) for a new code too, so a save adds the code when it is not there yet;
+-- its New leaves the read-only code blank, so a blank code gets the next F<n>.
 CREATE OR REPLACE PROCEDURE sp_cat_fees_additional(moperation VARCHAR(255), mfee_code VARCHAR(255), mrate VARCHAR(255), munit VARCHAR(255),
   mcif VARCHAR(255), mdescription TEXT, mcoefficient VARCHAR(255), mextension_mode VARCHAR(255), musername VARCHAR(255))
 BEGIN
   IF moperation <> 'SELECTION' THEN
-    CALL sp_controls_require(mfee_code, 'Fee code');
+    IF TRIM(IFNULL(mfee_code, '')) = '' THEN
+      SELECT CONCAT('F', IFNULL(MAX(CAST(SUBSTRING(fee_code, 2) AS UNSIGNED)), 0) + 1) INTO mfee_code FROM cat_fees_additional WHERE fee_code REGEXP '^F[0-9]+$';
+    END IF;
     INSERT INTO cat_fees_additional (fee_code, description, rate, unit, cif, coefficient, extension_mode, performed_by)
       VALUES (TRIM(mfee_code), mdescription, fn_controls_num(mrate), IFNULL(munit, ''), mcif, fn_controls_num(mcoefficient),
         IFNULL(NULLIF(mextension_mode, ''), 'REGULAR'), musername)
@@ -168,7 +171,9 @@ CREATE OR REPLACE PROCEDURE sp_cat_fees_admin(moperation VARCHAR(255), mfee_code
   mcif VARCHAR(255), mdescription TEXT, mcoefficient VARCHAR(255), mextension_mode VARCHAR(255))
 BEGIN
   IF moperation <> 'SELECTION' THEN
-    CALL sp_controls_require(mfee_code, 'Fee code');
+    IF TRIM(IFNULL(mfee_code, '')) = '' THEN
+      SELECT CONCAT('F', IFNULL(MAX(CAST(SUBSTRING(fee_code, 2) AS UNSIGNED)), 0) + 1) INTO mfee_code FROM cat_fees_admin WHERE fee_code REGEXP '^F[0-9]+$';
+    END IF;
     INSERT INTO cat_fees_admin (fee_code, description, rate, unit, cif, coefficient, extension_mode)
       VALUES (TRIM(mfee_code), mdescription, fn_controls_num(mrate), IFNULL(munit, ''), mcif, fn_controls_num(mcoefficient),
         IFNULL(NULLIF(mextension_mode, ''), 'REGULAR'))
@@ -306,7 +311,9 @@ BEGIN
       supplementary1 = IFNULL(NULLIF(msupplementary1, ''), 'NONE'), supplementary2 = IFNULL(NULLIF(msupplementary2, ''), 'NONE'),
       vin_required = mvin_required, calculation_mode = IFNULL(NULLIF(midmode, ''), calculation_mode), date_modified = NOW()
     WHERE tariff_no = mtariff_no;
-  WHEN 'RATES' THEN SELECT * FROM view_tax_rates WHERE tariff_no = mtariff_no AND agreement_code = mdescription;
+  WHEN 'RATES' THEN
+    SELECT * FROM view_tax_rates WHERE tariff_no = mtariff_no AND agreement_code = mdescription;
+    SELECT * FROM view_tax_rates WHERE tariff_no = mtariff_no ORDER BY agreement_code;
   WHEN 'STOCK_NUMBER' THEN
     -- mtariff_no carries the agreement code here; the tariff comes from the stock item.
     SELECT i.tariff_no INTO mtariff FROM cat_inventory i WHERE i.stock_no = mstock_number LIMIT 1;

@@ -25,7 +25,7 @@ CREATE OR REPLACE VIEW view_entry_searches AS
   SELECT h.entry_no, h.transaction_type, h.date_created, h.entry_status, h.reference_number, h.reference_number AS tracking,
     IFNULL(s.name, '') AS name, IFNULL(s.name, '') AS supplier, IFNULL(m.name, '') AS importer, h.importer_code, h.supplier_code,
     IFNULL(v.vessel_name, '') AS vessel_name, h.vessel_code, h.manifest_reference AS Manifest_reference, IFNULL(v.transport_code, '') AS Transport,
-    h.created_by, h.used_by, h.declaration_type, h.inventory_mode, h.grouping_mode, h.line_count AS items, 'N' AS selected
+    h.created_by, IF(h.used_by = '', 'UNLOCKED', h.used_by) AS used_by, h.declaration_type, h.inventory_mode, h.grouping_mode, h.line_count AS items, 'N' AS selected
   FROM data_entryheader h LEFT JOIN cat_suppliers s ON s.code = h.supplier_code LEFT JOIN cat_importers m ON m.code = h.importer_code
     LEFT JOIN cat_vessels v ON v.vessel_code = h.vessel_code //
 
@@ -90,7 +90,8 @@ BEGIN
   CASE moperation_type
   WHEN 'ADDITION' THEN
     IF mentry <= 0 THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'An entry number is required.'; END IF;
-    INSERT INTO data_entryheader (entry_no, date_created, created_by, entry_status) VALUES (mentry, NOW(), LEFT(mcreated_by, 15), 'OPEN');
+    INSERT INTO data_entryheader (entry_no, date_created, created_by, entry_status, arrival_date, invoice_date, document_date, due_date, departure_date,
+      actual_dropoff) VALUES (mentry, NOW(), LEFT(mcreated_by, 15), 'OPEN', CURDATE(), CURDATE(), CURDATE(), CURDATE(), CURDATE(), CURDATE());
   WHEN 'UPDATE_PROCESS' THEN
     UPDATE data_entryheader SET actual_dropoff = fn_entries_date(marrival_date), payment_date = fn_entries_date(minvoice_date),
       cargo_delivery = fn_entries_date(mdocument_date), comments = mcomments WHERE entry_no = mentry;
@@ -104,16 +105,16 @@ BEGIN
       bank_branch = IFNULL(mbank_branch, ''), payment_term = IFNULL(mpayment_term, ''), goods_location = IFNULL(mgoods_location, ''),
       customs_office = IFNULL(mcustoms_office, ''), declarant_code = IFNULL(mdeclarant_code, ''), loading_port = IFNULL(mloading_port, ''),
       discharge_place = IFNULL(mdischarge_place, ''), manifest_reference = IFNULL(mmanifest_reference, ''), invoice_number = IFNULL(minvoice_number, ''),
-      reference_number = IFNULL(mreference_number, ''), arrival_date = fn_entries_date(marrival_date), invoice_date = fn_entries_date(minvoice_date),
-      document_date = fn_entries_date(mdocument_date), inventory_mode = IFNULL(NULLIF(minventory_mode, ''), 'N'), used_by = LEFT(IFNULL(mused_by, ''), 15),
+      reference_number = IFNULL(mreference_number, ''), arrival_date = IFNULL(fn_entries_date(marrival_date), arrival_date), invoice_date = IFNULL(fn_entries_date(minvoice_date), invoice_date),
+      document_date = IFNULL(fn_entries_date(mdocument_date), document_date), inventory_mode = IFNULL(NULLIF(minventory_mode, ''), 'N'), used_by = LEFT(IFNULL(mused_by, ''), 15),
       vessel_code = IFNULL(mvessel_code, ''), entry_status = IFNULL(NULLIF(mentry_status, ''), entry_status), fob_xch_rate = fn_entries_num(mfob_xch_rate),
       agreement_code = IFNULL(magreement_code, ''), grouping_mode = IFNULL(NULLIF(mgrouping_mode, ''), grouping_mode),
       document_type_code = IFNULL(mdocument_type_code, ''), document_number = IFNULL(mdocument_number, ''), container_number = IFNULL(mcontainer_number, ''),
-      due_date = fn_entries_date(mdue_date), cargo_description = LEFT(IFNULL(mcargo_description, ''), 100), representative = IFNULL(mrepresentative, ''),
+      due_date = IFNULL(fn_entries_date(mdue_date), due_date), cargo_description = LEFT(IFNULL(mcargo_description, ''), 100), representative = IFNULL(mrepresentative, ''),
       destination = IFNULL(mdestination, ''), financial_id = fn_entries_num(mfinancial_id), loss_rate = fn_entries_num(mloss_rate),
       lan_xch_currency = IFNULL(mlancurrency, ''), lan_xch_rate = IF(fn_entries_num(mlanrate) = 0, 1, fn_entries_num(mlanrate)),
-      consignment_description = LEFT(IFNULL(mconsign_descrip, ''), 100), actual_dropoff = fn_entries_date(mactual_drop_off),
-      master_document = IFNULL(mmaster_document, ''), departure_date = fn_entries_date(mdeparture_date), bol_nature_code = IFNULL(mbol_nature_code, ''),
+      consignment_description = LEFT(IFNULL(mconsign_descrip, ''), 100), actual_dropoff = IFNULL(fn_entries_date(mactual_drop_off), actual_dropoff),
+      master_document = IFNULL(mmaster_document, ''), departure_date = IFNULL(fn_entries_date(mdeparture_date), departure_date), bol_nature_code = IFNULL(mbol_nature_code, ''),
       bol_type_code = IFNULL(mbol_type_code, ''), bol_freight_code = IFNULL(mbol_freight_code, ''), voyage = IFNULL(mvoyage, ''),
       master_start_number = fn_entries_num(mmaster_start_number), total_weight = fn_entries_num(mtotal_weight),
       total_packages = fn_entries_num(mtotal_packages), container_count = fn_entries_num(mcontainer_count),
@@ -190,7 +191,8 @@ BEGIN
     IF moperation = 'MODIFY' AND IFNULL(mcreated_by, 'X') <> 'X' THEN
       UPDATE data_entryheader SET used_by = LEFT(mcreated_by, 15) WHERE entry_no = mentry;
     END IF;
-    SELECT h.*, h.consignment_description AS consign_descrip, IFNULL(f.financial_description, '') AS financial_description,
+    SELECT IFNULL(h.arrival_date, CURDATE()) AS arrival_date, IFNULL(h.invoice_date, CURDATE()) AS invoice_date, IFNULL(h.departure_date, CURDATE()) AS departure_date,
+      IFNULL(h.document_date, CURDATE()) AS document_date, IFNULL(h.due_date, CURDATE()) AS due_date, h.*, h.consignment_description AS consign_descrip, IFNULL(f.financial_description, '') AS financial_description,
       IFNULL(f.subtransaction, '') AS subtransaction, IFNULL(pp.description, '') AS previous_description, IFNULL(pp.country, '') AS previous_country,
       IFNULL(lp.description, '') AS loading_description, IFNULL(lp.country, '') AS loading_country,
       (SELECT COUNT(*) FROM data_entry_items i WHERE i.entry_no = h.entry_no) AS record_count

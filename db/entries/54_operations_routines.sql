@@ -322,7 +322,8 @@ BEGIN
     SELECT code, description FROM cat_warehouses ORDER BY code;
     SELECT code, description FROM cat_countries ORDER BY code;
     SELECT code, description FROM cat_regimes ORDER BY code;
-    SELECT regime AS regime_code, regime, code AS cpc_code, code, description, cfz FROM cat_cpcs ORDER BY regime, code;
+    SELECT regime AS regime_code, regime, code AS cpc_code, code, description, cfz, default_social_fee_code, default_admin_fee_code
+      FROM cat_cpcs ORDER BY regime, code;
     SELECT code, description FROM cat_customs_procedures ORDER BY code;
     SELECT code, name, street, city, district FROM cat_suppliers ORDER BY name;
     SELECT * FROM view_cat_inventory WHERE stock_no = mstock_no OR IFNULL(mcalling_mode, '') NOT IN ('ENTRY', 'ORDER') ORDER BY item_name LIMIT 500;

@@ -81,10 +81,11 @@ Public Class EntryTests
         f.Close()
     End Sub
 
-    ' The header shows the names of its previous and loading ports (FrmMain.10.vb).
+    ' The header shows the names of its previous and loading ports, and dates FrmMain.10.vb can read though none were given.
     <Fact>
     Public Sub Header_loader_names_the_ports()
         Dim mheader = utilities.sp_data_entryheader_loader("RELOAD", new_entry(), "X", 0).Tables(0).Rows(0)
+        Assert.Equal(Today, CDate(mheader("arrival_date").ToString))
         Assert.Equal("MIAMI, UNITED STATES", mheader("previous_description") & ", " & mheader("previous_country"))
         Assert.Equal("SHANGHAI, CHINA", mheader("loading_description") & ", " & mheader("loading_country"))
     End Sub

@@ -38,4 +38,20 @@ Public Class FormsTests
         Assert.Equal("MIAMI, UNITED STATES", member(owner, "textLoadingName").Text)
         Assert.True(f.IsDisposed)
     End Sub
+
+    ' Social Fee: New - Regular leaves the read-only code blank, and Save adds the fee under the next F<n> code.
+    <Fact>
+    Public Sub New_regular_fee_is_saved_under_a_new_code()
+        Dim mdescription As String = "FEE" & (DateTime.Now.Ticks Mod 100000000).ToString
+        Dim f As New Entries.FormSocialFee With {.mcurrent_mode = "SOCIAL_FEE"}
+        f.Show()
+        member(f, "btnregular").PerformClick()
+        member(f, "textrate").EditValue = 2.5D
+        member(f, "textdescription").Text = mdescription
+        member(f, "textcoefficient").EditValue = 1D
+        member(f, "btnsave").PerformClick()
+        Dim mrows() As DataRow = CType(member(f, "GridControl1").DataSource, DataTable).Select("description = '" & mdescription & "'")
+        Assert.Matches("^F[0-9]+$", mrows(0)("fee_code").ToString)
+        f.Close()
+    End Sub
 End Class

@@ -15,9 +15,9 @@ Public Class XmlExportTests
         Dim mentry As Integer = DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", {}, {}).Rows(0).Item(0)
         DataAccessLayer.generic_dataset(1, "insert into data_entryheader (entry_no, transaction_type, importer_code, supplier_code, default_currency," &
             " frt_xch_currency, ins_xch_currency, dra_xch_currency, oth_xch_currency, invoice_number, arrival_date, invoice_date, document_date, due_date," &
-            " actual_dropoff, departure_date, fob_xch_rate, voyage, total_weight, created_by, used_by, line_count)" &
+            " actual_dropoff, departure_date, fob_xch_rate, voyage, total_weight, created_by, used_by, line_count, total_fob, freight, frt_xch_rate)" &
             " values (@e, 'ORIGINAL', 'IMP1', 'SUP1', 'USD', 'USD', 'USD', 'USD', 'USD', 'INV-77', '2024-03-01', '2024-02-20', '2024-03-02', '2024-03-30'," &
-            " '2024-03-03', '2024-02-25', 2.000000, 'V12', 120.500, 'XMLTEST', 'XMLTEST', 2);" &
+            " '2024-03-03', '2024-02-25', 2.000000, 'V12', 120.500, 'XMLTEST', 'XMLTEST', 2, 1240, 60, 2);" &
             " insert into data_entry_items (entry_no, line_number, invoice_number, stock_no, tariff_no, quantity, description, invoice_amount," &
             " currency_code, exchange_rate, gross_weight, cpc_code, id_rate, gst_rate, cif_value, vin_number, created_by," &
             " id_taxes, rrd_taxes, excise_taxes, et_taxes, gst_taxes, social_fee, admin_fee) values" &
@@ -33,6 +33,10 @@ Public Class XmlExportTests
 
         Assert.NotEqual(mentry, mcopy)
         Assert.Equal(entry_text(mentry), entry_text(mcopy))
+        ' Utilities ▾ Export to XML (Waybill Format): the waybill and both goods lines.
+        manifest_exporter.ManifestXMLExporter(mdir & "\waybills" & mentry & ".xml", mentry)
+        Dim mwaybill As New DataSet : mwaybill.ReadXml(mdir & "\waybills" & mentry & ".xml")
+        Assert.Equal({"V12", "2"}, {mwaybill.Tables("waybill").Rows(0)("voyage"), mwaybill.Tables("goods").Rows.Count.ToString})
         IO.Directory.Delete(mdir, True)
     End Sub
 End Class

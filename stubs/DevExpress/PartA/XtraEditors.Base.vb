@@ -75,6 +75,15 @@ Namespace DevExpress.XtraEditors
             Font = Control.DefaultFont ' an MDI child keeps its designed font, not the MDI parent's (which would rescale it)
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
         End Sub
+        ' CenterParent over an MDI child: centred on the owner's place on the screen and kept inside the screen
+        ' (Mono would centre on the owner's MDI-client coordinates, leaving the dialog partly off-screen).
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            If StartPosition <> FormStartPosition.CenterParent OrElse Owner Is Nothing OrElse Not Owner.IsMdiChild Then Return
+            Dim r = Owner.RectangleToScreen(Owner.ClientRectangle), w = Screen.FromControl(Owner).WorkingArea
+            StartPosition = FormStartPosition.Manual
+            Location = New Point(Math.Max(w.Left, Math.Min(r.Left + (r.Width - Width) \ 2, w.Right - Width)), Math.Max(w.Top, Math.Min(r.Top + (r.Height - Height) \ 2, w.Bottom - Height)))
+        End Sub
     End Class
 
     Public Class StyleController
