@@ -25,6 +25,18 @@ Public Class ControlTablesTests
     End Sub
 
     <Fact>
+    Public Sub Regimes_and_cpcs_save_through_their_forms()
+        Dim k As String = "R" & (DateTime.Now.Ticks Mod 10000000).ToString
+        Using f As New formregimes
+            Dim ds As DataSet = GetType(formregimes).GetMethod("manage_regimes", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {"ADDITION", k, "REGIME " & k, "", "N", "Y", "N", "Y", "ADMIN", "N"})
+            Assert.True(has(ds.Tables(0), "code = '" & k & "' and bond = 'Y' and adminfee = 'Y'"))
+        End Using
+        Using f As New FrmCPC
+            Assert.True(has(f.sp_cat_cpcs("ADDITION", k, "C1", "CPC " & k, "Y", "N", "ADMIN", "", "").Tables(0), "regime = '" & k & "' and code = 'C1' and cfz = 'Y' and bond = 'N'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_blank_code_is_refused()
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() sp_cat_declarants("ADDITION", " ", "NO CODE", "", "", "", "", "", "", "", "", "ADMIN", "", "N"))
         Assert.Contains("must not be blank", ex.Message)
