@@ -12,10 +12,14 @@ fi
 flock /tmp/build.lock dotnet build tests/Entries.Tests/Entries.Tests.vbproj -v q -nologo -clp:NoSummary
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 mkdir -p tests/out
+rm -f tests/out/results.xml
 set +e
-MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/Entries.Tests/bin/Debug/Entries.Tests.dll -noshadow -nologo -parallel none -xml tests/out/results.xml
-status=$?
+for try in 1 2; do # a second try only where Xvfb did not start and no test ran
+  MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    tests/Entries.Tests/bin/Debug/Entries.Tests.dll -noshadow -nologo -parallel none -xml tests/out/results.xml
+  status=$?
+  [ -f tests/out/results.xml ] && break
+done
 set -e
 python3 - <<'PY'
 import xml.etree.ElementTree as ET
