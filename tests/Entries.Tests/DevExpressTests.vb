@@ -45,4 +45,29 @@ Public Class DevExpressTests
             Assert.All(items, Sub(i) Assert.True(i.Enabled, i.Name))
         End Using
     End Sub
+
+    ' An entry opened as from the search grid docks its header below the auto-hide strip, whose Worksheet Items and search tabs stay at the form's top.
+    <Fact>
+    Public Sub Opening_an_entry_leaves_the_worksheet_items_and_search_tabs_in_sight()
+        Dim mentry As Integer = Entries.DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", New String() {}, New String() {}).Rows(0)(0)
+        Entries.DataAccessLayer.generic_dataset(1, "insert into data_entryheader (entry_no, transaction_type, default_currency, fob_xch_rate) values (@e, 'ORIGINAL', 'USD', 2)", {"@e"}, {mentry})
+        Using f As New Entries.FrmMain
+            f.Show()
+            f.load_selection(mentry)
+            Assert.True(f.EntryHeader.Visible)
+            Assert.InRange(f.hideContainerTop.Bottom, 1, f.EntryHeader.Top)
+        End Using
+    End Sub
+
+    ' System Modules: a Help module (a page its page list does not hold), picked and saved, keeps its page.
+    <Fact>
+    Public Sub System_modules_saves_a_help_module_with_its_page()
+        Using f As New Entries.FormModule
+            f.Show()
+            f.modulesview.FocusedRowHandle = Enumerable.Range(0, f.modulesview.RowCount).First(Function(i) f.modulesview.GetDataRow(i)("module_name") = "BTNHELP")
+            GetType(Entries.FormModule).GetMethod("modulesview_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            f.btnSave.PerformClick()
+        End Using
+        Assert.Equal("Help", Entries.DataAccessLayer.generic_dataset(1, "select page from security_modules where module_name = 'BTNHELP'", {}, {}).Tables(0).Rows(0)(0))
+    End Sub
 End Class

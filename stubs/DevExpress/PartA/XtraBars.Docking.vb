@@ -172,7 +172,13 @@ Namespace DevExpress.XtraBars.Docking
         ' Shows the panel: docked when it is not auto-hidden, else slid out from its container over the form.
         Public Shadows Sub Show()
             If mVisibility = DockVisibility.Hidden Then mVisibility = If(HostContainer Is Nothing, DockVisibility.Visible, DockVisibility.AutoHide)
-            If Parent Is Nothing AndAlso HostContainer Is Nothing AndAlso Manager?.Form IsNot Nothing Then Manager.Form.Controls.Add(Me)
+            If Parent Is Nothing AndAlso HostContainer Is Nothing AndAlso Manager?.Form IsNot Nothing Then
+                Manager.Form.Controls.Add(Me)
+                ' The auto-hide strips keep the form's edge (laid out before the panel), so their tabs stay in sight.
+                For Each mstrip In Manager.AutoHideContainers.Where(Function(c) c.Parent Is Manager.Form)
+                    Manager.Form.Controls.SetChildIndex(mstrip, Manager.Form.Controls.Count - 1)
+                Next
+            End If
             If HostContainer IsNot Nothing AndAlso mVisibility = DockVisibility.AutoHide AndAlso HostContainer.Parent IsNot Nothing Then
                 Dim mhost As Control = HostContainer.Parent
                 If Parent IsNot mhost Then MyBase.Dock = DockStyle.None : Parent = mhost

@@ -300,6 +300,15 @@ Namespace DevExpress.XtraEditors
                 EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing)
             End Set
         End Property
+        ' A value that is not in Items is kept and read back, as DevExpress keeps it (the list box cannot show it).
+        Public Overrides Property Text As String
+            Get
+                Return If(mInner IsNot Nothing AndAlso Box.SelectedIndex < 0 AndAlso Box.DropDownStyle = ComboBoxStyle.DropDownList, mProps.FormatValue(mValue, False), MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
         Protected Overrides Sub OnPropertiesChanged()
             mSync = True
             Try
