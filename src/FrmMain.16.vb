@@ -299,7 +299,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub Gridtemplates_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Gridtemplates_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Gridtemplates.DoubleClick
         Dim dr1 As DataRow
         If GridView9.RowCount = 0 Then
             Exit Sub
@@ -418,7 +418,7 @@ Partial Public Class FrmMain
     End Function
 
 
-    Private Sub btnclosecostings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnclosecostings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclosecostings.Click
         CostingPanel.HideSliding()
     End Sub
 

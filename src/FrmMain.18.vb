@@ -342,12 +342,12 @@ Partial Public Class FrmMain
         ' "UNLOCKED" marks a free entry. An entry locked by this same user opens in full edit
         ' mode; one locked by anyone else opens read-only.
         If mcurrent_user <> "UNLOCKED" And mcurrent_user <> musername Then
-            mread_only = True
             If MessageBox.Show("Entry is currently in use by User:" & mcurrent_user & ". Open in Read Mode Only?", "Entry Status", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                 ' Declining read mode stops here, after the entry number fields were already set
                 ' but before anything is loaded.
                 Exit Sub
             End If
+            mread_only = True
         End If
 
         Dim pd As New DevExpress.Utils.WaitDialogForm(gprograme_name)

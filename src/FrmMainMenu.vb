@@ -50,7 +50,7 @@ Partial Public Class FrmMain
         fform.ShowDialog()
     End Sub
 
-    Private Sub chkinventory_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkinventory_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkinventory.CheckedChanged
         ' The stock number can be typed only while the item is linked to inventory.
         If chkinventory.Checked = True Then
             textstocknumber.Properties.ReadOnly = False
@@ -160,6 +160,7 @@ Partial Public Class FrmMain
 
     Private Sub tariff_lookup()
         Dim form As New frmTariff
+        form.mmode = "ENTRY"
         form.texttariff.Text = texttariffnumber.Text
         form.ShowDialog(Me)
     End Sub

@@ -72,6 +72,7 @@ Public Class LoginForm
         mlicense = License.authorize_version()
         Me.lblApplicationStatus.Text = mlicense.lblApplicationStatus
         Me.cmdRegister.Enabled = mlicense.cmdRegister
+        Me.OK.Enabled = mlicense.cmdLogin
         Me.lblVersionType.Text = mlicense.lblVersion
         If System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed Then
             Me.labelversion.Text = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString

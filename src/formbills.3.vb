@@ -55,6 +55,7 @@ Partial Public Class FormBills
         drx = Nothing
         'Creating the bill structure (Line number, quantity, item_code, amount, comments, activity, extentedd).
         dt = New DataTable
+        ds.Tables.Clear()
         lin_column = New DataColumn("line_number", Type.GetType("System.Int32"))
         qty_Column = New DataColumn("quantity", Type.GetType("System.Int32"))
         itm_Column = New DataColumn("item_code", Type.GetType("System.String"))
@@ -199,8 +200,8 @@ Partial Public Class FormBills
             dr("extended") = CDec(textquantity.EditValue) * textcharges.EditValue
             dr("activity") = "Delete item"
             dt.Rows.Add(dr)
-            ' The line table is attached to ds only once; after that ds.Tables(0) is the same
-            ' table as dt.
+            ' The line table is attached to ds once per bill (load_billing_controls empties ds);
+            ' after that ds.Tables(0) is the same table as dt.
             If ds.Tables.Count = 0 Then
                 ds.Tables.Add(dt)
             End If

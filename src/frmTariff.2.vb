@@ -218,7 +218,7 @@ Partial Public Class frmTariff
         cbo_cat_agreements.Focus()
     End Sub
 
-    Private Sub textrrdmode_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textrrdmode_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles textrrdmode.DoubleClick
         ' The mode cycles P, D, U and back to P. Any other value is left as it is, but the label
         ' is still refreshed.
         Select Case textrrdmode.Text

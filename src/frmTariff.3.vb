@@ -213,6 +213,7 @@ Partial Public Class frmTariff
 
     Private Sub btnnewrate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnewrate.Click
         init_screen()
+        SimpleButton2_Click(sender, e)
     End Sub
     Private Sub init_screen()
         cbo_cat_agreements.EditValue = ""

@@ -172,7 +172,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub btnviewlist_Click(sender As Object, e As EventArgs)
+    Private Sub btnviewlist_Click(sender As Object, e As EventArgs) Handles btnviewlist.Click
         Dim mfrm As New FormSourceDocuments
         mfrm.ShowDialog(Me)
     End Sub

@@ -192,9 +192,9 @@ Partial Module utilities
 
     Public Function check_numeric(ByVal mcurrent_value As String) As Boolean
         Dim retValue As Boolean = False
-        ' Nothing throws on Trim, and non-numeric text makes CDbl throw. Empty or whitespace text
-        ' and negative numbers return False, while zero returns True.
-        If mcurrent_value.Trim.Length > 0 Then
+        ' Nothing throws on Trim. Empty, whitespace or non-numeric text and negative numbers return
+        ' False, while zero returns True.
+        If mcurrent_value.Trim.Length > 0 AndAlso IsNumeric(mcurrent_value) Then
             If CDbl(mcurrent_value) >= 0 Then retValue = True
         End If
         Return retValue

@@ -41,4 +41,21 @@ Public Class ControlTablesTests
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() sp_cat_declarants("ADDITION", " ", "NO CODE", "", "", "", "", "", "", "", "", "ADMIN", "", "N"))
         Assert.Contains("must not be blank", ex.Message)
     End Sub
+
+    ' Tariff: a new HS number, loaded in the tariff form, gets its first rate through New Rates and Save Rates (Active ticked).
+    <Fact>
+    Public Sub New_rates_give_a_new_hs_number_its_rate()
+        main.musergroup = "ADMINISTRATOR"
+        Dim mtariff As String = (DateTime.Now.Ticks Mod 100000000).ToString("00000000")
+        sp_cat_tariff_book("ADDITION", mtariff, "ITEM", "NEW GOODS", "KG", "N", "N", "N", "", "", "N", "", "P")
+        Using f As New frmTariff With {.mmode = "MENU"}
+            f.Show()
+            GetType(frmTariff).GetMethod("load_selected_item", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {mtariff})
+            f.btnnewrate.PerformClick()
+            f.cbo_cat_agreements.EditValue = "MFN" : f.textidrate.EditValue = 15D
+            f.Lookuprrdrate.EditValue = 0 : f.lookupexcisetax.EditValue = 0
+            f.btnsaverate.PerformClick()
+        End Using
+        Assert.True(has(sp_cat_rates("LOCATE", mtariff, "MFN", 0D, 0D, 0, 0D, "", "", "", 0, "ADMIN"), "id_rate = 15 and tax_status = 'ACTIVE'"))
+    End Sub
 End Class

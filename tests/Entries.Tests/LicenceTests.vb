@@ -28,4 +28,33 @@ Public Class LicenceTests
         Assert.Equal("Your trial has expired!", Entries.License.DisplayApplicationStatus(30, 30))
         Assert.Equal(0, Entries.License.DiffDate("", "", ""))
     End Sub
+
+    ' A trial started 31 days ago has expired: the login form's Login button is disabled. The registry values (the Enable mark the check writes included) are put back as they were.
+    <Fact>
+    Public Sub Expired_trial_disables_login()
+        Dim mopen = Function() Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey(Entries.License.kstrRegSubKeyName)
+        Dim mkey = mopen()
+        Dim msaved = mkey.GetValueNames().ToDictionary(Function(n) n, Function(n) mkey.GetValue(n))
+        Dim started As Date = Date.Today.AddDays(-31)
+        Try
+            mkey.SetValue("UserSettings", Entries.License.Encrypt(Entries.License.gPhrase, started.Day.ToString))
+            mkey.SetValue("operatingsystem", Entries.License.Encrypt(Entries.License.gPhrase, started.Month.ToString))
+            mkey.SetValue("GUID", Entries.License.Encrypt(Entries.License.gPhrase, started.Year.ToString))
+            mkey.Close()
+            Using login As New LoginForm
+                login.Show()
+                Assert.Equal("Your trial has expired!", login.lblApplicationStatus.Text)
+                Assert.False(login.OK.Enabled)
+            End Using
+        Finally
+            mkey = mopen()
+            For Each n In mkey.GetValueNames().Where(Function(x) Not msaved.ContainsKey(x))
+                mkey.DeleteValue(n)
+            Next
+            For Each v In msaved
+                mkey.SetValue(v.Key, v.Value)
+            Next
+            mkey.Close()
+        End Try
+    End Sub
 End Class

@@ -161,4 +161,27 @@ Public Class OperationsTests
         Assert.Equal("LEGACY IMPORTER LTD", sql("select name from cat_importers where code = 'L-IMP1'").Rows(0)(0))
         Assert.Equal("NOTEBOOK COMPUTER", sql("select item_name from cat_inventory where stock_no = 'L-100'").Rows(0)(0))
     End Sub
+
+    ' Client Invoices: two bills made one after the other in one window each show and save their own two lines, numbered 1 and 2.
+    <Fact>
+    Public Sub Second_bill_in_the_same_window_has_its_own_lines()
+        Dim mentries = {new_entry(), new_entry()}, t = answer_boxes(), mseen As New List(Of Object)
+        Dim f As New FormBills
+        f.Show()
+        For Each e In mentries
+            member(f, "btnnew").PerformClick()
+            CType(member(f, "mainsearchcontrolgrid").DataSource, DataTable).Select("entry_no = " & e)(0)("selected") = "Y"
+            For k = 1 To 2
+                member(f, "btncontinue").PerformClick()
+                member(f, "lookupitems").EditValue = "BRK"
+                member(f, "textcomments").Text = "BILL " & e
+                member(f, "btnsave").PerformClick()
+            Next
+            mseen.AddRange(CType(member(f, "GridControl2").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("line_number") & " " & r("comments")))
+            member(f, "btnissue").PerformClick()
+            mseen.AddRange(sql("select concat(line_number, ' ', comments) from data_bill_items where bill_no = @p0 order by line_number", member(f, "textinvoice").EditValue).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Next
+        t.Stop() : f.Close()
+        Assert.Equal(mentries.SelectMany(Function(e) {"1 BILL " & e, "2 BILL " & e, "1 BILL " & e, "2 BILL " & e}), mseen)
+    End Sub
 End Class
