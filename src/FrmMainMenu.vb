@@ -162,7 +162,8 @@ Partial Public Class FrmMain
         Dim form As New frmTariff
         form.mmode = "ENTRY"
         form.texttariff.Text = texttariffnumber.Text
-        form.ShowDialog(Me)
+        Me.AddOwnedForm(form)
+        form.ShowDialog()
     End Sub
 
 
