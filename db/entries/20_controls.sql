@@ -76,11 +76,12 @@ CREATE TABLE cat_social_extensions (record_number INT AUTO_INCREMENT PRIMARY KEY
   current_status VARCHAR(10) NOT NULL DEFAULT 'ACTIVE', date_created DATETIME NULL, code_type VARCHAR(10) NOT NULL DEFAULT 'SOCIAL');
 
 CREATE TABLE cat_tariff_chapters (chapter CHAR(2) PRIMARY KEY, description VARCHAR(200) NOT NULL DEFAULT '');
+-- The flags are as wide as entries_support's (Load from Remote Tariff copies the uploaded sheet's columns into them).
 CREATE TABLE cat_tariff_book (tariff_no VARCHAR(15) PRIMARY KEY, item VARCHAR(45) NOT NULL DEFAULT '',
-  description VARCHAR(400) NOT NULL DEFAULT '', rpt_unit VARCHAR(10) NOT NULL DEFAULT 'NONE', discontinued CHAR(1) NOT NULL DEFAULT 'N',
-  price_controlled CHAR(1) NOT NULL DEFAULT 'N', license_required CHAR(1) NOT NULL DEFAULT 'N',
+  description VARCHAR(400) NOT NULL DEFAULT '', rpt_unit VARCHAR(10) NOT NULL DEFAULT 'NONE', discontinued VARCHAR(10) NOT NULL DEFAULT 'N',
+  price_controlled VARCHAR(10) NOT NULL DEFAULT 'N', license_required VARCHAR(10) NOT NULL DEFAULT 'N',
   supplementary1 VARCHAR(10) NOT NULL DEFAULT 'NONE', supplementary2 VARCHAR(10) NOT NULL DEFAULT 'NONE',
-  vin_required CHAR(1) NOT NULL DEFAULT 'N', calculation_mode CHAR(1) NOT NULL DEFAULT 'P', rrd_type VARCHAR(10) NOT NULL DEFAULT '',
+  vin_required VARCHAR(10) NOT NULL DEFAULT 'N', calculation_mode CHAR(1) NOT NULL DEFAULT 'P', rrd_type VARCHAR(10) NOT NULL DEFAULT '',
   date_modified DATETIME NULL);
 CREATE TABLE cat_excise_rates (exciserate_id INT PRIMARY KEY, description VARCHAR(45) NOT NULL DEFAULT '',
   ex_rate DECIMAL(12,4) NOT NULL DEFAULT 0, excise_divisor INT NOT NULL DEFAULT 1, ex_symbol VARCHAR(5) NOT NULL DEFAULT '%',

@@ -33,7 +33,7 @@ CREATE OR REPLACE VIEW view_additional_charges AS
 
 CREATE OR REPLACE VIEW view_cost_sheet AS
   SELECT entry_no, stock_no, quantity, description, packages, invoice_amount, additional_charge AS addl_chg, discount, freight, insurance,
-    invoice_amount + additional_charge - discount + freight + insurance AS us_cif, exchange_rate, cif_value AS cif_local,
+    ROUND(cif_value / IF(exchange_rate = 0, 1, exchange_rate), 2) AS us_cif, exchange_rate, cif_value AS cif_local,
     duty_paid - cif_value + gst_paid AS taxes, added_cost AS local_cost, duty_paid + gst_paid + added_cost AS total_cost,
     ROUND((duty_paid + gst_paid + added_cost) / IF(quantity = 0, 1, quantity), 4) AS unit_cost, duty_paid + added_cost AS ex_gst,
     cif_value + added_cost AS duty_free
@@ -201,13 +201,15 @@ BEGIN
       FROM data_entryheader h LEFT JOIN cat_importers m ON m.code = h.importer_code LEFT JOIN cat_vessels v ON v.vessel_code = h.vessel_code
       LEFT JOIN temp_cost_sheet t ON t.entry_no = h.entry_no AND t.created_by = mcreated_by WHERE h.entry_no = e
       GROUP BY h.entry_no, m.name, h.importer_code, h.invoice_number, v.vessel_name, h.vessel_code, h.loss_rate, h.reference_number, h.arrival_date;
-    SELECT l.record_number AS entry_line_number, l.stock_no, l.description AS item_name, l.quantity, l.invoice_amount AS value_fob, l.cif_value,
-      l.id_rate, l.id_taxes, l.gst_taxes, l.et_taxes, l.rrd_taxes, l.excise_taxes, l.added_cost AS additional, IFNULL(t.amount, 0) AS loss_of_exchange,
-      l.duty_paid + l.gst_paid + l.added_cost AS shipment_cost, l.duty_paid + l.gst_paid + l.added_cost + IFNULL(t.amount, 0) AS adjusted,
+    -- named as XtraCostSheetOld reads them; its "Exch. Loss" column is exchange_rate
+    SELECT l.record_number AS entry_line_number, l.stock_no AS stock_number, l.description AS item_name, l.quantity, l.invoice_amount AS value_fob,
+      l.cif_value AS value_cif, l.id_rate, IFNULL(l.id_taxes, 0) AS id_duties, l.gst_paid AS gst_duties, IFNULL(l.et_taxes, 0) AS env_duties,
+      IFNULL(l.rrd_taxes, 0) AS rrd_duties, l.excise_taxes AS exc_duties, l.added_cost AS additional_cost, IFNULL(t.amount, 0) AS exchange_rate,
+      l.duty_paid + l.gst_paid + l.added_cost AS shipment_cost, l.duty_paid + l.gst_paid + l.added_cost + IFNULL(t.amount, 0) AS adjusted_cost,
       ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity), 4) AS unit_cost,
-      ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * (1 + IFNULL(t.wholesale_rate, 0) / 100), 2) AS suggested,
-      ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * IFNULL(t.inbond_rate, 1), 2) AS inbond,
-      l.previous_cost
+      ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * (1 + IFNULL(t.wholesale_rate, 0) / 100), 2) AS suggested_wholesale,
+      ROUND((l.duty_paid + l.added_cost + IFNULL(t.amount, 0)) / IF(l.quantity = 0, 1, l.quantity) * IFNULL(t.inbond_rate, 1), 2) AS inbond_cost,
+      l.previous_cost AS local_cost
       FROM view_cost_lines l LEFT JOIN temp_cost_sheet t ON t.entry_no = l.entry_no AND t.created_by = mcreated_by AND t.entry_line_number = l.record_number
       WHERE l.entry_no = e ORDER BY l.invoice_number, l.line_number;
     SELECT * FROM view_additional_charges WHERE entry_no = e ORDER BY fee_description;
@@ -564,12 +566,18 @@ CREATE OR REPLACE VIEW view_import_statistics AS
   FROM data_entryheader h JOIN data_entry_items i ON i.entry_no = h.entry_no LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
   GROUP BY h.entry_no, i.entry_code //
 
+-- The Performance Report (xtraPerformance, XtraSummary) prints and compares each date and interval it reads without a
+-- NULL check: a date not yet reached comes as 0001-01-01 (outside any period) and its interval as 0.
 CREATE OR REPLACE VIEW view_data_entry_performance AS
   SELECT h.entry_no, IFNULL((SELECT MIN(entry_code) FROM data_entry_items WHERE entry_no = h.entry_no), '') AS entry_code,
-    IFNULL(s.name, h.supplier_code) AS supplier, h.entry_assessed AS assessment_date, h.cargo_delivery AS date_delivered, h.entry_status, h.payment_date,
-    h.arrival_date, h.date_created, h.date_of_exit, h.declaration_date, h.cargo_delivery, h.entry_assessed, h.actual_dropoff, h.created_by,
-    DATEDIFF(h.entry_assessed, h.date_created) AS interval_approval, DATEDIFF(h.date_created, h.arrival_date) AS interval_submission,
-    DATEDIFF(h.cargo_delivery, h.date_created) AS interval_delivery
+    IFNULL(s.name, h.supplier_code) AS supplier, IFNULL(h.entry_assessed, TIMESTAMP '0001-01-01 00:00:00') AS assessment_date,
+    h.cargo_delivery AS date_delivered, h.entry_status, h.payment_date, IFNULL(h.arrival_date, TIMESTAMP '0001-01-01 00:00:00') AS arrival_date,
+    IFNULL(h.date_created, TIMESTAMP '0001-01-01 00:00:00') AS date_created, h.date_of_exit, h.declaration_date,
+    IFNULL(h.cargo_delivery, TIMESTAMP '0001-01-01 00:00:00') AS cargo_delivery, h.entry_assessed,
+    IFNULL(h.actual_dropoff, TIMESTAMP '0001-01-01 00:00:00') AS actual_dropoff, h.created_by,
+    IFNULL(h.document_date, TIMESTAMP '0001-01-01 00:00:00') AS document_date, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_process,
+    IFNULL(DATEDIFF(h.entry_assessed, h.date_created), 0) AS interval_approval, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_submission,
+    IFNULL(DATEDIFF(h.cargo_delivery, h.date_created), 0) AS interval_delivery
   FROM data_entryheader h LEFT JOIN cat_suppliers s ON s.code = h.supplier_code //
 
 CREATE OR REPLACE PROCEDURE sp_payment_statistics(moperation VARCHAR(255), mstarting_date VARCHAR(255), mending_date VARCHAR(255))
@@ -604,7 +612,8 @@ BEGIN
     SELECT h.manifest_reference AS rotation_number, IFNULL(o.description, h.customs_office) AS customs_station, h.transaction_type AS shipment_type,
       IFNULL(s.name, '') AS supplier_name, IFNULL(s.street, '') AS supplier_street, IFNULL(s.city, '') AS supplier_city, IFNULL(s.country_code, '') AS supplier_country,
       IFNULL(m.tin_number, '') AS tin_number, IFNULL(m.street, '') AS importer_street, IFNULL(m.name, '') AS importer_name, h.loading_port,
-      IFNULL(m.country_code, '') AS importer_country
+      IFNULL(m.country_code, '') AS importer_country, h.total_fob, h.default_currency, h.insurance, h.ins_xch_currency, h.freight, h.frt_xch_currency,
+      h.delivery_term
       FROM data_entryheader h LEFT JOIN cat_offices o ON o.code = h.customs_office LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
       LEFT JOIN cat_importers m ON m.code = h.importer_code WHERE h.entry_no = e;
     SELECT IFNULL(SUM(packages), 0) AS packages, IFNULL(SUM(gross_weight), 0) AS gross_weight FROM data_entry_items WHERE entry_no = e;

@@ -161,4 +161,70 @@ Public Class OperationsTests
         Assert.Equal("LEGACY IMPORTER LTD", sql("select name from cat_importers where code = 'L-IMP1'").Rows(0)(0))
         Assert.Equal("NOTEBOOK COMPUTER", sql("select item_name from cat_inventory where stock_no = 'L-100'").Rows(0)(0))
     End Sub
+
+    ' Runs a job whose windows open modal (previews, message boxes) and gives back their texts, closing each as it opens.
+    Private Shared Function modal_texts(ByVal job As Action) As String
+        Dim mtext As New Text.StringBuilder
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                   mtext.AppendLine(String.Join(vbLf, f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                   f.Close()
+                               Next
+                           End Sub
+        t.Start() : job() : t.Stop()
+        Return mtext.ToString
+    End Function
+    Private Shared Function entry_form(ByVal e As Integer) As FrmMain
+        Dim f As New FrmMain
+        f.Show()
+        GetType(FrmMain).GetField("mentryNumber", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, e)
+        Return f
+    End Function
+
+    ' Cost Sheet ▾ Print ▾ Cost Sheet (Old Format), loss rate 1.02, 20 of local cost on line 1: each line's stock number, CIF, exchange loss (2% of CIF),
+    ' additional and adjusted cost and duties, and their totals.
+    <Fact>
+    Public Sub Old_format_cost_sheet_prints_each_line_and_the_totals()
+        Dim e = new_entry()
+        sql("update data_entryheader set loss_rate = 1.02, arrival_date = curdate() where entry_no = @p0;" &
+            " update data_entry_items set stock_no = 'STK002' where entry_no = @p0 and line_number = 2;" &
+            " update data_entry_items set local_cost_item = 20 where entry_no = @p0 and line_number = 1", e)
+        Dim f = entry_form(e)
+        Dim mtext = modal_texts(Sub() GetType(FrmMain).GetMethod("bbtncost3_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing}))
+        f.Close()
+        Assert.Matches("STK001 +Laptop +100\.00 +100\.00 +2\.00 +20\.00 +144\.50 +0\.0000 +10\.00 +0\.00 +0\.00 +12\.50 +0\.00 +142\.50 ", mtext)
+        Assert.Matches("STK002 +Laptop +300\.00 +300\.00 +6\.00 +0\.00 +373\.50 +0\.0000 +30\.00 +0\.00 +0\.00 +37\.50 +0\.00 +367\.50 ", mtext)
+        Assert.Matches("\n +400\.00 +400\.00 +8\.00 +20\.00 +518\.00 +40\.00 +0\.00 +0\.00 +50\.00 +0\.00 +510\.00", mtext)
+    End Sub
+
+    ' Declaration Header ▾ CMR Note ▾ Print Note: the saved note prints with the entry's FOB, insurance, freight, their currencies and the delivery term.
+    <Fact>
+    Public Sub Cmr_note_prints_the_values_of_the_entry()
+        Dim e = new_entry()
+        sql("update data_entryheader set total_fob = 400, default_currency = 'USD', insurance = 8, ins_xch_currency = 'EUR', freight = 25," &
+            " frt_xch_currency = 'BZD', delivery_term = 'CIF' where entry_no = @p0", e)
+        utilities.sp_data_consignment_note("ADDITION", e, "ROAD CARRIER", Today, "1 ROAD", "J DRIVER", "P-100", "CT", "AGENT", "LAPTOPS", "REF1", "VOY1",
+                                           "MX", "BZ", "BZ", "PREPAID", "N", "N", "N", "OPTEST", "CARRIER AGENT")
+        Dim f As New FormConsignmentNote With {.mentry_no = e}
+        f.Show()
+        Dim mtext = modal_texts(Sub() member(f, "btnprintnote").PerformClick())
+        f.Close()
+        Assert.Matches("Invoice Value: +400\.00 +Currency: USD +Delivery Terms:\s+CIF", mtext)
+        Assert.Matches("Freight: +25\.00 +Currency: BZD", mtext)
+        Assert.Matches("Insurance: +8\.00 +Currency: EUR", mtext)
+    End Sub
+
+    ' Cost Sheet ▾ Export to POS ▾ Yes: CE_<entry>.TXT in the export folder holds each line: stock number, UPC, description, quantity,
+    ' units per pack, CIF, shipment cost (CIF, duty and GST) and unit cost.
+    <Fact>
+    Public Sub Export_to_pos_writes_the_lines_of_the_entry()
+        Dim e = new_entry()
+        main.gexport_path = IO.Path.GetTempPath().TrimEnd("/"c)
+        Dim f = entry_form(e)
+        modal_texts(Sub() handler(f, "btnPOS_Click"))
+        f.Close()
+        Assert.Equal({"STK001,,Laptop,1.000,1.000,100.00,122.50,122.5000", "STK001,,Laptop,3.000,1.000,300.00,367.50,122.5000"},
+                     IO.File.ReadAllLines(IO.Path.Combine(main.gexport_path, "CE_" & e & ".TXT")))
+    End Sub
 End Class
