@@ -183,7 +183,8 @@ BEGIN
   DECLARE x DECIMAL(18,6) DEFAULT fn_controls_num(mexchange_rate);
   CASE moperation
   WHEN 'STARTUP' THEN
-    SELECT IFNULL(NULLIF(h.loss_rate, 0), IFNULL(NULLIF((SELECT loss_of_exchange FROM cat_default_values LIMIT 1), 0), 1)) AS loss_of_exchange,
+    -- no rate of loss (0) leaves each line's loss at 0 (ADDITION)
+    SELECT IFNULL(NULLIF(h.loss_rate, 0), IFNULL((SELECT loss_of_exchange FROM cat_default_values LIMIT 1), 0)) AS loss_of_exchange,
       d.wholesale_rate, d.inbond_rate FROM data_entryheader h JOIN cat_cost_sheet_defaults d WHERE h.entry_no = e;
   WHEN 'ADDITION' THEN
     -- each line's loss of exchange: its CIF at the loss rate against the rate it was declared at
@@ -566,16 +567,17 @@ CREATE OR REPLACE VIEW view_import_statistics AS
   FROM data_entryheader h JOIN data_entry_items i ON i.entry_no = h.entry_no LEFT JOIN cat_suppliers s ON s.code = h.supplier_code
   GROUP BY h.entry_no, i.entry_code //
 
--- The Performance Report (xtraPerformance, XtraSummary) prints and compares each date and interval it reads without a
--- NULL check: a date not yet reached comes as 0001-01-01 (outside any period) and its interval as 0.
+-- The Performance Report (xtraPerformance, XtraSummary) reads each date and interval without a NULL check: a date it
+-- compares with the period and that is not reached yet comes as 0001-01-01 (outside any period), a date it only prints
+-- (received, delivered) as text, blank when there is none, and an interval not reached yet as 0.
 CREATE OR REPLACE VIEW view_data_entry_performance AS
   SELECT h.entry_no, IFNULL((SELECT MIN(entry_code) FROM data_entry_items WHERE entry_no = h.entry_no), '') AS entry_code,
     IFNULL(s.name, h.supplier_code) AS supplier, IFNULL(h.entry_assessed, TIMESTAMP '0001-01-01 00:00:00') AS assessment_date,
     h.cargo_delivery AS date_delivered, h.entry_status, h.payment_date, IFNULL(h.arrival_date, TIMESTAMP '0001-01-01 00:00:00') AS arrival_date,
     IFNULL(h.date_created, TIMESTAMP '0001-01-01 00:00:00') AS date_created, h.date_of_exit, h.declaration_date,
-    IFNULL(h.cargo_delivery, TIMESTAMP '0001-01-01 00:00:00') AS cargo_delivery, h.entry_assessed,
+    IFNULL(DATE_FORMAT(h.cargo_delivery, '%m/%d/%Y'), '') AS cargo_delivery, h.entry_assessed,
     IFNULL(h.actual_dropoff, TIMESTAMP '0001-01-01 00:00:00') AS actual_dropoff, h.created_by,
-    IFNULL(h.document_date, TIMESTAMP '0001-01-01 00:00:00') AS document_date, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_process,
+    IFNULL(DATE_FORMAT(h.document_date, '%m/%d/%Y'), '') AS document_date, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_process,
     IFNULL(DATEDIFF(h.entry_assessed, h.date_created), 0) AS interval_approval, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_submission,
     IFNULL(DATEDIFF(h.cargo_delivery, h.date_created), 0) AS interval_delivery
   FROM data_entryheader h LEFT JOIN cat_suppliers s ON s.code = h.supplier_code //

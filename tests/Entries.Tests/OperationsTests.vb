@@ -182,12 +182,13 @@ Public Class OperationsTests
         Return f
     End Function
 
-    ' Cost Sheet ▾ Print ▾ Cost Sheet (Old Format), loss rate 1.02, 20 of local cost on line 1: each line's stock number, CIF, exchange loss (2% of CIF),
-    ' additional and adjusted cost and duties, and their totals.
+    ' Cost Sheet ▾ Print ▾ Cost Sheet (Old Format), lines declared at 2 and a rate of loss of 2.04, 20 of local cost on line 1: each line's stock number,
+    ' CIF, exchange loss (2% of CIF), additional and adjusted cost and duties, and their totals.
     <Fact>
     Public Sub Old_format_cost_sheet_prints_each_line_and_the_totals()
         Dim e = new_entry()
-        sql("update data_entryheader set loss_rate = 1.02, arrival_date = curdate() where entry_no = @p0;" &
+        sql("update data_entryheader set loss_rate = 2.04, arrival_date = curdate() where entry_no = @p0;" &
+            " update data_entry_items set exchange_rate = 2 where entry_no = @p0;" &
             " update data_entry_items set stock_no = 'STK002' where entry_no = @p0 and line_number = 2;" &
             " update data_entry_items set local_cost_item = 20 where entry_no = @p0 and line_number = 1", e)
         Dim f = entry_form(e)
