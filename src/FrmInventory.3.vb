@@ -322,6 +322,7 @@ Partial Public Class FrmInventory
                                   cbo_cat_regime.EditValue, lookupsupplier.EditValue, cbo_cat_country.EditValue,
                                   textreorder.Text, textgeneralprocedure.Text,
                                   cbo_cat_category.EditValue, "", TextListPrice.EditValue, musername)
+            moperation = "MODIFY"
             If mcalling_mode = "ENTRY" Then
                 Dim morig As String = ""
                 ' When the entry form does not show the invoiced quantity, the message reminds the

@@ -19,19 +19,19 @@ Partial Public Class FrmMain
 
 #Region "UNCLASSIFIED LOOKUP ROUTINES"
 
-    Private Sub textPreviousPort_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textPreviousPort_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textPreviousPort.LostFocus
         ' Clears the mode set on focus, so it does not outlive the field.
         mmode = ""
     End Sub
 
-    Private Sub textloadingPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textloadingPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textloadingPort.GotFocus
         mmode = "LOADINGPORT"
 
     End Sub
 
 
 
-    Private Sub textloadingPort_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textloadingPort_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textloadingPort.LostFocus
         mmode = ""
     End Sub
 #End Region
@@ -169,10 +169,10 @@ Partial Public Class FrmMain
         Me.show_transactions()
 
     End Sub
-    Private Sub textfinancials_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textfinancials_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textfinancials.GotFocus
         mmode = "TRANSACTION"
     End Sub
-    Private Sub textfinancials_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textfinancials_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textfinancials.LostFocus
         mmode = ""
     End Sub
 

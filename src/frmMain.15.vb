@@ -465,7 +465,7 @@ Partial Public Class FrmMain
         mmode = ""
     End Sub
 
-    Private Sub textPreviousPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub textPreviousPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles textPreviousPort.GotFocus
         mmode = "PREVIOUSPORT"
     End Sub
 End Class

@@ -89,13 +89,13 @@ Partial Public Class FrmMain
                 Case Is = "LOADINGPORT"
 
                     Dim frm10 As New frmlocodes
-                    frm10.mloading_mode = "PREVIOUS"
+                    frm10.mloading_mode = "ORIGINAL"
                     frm10.ShowDialog(Me)
 
                 Case Is = "PREVIOUSPORT"
 
                     Dim frm10 As New frmlocodes
-                    frm10.mloading_mode = "ORIGINAL"
+                    frm10.mloading_mode = "PREVIOUS"
                     frm10.ShowDialog(Me)
 
                 Case Is = "TRANSACTION"

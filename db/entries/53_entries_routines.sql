@@ -917,7 +917,11 @@ CREATE OR REPLACE PROCEDURE sp_asycuda_selection(mentry_number VARCHAR(255), mmu
 BEGIN
   SELECT * FROM view_data_entryheader WHERE entry_no = fn_entries_num(mentry_number);
   SELECT * FROM data_entry_bodies WHERE entry_no = fn_entries_num(mentry_number) AND entry_code = fn_entries_num(mmultiple);
-  SELECT * FROM data_entry_summary WHERE entry_no = fn_entries_num(mentry_number) AND entry_code = fn_entries_num(mmultiple) ORDER BY alternate_group;
+  -- each summary line also under the names of data_entry_items that import_generic_xml reads: its group, agreement, and its first line's stock, invoice, supplier
+  SELECT s.*, s.invoice_group AS entry_group, s.agreement_code AS natl_status, i.stock_no, i.invoice_number, i.invoice_date, i.supplier_code
+    FROM data_entry_summary s LEFT JOIN data_entry_items i ON i.record_number = (SELECT MIN(l.record_number) FROM data_entry_items l
+      WHERE l.entry_no = s.entry_no AND l.entry_code = s.entry_code AND l.entry_group = s.invoice_group AND l.tariff_no = s.tariff_no)
+    WHERE s.entry_no = fn_entries_num(mentry_number) AND s.entry_code = fn_entries_num(mmultiple) ORDER BY s.alternate_group;
   SELECT * FROM data_entry_attachments WHERE entry_no = fn_entries_num(mentry_number) AND entry_code = fn_entries_num(mmultiple);
   SELECT * FROM view_entry_charges WHERE entry_no = fn_entries_num(mentry_number);
 END //
