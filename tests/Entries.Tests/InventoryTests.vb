@@ -71,4 +71,26 @@ Public Class InventoryTests
         Assert.Equal({mstock, "0101.2100", "800.00", "1000.000"}, {mline(0), mline(1), mline(2).ToString, mline(3).ToString})
         e.Close()
     End Sub
+
+    ' Product Editor: New Product saved, then saved again after its tariff is attached from the lookup: one row, with the second save's values.
+    <Fact>
+    Public Sub New_product_saved_twice_is_one_row_with_the_second_values()
+        main.musergroup = "ADMINISTRATOR"
+        Dim mstock = "IS" & (DateTime.Now.Ticks Mod 100000000).ToString
+        Dim f As New FrmInventory : f.Show()
+        click(f, "btnNew")
+        member(f, "textstocknumber").Text = mstock : member(f, "textitemname").Text = "HORSE" : member(f, "texttariff_no").Text = "0101.2100"
+        For Each mpick In {"cbo_cat_regime=IM4", "cbo_Cat_packagetype=CT", "cbo_cat_departments=GEN", "cbo_cat_category=GEN", "cbo_cat_warehouses=WH1", "cbo_cat_country=US", "lookupsupplier=SUP001"}
+            member(f, mpick.Split("="c)(0)).EditValue = mpick.Split("="c)(1)
+        Next
+        Dim mclose = boxes() : click(f, "btnSave")
+        member(f, "textitemname").Text = "LAPTOP"
+        Dim t As New frmTariff With {.mmode = "INVENTORY"}
+        f.AddOwnedForm(t) : t.Show()
+        GetType(frmTariff).GetMethod("load_selected_item", B).Invoke(t, {"8471.3000"}) : click(t, "btnattach")
+        click(f, "btnSave") : mclose.Stop()
+        Dim mrows = sql("select item_name, tariff_no from cat_inventory where stock_no = @p0", mstock)
+        Assert.Equal({"1", "LAPTOP", "8471.3000"}, {mrows.Rows.Count.ToString, mrows.Rows(0)(0), mrows.Rows(0)(1)})
+        f.Close()
+    End Sub
 End Class
