@@ -442,8 +442,9 @@ Partial Public Class FrmMain
         Dim obj As FormRegimeSearch = New FormRegimeSearch
 
         obj.mcurrent_mode = "TRANSACTION"
-        ' Passing Me as owner ties the modal dialog to this form.
-        obj.ShowDialog(Me)
+        ' Owned before the modal call, as show_regimes does, so the dialog's Owner is this form.
+        AddOwnedForm(obj)
+        obj.ShowDialog()
 
 
     End Sub

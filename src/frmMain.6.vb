@@ -90,13 +90,15 @@ Partial Public Class FrmMain
 
                     Dim frm10 As New frmlocodes
                     frm10.mloading_mode = "ORIGINAL"
-                    frm10.ShowDialog(Me)
+                    AddOwnedForm(frm10)
+                    frm10.ShowDialog()
 
                 Case Is = "PREVIOUSPORT"
 
                     Dim frm10 As New frmlocodes
                     frm10.mloading_mode = "PREVIOUS"
-                    frm10.ShowDialog(Me)
+                    AddOwnedForm(frm10)
+                    frm10.ShowDialog()
 
                 Case Is = "TRANSACTION"
 
