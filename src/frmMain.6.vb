@@ -89,14 +89,16 @@ Partial Public Class FrmMain
                 Case Is = "LOADINGPORT"
 
                     Dim frm10 As New frmlocodes
-                    frm10.mloading_mode = "PREVIOUS"
-                    frm10.ShowDialog(Me)
+                    frm10.mloading_mode = "ORIGINAL"
+                    AddOwnedForm(frm10)
+                    frm10.ShowDialog()
 
                 Case Is = "PREVIOUSPORT"
 
                     Dim frm10 As New frmlocodes
-                    frm10.mloading_mode = "ORIGINAL"
-                    frm10.ShowDialog(Me)
+                    frm10.mloading_mode = "PREVIOUS"
+                    AddOwnedForm(frm10)
+                    frm10.ShowDialog()
 
                 Case Is = "TRANSACTION"
 
