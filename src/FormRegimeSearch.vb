@@ -47,18 +47,23 @@ Public Class FormRegimeSearch
         End Select
         If mview Is Nothing OrElse mview.RowCount = 0 Then Exit Sub
         Dim currentrow As DataRow = mview.GetDataRow(mview.FocusedRowHandle)
-        Dim mowner As Object = Owner
 
         Select Case mcurrent_mode
             Case "REGIME"
-                mowner.textregime.Text = currentrow("regime").ToString()
-                mowner.textcpc.Text = currentrow("code").ToString()
+                CType(Owner, FrmMain).textregime.Text = currentrow("regime").ToString()
+                CType(Owner, FrmMain).textcpc.Text = currentrow("code").ToString()
             Case "EXEMPTION"
-                mowner.textprocedure.Text = currentrow("code").ToString()
+                CType(Owner, FrmMain).textprocedure.Text = currentrow("code").ToString()
             Case "TRANSACTION"
-                mowner.textfinancials.Text = currentrow("financial_description").ToString()
-                mowner.textsubclassification.Text = currentrow("subtransaction").ToString()
-                mowner.texttransactionid.EditValue = currentrow("financial_id")
+                If TypeOf Owner Is FrmDefaultValues Then
+                    CType(Owner, FrmDefaultValues).textfinancials.Text = currentrow("financial_description").ToString()
+                    CType(Owner, FrmDefaultValues).textsubclassification.Text = currentrow("subtransaction").ToString()
+                    CType(Owner, FrmDefaultValues).texttransactionid.EditValue = currentrow("financial_id")
+                Else
+                    CType(Owner, FrmMain).textfinancials.Text = currentrow("financial_description").ToString()
+                    CType(Owner, FrmMain).textsubclassification.Text = currentrow("subtransaction").ToString()
+                    CType(Owner, FrmMain).texttransactionid.EditValue = currentrow("financial_id")
+                End If
         End Select
         Me.Close()
     End Sub

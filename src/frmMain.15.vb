@@ -442,8 +442,9 @@ Partial Public Class FrmMain
         Dim obj As FormRegimeSearch = New FormRegimeSearch
 
         obj.mcurrent_mode = "TRANSACTION"
-        ' Passing Me as owner ties the modal dialog to this form.
-        obj.ShowDialog(Me)
+        ' Owned by this form, as show_regimes does: Mono makes the MDI parent the owner of ShowDialog(Me).
+        AddOwnedForm(obj)
+        obj.ShowDialog()
 
 
     End Sub

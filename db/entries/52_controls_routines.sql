@@ -435,8 +435,8 @@ END //
 
 CREATE OR REPLACE PROCEDURE sp_refresh_importers_suppliers()
 BEGIN
-  SELECT code, name FROM cat_suppliers WHERE inactive <> 'Y' ORDER BY name;
-  SELECT code, name FROM cat_importers WHERE inactive <> 'Y' ORDER BY name;
+  SELECT code, name, name AS description, street, city FROM cat_suppliers WHERE inactive <> 'Y' ORDER BY name;
+  SELECT code, name, name AS description, street, city, tin_number FROM cat_importers WHERE inactive <> 'Y' ORDER BY name;
 END //
 
 DELIMITER ;

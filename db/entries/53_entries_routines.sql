@@ -23,7 +23,7 @@ CREATE OR REPLACE VIEW view_entry_item_details AS
 
 CREATE OR REPLACE VIEW view_entry_searches AS
   SELECT h.entry_no, h.transaction_type, h.date_created, h.entry_status, h.reference_number, h.reference_number AS tracking,
-    IFNULL(s.name, '') AS name, IFNULL(s.name, '') AS supplier, IFNULL(m.name, '') AS importer, h.importer_code, h.supplier_code,
+    IFNULL(m.name, '') AS name, IFNULL(s.name, '') AS supplier, IFNULL(m.name, '') AS importer, h.importer_code, h.supplier_code,
     IFNULL(v.vessel_name, '') AS vessel_name, h.vessel_code, h.manifest_reference AS Manifest_reference, IFNULL(v.transport_code, '') AS Transport,
     h.created_by, IF(h.used_by = '', 'UNLOCKED', h.used_by) AS used_by, h.declaration_type, h.inventory_mode, h.grouping_mode, h.line_count AS items, 'N' AS selected
   FROM data_entryheader h LEFT JOIN cat_suppliers s ON s.code = h.supplier_code LEFT JOIN cat_importers m ON m.code = h.importer_code
@@ -186,7 +186,20 @@ BEGIN
   IF moperation = 'RECORD COUNT' THEN
     SELECT COUNT(*) AS record_count FROM data_entry_items WHERE entry_no = mentry;
   ELSEIF moperation = 'SELECTION' THEN
+    -- a part (msubentry its entry_code): T0 its body, T1 its summary lines, T2 its documents, T3 its lines, T4 its certificates, T5 its totals
     SELECT b.* FROM data_entry_bodies b WHERE b.entry_no = mentry AND b.entry_code = fn_entries_num(msubentry);
+    SELECT * FROM data_entry_summary WHERE entry_no = mentry AND entry_code = fn_entries_num(msubentry) ORDER BY invoice_group, record_number;
+    SELECT a.*, IFNULL(t.description, '') AS description, b.entry_status FROM data_entry_attachments a
+      LEFT JOIN cat_attachment_types t ON t.code = a.code LEFT JOIN data_entry_bodies b ON b.entry_no = a.entry_no AND b.entry_code = a.entry_code
+    WHERE a.entry_no = mentry AND a.entry_code = fn_entries_num(msubentry) ORDER BY a.attachment_id;
+    SELECT * FROM view_entry_item_details WHERE entry_no = mentry AND entry_code = fn_entries_num(msubentry) ORDER BY line_number;
+    SELECT c.*, IFNULL(t.name, '') AS name, c.certificate_code AS code, IFNULL(t.description, '') AS description FROM data_entry_certificates c
+      LEFT JOIN cat_certificates t ON t.code = c.certificate_code WHERE c.entry_no = mentry AND c.entry_code = fn_entries_num(msubentry) ORDER BY c.rowid;
+    SELECT COUNT(*) AS records, SUM(invoice_amount) AS invoice_amount, SUM(additional_charge) AS additional_charge, SUM(discount) AS discount,
+      SUM(freight) AS freight, SUM(cif_value) AS cif_value, SUM(gross_weight) AS gross_weight, SUM(net_weight) AS net_weight,
+      SUM(packages) AS packages, SUM(quantity) AS suppl_quantity, SUM(suppl_weight) AS suppl_weight, SUM(id_taxes) AS id_taxes,
+      SUM(gst_taxes) AS gst_taxes, SUM(et_taxes) AS et_taxes, SUM(rrd_taxes) AS rrd_taxes, SUM(excise_taxes) AS excise_taxes,
+      SUM(social_fee) AS social_fee, SUM(admin_fee) AS admin_fee FROM data_entry_items WHERE entry_no = mentry AND entry_code = fn_entries_num(msubentry);
   ELSE
     IF moperation = 'MODIFY' AND IFNULL(mcreated_by, 'X') <> 'X' THEN
       UPDATE data_entryheader SET used_by = LEFT(mcreated_by, 15) WHERE entry_no = mentry;
@@ -673,16 +686,26 @@ BEGIN
     UPDATE data_entry_items SET exchange_rate = fn_entries_num(mexchange_rate) WHERE entry_no = mentry AND currency_code = mcurrency_code;
     UPDATE data_entryheader SET modified = 'Y' WHERE entry_no = mentry;
   ELSE
-    -- COMPARE_RATES: the lines whose rates differ from the tariff's rates for their agreement.
-    SELECT i.record_number, i.line_number, i.tariff_no, i.natl_status AS agreement_code, i.id_rate, r.id_rate AS tariff_id_rate, i.gst_rate,
-      r.gst_rate AS tariff_gst_rate, i.et_rate, r.et_rate AS tariff_et_rate, i.rrdrate_id, r.rrdrate_id AS tariff_rrdrate_id,
-      i.exciserate_id, r.exciserate_id AS tariff_exciserate_id, i.rrd_mode, i.currency_code, i.exchange_rate,
-      IFNULL(c.exchange_rate, 0) AS current_exchange_rate
+    -- COMPARE_RATES: T0 the lines whose rates differ from the tariff's rates for their agreement (changed_ / cat_ the tariff's,
+    -- the line's own where the tariff has none), by group, with the flags FormErrorChecker sets; T1 the currencies.
+    SELECT i.record_number, i.entry_no, i.line_number, i.entry_group, i.stock_no, i.description, i.tariff_no, IFNULL(r.tariff_no, '') AS classified_as,
+      i.natl_status, i.natl_status AS agreement_code, i.id_rate, IFNULL(r.id_rate, i.id_rate) AS changed_id_rate, IFNULL(r.id_rate, i.id_rate) AS cat_id_rate,
+      i.et_rate, IFNULL(r.et_rate, i.et_rate) AS changed_et_rate, IFNULL(r.et_rate, i.et_rate) AS cat_et_rate,
+      i.gst_rate, IFNULL(r.gst_rate, i.gst_rate) AS changed_gst_rate, IFNULL(r.gst_rate, i.gst_rate) AS cat_gst_rate,
+      i.rrdrate_id, IFNULL(r.rrdrate_id, i.rrdrate_id) AS changed_rrd_rate, IFNULL(r.rrdrate_id, i.rrdrate_id) AS cat_rrdrate_id,
+      i.exciserate_id, IFNULL(r.exciserate_id, i.exciserate_id) AS changed_excise_rate, IFNULL(r.exciserate_id, i.exciserate_id) AS cat_excise_rate,
+      i.rrd_mode, i.rrd_mode AS rrd_base_mode, IFNULL(r.rrd_mode, i.rrd_mode) AS changed_rrd_mode, IFNULL(r.rrd_mode, i.rrd_mode) AS cat_rrd_mode,
+      i.calculation_mode, IFNULL(r.calculation_mode, i.calculation_mode) AS changed_calculation_mode, i.excise_mode AS ex_base_mode,
+      i.currency_code, i.exchange_rate, IFNULL(c.exchange_rate, 0) AS current_exchange_rate, i.package_code, i.suppl_desc, i.suppl_qty,
+      i.country_code, i.regime_code, i.cpc_code, i.procedure_code, i.preceeding_code, i.license_number, i.rpt_unit, i.vin_number, i.rrd_unit,
+      i.id_rate_exemption AS id_exemption, i.rrd_rate_exemption, i.excise_rate_exemption, i.et_rate_exemption, i.gst_rate_exemption, i.consolidator_id,
+      'N' AS invalid_exchange, 'N' AS invalid_package, 'N' AS invalid_desc, 'N' AS invalid_qty
     FROM data_entry_items i LEFT JOIN view_tax_rates r ON r.tariff_no = i.tariff_no AND r.agreement_code = i.natl_status
       LEFT JOIN cat_currencies c ON c.code = i.currency_code
     WHERE i.entry_no = mentry AND (r.tariff_no IS NULL OR i.id_rate <> r.id_rate OR i.gst_rate <> r.gst_rate OR i.et_rate <> r.et_rate
       OR i.rrdrate_id <> r.rrdrate_id OR i.exciserate_id <> r.exciserate_id OR i.exchange_rate <> IFNULL(c.exchange_rate, i.exchange_rate))
-    ORDER BY i.line_number;
+    ORDER BY i.entry_group, i.line_number;
+    SELECT code, description, exchange_rate FROM cat_currencies ORDER BY code;
   END IF;
 END //
 

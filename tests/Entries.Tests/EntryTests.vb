@@ -100,4 +100,35 @@ Public Class EntryTests
         Assert.Equal(1, CInt(member(f, "textrecordcount").EditValue))
         f.Close()
     End Sub
+
+    ' Manage Part Entries: double-clicking part 1 shows its summary lines, its document and certificate, and its totals.
+    <Fact>
+    Public Sub Part_entry_opens_with_its_summary_lines_documents_and_totals()
+        Dim mentry = new_entry()
+        summarize(mentry)
+        sql("insert into data_entry_attachments (entry_no, entry_code, code, reference) values (@e, 1, 'INV', 'INV-1');" &
+            " insert into data_entry_certificates (entry_no, entry_code, certificate_code, certificate) values (@e, 1, 'ORG', 'Origin')", mentry)
+        Dim f = entry_form(mentry)
+        GetType(FrmMain).GetMethod("build_entry_body", B).Invoke(f, {CLng(mentry)})
+        GetType(FrmMain).GetMethod("load_entry_details", B).Invoke(f, {CLng(mentry), 1L})
+        Dim msummary = CType(member(f, "GridSummaryItems").DataSource, DataTable)
+        Assert.Equal({"HORSES", "LAPTOPS"}, msummary.Rows.Cast(Of DataRow).Select(Function(r) r("description").ToString))
+        Assert.Equal("INV-1", CType(member(f, "GridControl5").DataSource, DataTable).Rows(0)("reference"))
+        Assert.Equal("Origin", CType(member(f, "GridCertificate").DataSource, DataTable).Rows(0)("certificate"))
+        Assert.Equal({2D, 110D}, {CDec(member(f, "textHLineItems").EditValue), CDec(member(f, "texthimportduty").EditValue)})
+        f.Close()
+    End Sub
+
+    ' Utilities > Error Checker: the line whose duty rate differs from the tariff's is listed with the tariff's rate to change to.
+    <Fact>
+    Public Sub Error_checker_lists_the_line_whose_rate_differs_from_the_tariff()
+        Dim mentry = new_entry()
+        sql("update data_entry_items set natl_status = 'MFN', exchange_rate = 2, id_rate = if(line_number = 1, 8, id_rate) where entry_no = @e", mentry)
+        Dim f As New FormErrorChecker With {.mentrynumber = mentry}
+        f.Show()
+        Dim mrows = CType(member(f, "GridControl1").DataSource, DataTable).Rows
+        f.Close()
+        Assert.Single(mrows)
+        Assert.Equal({1D, 8D, 5D}, {CDec(mrows(0)("line_number")), CDec(mrows(0)("id_rate")), CDec(mrows(0)("changed_id_rate"))})
+    End Sub
 End Class

@@ -54,4 +54,18 @@ Public Class FormsTests
         Assert.Matches("^F[0-9]+$", mrows(0)("fee_code").ToString)
         f.Close()
     End Sub
+
+    ' Entry header's Regime: the regime / CPC picked in FormRegimeSearch lands in the owning FrmMain's fields.
+    <Fact>
+    Public Sub Regime_pick_fills_the_entry_header()
+        Dim owner As New Entries.FrmMain
+        owner.Show()
+        Dim f As New Entries.FormRegimeSearch With {.mcurrent_mode = "REGIME", .Owner = owner}
+        member(f, "GridControl1").DataSource = member(owner, "cpcgrid").DataSource
+        f.Show()
+        handler(f, "GridView_DoubleClick")
+        Assert.Equal({"IM4", "4000"}, {member(owner, "textregime").Text, member(owner, "textcpc").Text})
+        Assert.True(f.IsDisposed)
+        owner.Close()
+    End Sub
 End Class
