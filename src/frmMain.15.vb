@@ -442,7 +442,7 @@ Partial Public Class FrmMain
         Dim obj As FormRegimeSearch = New FormRegimeSearch
 
         obj.mcurrent_mode = "TRANSACTION"
-        ' Owned before the modal call, as show_regimes does, so the dialog's Owner is this form.
+        ' Owned by this form, as show_regimes does: Mono makes the MDI parent the owner of ShowDialog(Me).
         AddOwnedForm(obj)
         obj.ShowDialog()
 
