@@ -16,11 +16,13 @@ Public Class OperationsTests
         Dim msettings As Configuration.ApplicationSettingsBase = GetType(FormAlreNoMain).Assembly.GetType("Entries.My.MySettings").GetProperty("Default").GetValue(Nothing)
         msettings("rotationConnectionString") = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/Entries.My.MySettings"), Configuration.ClientSettingsSection).Settings.Get("rotationConnectionString").Value.ValueXml.InnerText
     End Sub
-    ' Closes every modal window (message boxes, print previews) as it opens; a confirmation so closed is not "No", so the job goes on.
-    Private Shared Function answer_boxes() As Timer
+    ' Closes every modal window (message boxes, print previews) as it opens, keeping its texts in mtext where one is given;
+    ' a confirmation so closed is not "No", so the job goes on.
+    Private Shared Function answer_boxes(Optional ByVal mtext As Text.StringBuilder = Nothing) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                   mtext?.AppendLine(String.Join(vbLf, f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                    f.Close()
                                Next
                            End Sub
@@ -185,19 +187,6 @@ Public Class OperationsTests
         Assert.Equal(mentries.SelectMany(Function(e) {"1 BILL " & e, "2 BILL " & e, "1 BILL " & e, "2 BILL " & e}), mseen)
     End Sub
 
-    ' Runs a job whose windows open modal (previews, message boxes) and gives back their texts, closing each as it opens.
-    Private Shared Function modal_texts(ByVal job As Action) As String
-        Dim mtext As New Text.StringBuilder
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
-                                   mtext.AppendLine(String.Join(vbLf, f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                                   f.Close()
-                               Next
-                           End Sub
-        t.Start() : job() : t.Stop()
-        Return mtext.ToString
-    End Function
     Private Shared Function entry_form(ByVal e As Integer) As FrmMain
         Dim f As New FrmMain
         f.Show()
@@ -214,12 +203,12 @@ Public Class OperationsTests
             " update data_entry_items set exchange_rate = 2 where entry_no = @p0;" &
             " update data_entry_items set stock_no = 'STK002' where entry_no = @p0 and line_number = 2;" &
             " update data_entry_items set local_cost_item = 20 where entry_no = @p0 and line_number = 1", e)
-        Dim f = entry_form(e)
-        Dim mtext = modal_texts(Sub() GetType(FrmMain).GetMethod("bbtncost3_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing}))
-        f.Close()
-        Assert.Matches("STK001 +Laptop +100\.00 +100\.00 +2\.00 +20\.00 +144\.50 +0\.0000 +10\.00 +0\.00 +0\.00 +12\.50 +0\.00 +142\.50 ", mtext)
-        Assert.Matches("STK002 +Laptop +300\.00 +300\.00 +6\.00 +0\.00 +373\.50 +0\.0000 +30\.00 +0\.00 +0\.00 +37\.50 +0\.00 +367\.50 ", mtext)
-        Assert.Matches("\n +400\.00 +400\.00 +8\.00 +20\.00 +518\.00 +40\.00 +0\.00 +0\.00 +50\.00 +0\.00 +510\.00", mtext)
+        Dim f = entry_form(e), mtext As New Text.StringBuilder, t = answer_boxes(mtext)
+        GetType(FrmMain).GetMethod("bbtncost3_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing})
+        t.Stop() : f.Close()
+        Assert.Matches("STK001 +Laptop +100\.00 +100\.00 +2\.00 +20\.00 +144\.50 +0\.0000 +10\.00 +0\.00 +0\.00 +12\.50 +0\.00 +142\.50 ", mtext.ToString)
+        Assert.Matches("STK002 +Laptop +300\.00 +300\.00 +6\.00 +0\.00 +373\.50 +0\.0000 +30\.00 +0\.00 +0\.00 +37\.50 +0\.00 +367\.50 ", mtext.ToString)
+        Assert.Matches("\n +400\.00 +400\.00 +8\.00 +20\.00 +518\.00 +40\.00 +0\.00 +0\.00 +50\.00 +0\.00 +510\.00", mtext.ToString)
     End Sub
 
     ' Declaration Header ▾ CMR Note ▾ Print Note: the saved note prints with the entry's FOB, insurance, freight, their currencies and the delivery term.
@@ -232,11 +221,12 @@ Public Class OperationsTests
                                            "MX", "BZ", "BZ", "PREPAID", "N", "N", "N", "OPTEST", "CARRIER AGENT")
         Dim f As New FormConsignmentNote With {.mentry_no = e}
         f.Show()
-        Dim mtext = modal_texts(Sub() member(f, "btnprintnote").PerformClick())
-        f.Close()
-        Assert.Matches("Invoice Value: +400\.00 +Currency: USD +Delivery Terms:\s+CIF", mtext)
-        Assert.Matches("Freight: +25\.00 +Currency: BZD", mtext)
-        Assert.Matches("Insurance: +8\.00 +Currency: EUR", mtext)
+        Dim mtext As New Text.StringBuilder, t = answer_boxes(mtext)
+        member(f, "btnprintnote").PerformClick()
+        t.Stop() : f.Close()
+        Assert.Matches("Invoice Value: +400\.00 +Currency: USD +Delivery Terms:\s+CIF", mtext.ToString)
+        Assert.Matches("Freight: +25\.00 +Currency: BZD", mtext.ToString)
+        Assert.Matches("Insurance: +8\.00 +Currency: EUR", mtext.ToString)
     End Sub
 
     ' Cost Sheet ▾ Export to POS ▾ Yes: CE_<entry>.TXT in the export folder holds each line: stock number, UPC, description, quantity,
@@ -245,9 +235,9 @@ Public Class OperationsTests
     Public Sub Export_to_pos_writes_the_lines_of_the_entry()
         Dim e = new_entry()
         main.gexport_path = IO.Path.GetTempPath().TrimEnd("/"c)
-        Dim f = entry_form(e)
-        modal_texts(Sub() handler(f, "btnPOS_Click"))
-        f.Close()
+        Dim f = entry_form(e), t = answer_boxes()
+        handler(f, "btnPOS_Click")
+        t.Stop() : f.Close()
         Assert.Equal({"STK001,,Laptop,1.000,1.000,100.00,122.50,122.5000", "STK001,,Laptop,3.000,1.000,300.00,367.50,122.5000"},
                      IO.File.ReadAllLines(IO.Path.Combine(main.gexport_path, "CE_" & e & ".TXT")))
     End Sub
