@@ -115,7 +115,7 @@ INSERT INTO cat_departments VALUES ('GEN','GENERAL'),('HW','HARDWARE');
 INSERT INTO cat_banks VALUES ('BNK','NATIONAL BANK');
 INSERT INTO cat_bank_branches (bank_code, branch_code, branchID, branch_name, address1, address2)
   VALUES ('BNK','01','BNK-01','MAIN BRANCH','1 MAIN STREET','CITY');
-INSERT INTO cat_currencies (code, description, exchange_rate) VALUES ('BZD','BELIZE DOLLAR',1),('USD','US DOLLAR',2),('EUR','EURO',2.2);
+INSERT INTO cat_currencies (code, description, exchange_rate) VALUES ('BZD','BELIZE DOLLAR',1),('USD','US DOLLAR',2.0175),('EUR','EURO',2.2);
 INSERT INTO cat_payment_terms VALUES ('CASH','CASH'),('CHQ','CHEQUE'),('CRD','CREDIT');
 INSERT INTO cat_delivery_terms VALUES ('FOB','FREE ON BOARD'),('CIF','COST INSURANCE FREIGHT'),('EXW','EX WORKS');
 INSERT INTO cat_warehouses VALUES ('WH1','MAIN WAREHOUSE','PORT'),('WH2','BONDED WAREHOUSE','AIRPORT');

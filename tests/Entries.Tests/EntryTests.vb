@@ -123,7 +123,7 @@ Public Class EntryTests
     <Fact>
     Public Sub Error_checker_lists_the_line_whose_rate_differs_from_the_tariff()
         Dim mentry = new_entry()
-        sql("update data_entry_items set natl_status = 'MFN', exchange_rate = 2, id_rate = if(line_number = 1, 8, id_rate) where entry_no = @e", mentry)
+        sql("update data_entry_items set natl_status = 'MFN', exchange_rate = 2.0175, id_rate = if(line_number = 1, 8, id_rate) where entry_no = @e", mentry)
         Dim f As New FormErrorChecker With {.mentrynumber = mentry}
         f.Show()
         Dim mrows = CType(member(f, "GridControl1").DataSource, DataTable).Rows

@@ -42,9 +42,11 @@ Public Class OperationsTests
     End Function
 
     ' Cost Sheet (Add Costs for the entry): 80 spread by CIF gives 20 and 60; the cost sheet adds them to each line's CIF, duties and GST.
+    ' Lines in US dollars at the catalogue's rate: each line's US CIF is its CIF / 2.0175, as on the worksheet.
     <Fact>
     Public Sub Entry_cost_is_spread_over_the_lines_by_cif()
         Dim e = new_entry(), t = answer_boxes()
+        sql("update data_entry_items set currency_code = 'USD', exchange_rate = @p1 where entry_no = @p0", e, utilities.get_exchange_rate("USD"))
         Dim f As New FormEntryCostings
         f.textentrynumber.EditValue = e : f.textdocument.EditValue = e : f.textscope.EditValue = "ENTRY"
         f.Show()
@@ -53,7 +55,9 @@ Public Class OperationsTests
         member(f, "textcost").EditValue = 80D
         member(f, "btnsavecostings").PerformClick()
         t.Stop() : f.Close()
-        Assert.Equal({142.5D, 427.5D}, sql("select total_cost from view_cost_sheet where entry_no = @p0 order by cif_local", e).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+        Dim mrows = sql("select total_cost, us_cif from view_cost_sheet where entry_no = @p0 order by cif_local", e).Rows.Cast(Of DataRow)
+        Assert.Equal({142.5D, 427.5D}, mrows.Select(Function(r) CDec(r(0))))
+        Assert.Equal({Math.Round(100D / 2.0175D, 2), Math.Round(300D / 2.0175D, 2)}, mrows.Select(Function(r) CDec(r(1))))
     End Sub
 
     ' Statistics by payment date: the entry's taxes summed (10 + 12.50 + 30 + 37.50).
