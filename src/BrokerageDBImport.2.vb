@@ -12,6 +12,7 @@ Partial Public Class BrokerageDBImport
 
    Private Sub open_connection()
       Try
+         If myconnection IsNot Nothing Then myconnection.Close()
          mconnectionstring = "Data Source=" + Me.textserveraddress.Text + ";Database=" + Me.textdatabase.Text + ";User ID=" + Me.textusername.Text + ";Password=" + Me.textpassword.Text + ";"
          myconnection = New MySqlConnection(mconnectionstring)
          myconnection.Open()
@@ -89,7 +90,7 @@ Partial Public Class BrokerageDBImport
             mcolumn = "SELECT  * FROM cat_inventory where stock_no = '" + MySqlHelper.EscapeString(mrecord.Item("stock_no").ToString) + "'"
             If utilities.select_records(mcolumn, mconnection).Tables(0).Rows.Count = 0 Then
                With mrecord
-                  mtariff_no = .Item("tariff_no")
+                  mtariff_no = .Item("tariff_no").ToString
                   mcolumn = "SELECT  tariff_no FROM cat_tariff_book where tariff_no = '" + MySqlHelper.EscapeString(If(mtariff_no, "")) + "'"
                   ' A tariff number not found in cat_tariff_book is replaced by the default
                   ' "0000.0000" so the item can still be added.
@@ -108,6 +109,7 @@ Partial Public Class BrokerageDBImport
          mconnection.Close()
          MessageBox.Show(insertcount & " records have been imported into the users table.", "Security: Users Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
       Catch
+         mconnection.Close()
          MessageBox.Show(Err.Description, "Errors Encountered", MessageBoxButtons.OK, MessageBoxIcon.Information)
       End Try
 EndProcedure:
