@@ -60,7 +60,12 @@ Partial Public Class BrokerageDBImport
         entrysqlconn = New MySqlConnection(get_connection_string())
         entrysqlconn.Open()
 
-        Dim entryset As DataSet = select_records(fldvalues, entrysqlconn)
+        Dim entryset As DataSet = Nothing
+        Try
+            entryset = select_records(fldvalues, entrysqlconn)
+        Finally
+            entrysqlconn.Close()
+        End Try
         Dim rowquery As String = ""
 
 
@@ -130,6 +135,10 @@ Partial Public Class BrokerageDBImport
                             poper = IIf(IsDBNull(.Item("vtyp")), "", .Item("vtyp"))
                             phsnum = IIf(IsDBNull(.Item("eng_size")), "", .Item("eng_size"))
                         End With
+                    Else
+                        vin = "" : vinclass = "" : ftyp = "" : engsize = ""
+                        pdistance = 0 : pgrosswgt = 0 : dvwe = "" : pfrom = ""
+                        ppassengers = 0 : pto = "" : rem_desc = "" : poper = "" : phsnum = ""
                     End If
 
                     ' Arguments are positional and must follow the parameter order of
