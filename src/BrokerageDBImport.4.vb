@@ -74,6 +74,7 @@ Partial Public Class BrokerageDBImport
             MessageBox.Show(counter & " records have been imported into the users table.", "Security: Users Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(Err.Description, "Errors Encountered", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -142,6 +143,7 @@ Partial Public Class BrokerageDBImport
             MessageBox.Show(counter & " records have been imported into the users table.", "Security: Users Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(Err.Description, "Errors Encountered", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -188,6 +190,7 @@ Partial Public Class BrokerageDBImport
             MessageBox.Show(counter & " records have been imported into the Warehouse table.", "Security: Users Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(Err.Description, "Errors Encountered", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
