@@ -85,21 +85,21 @@ Partial Public Class BrokerageDBImport
                     mdoc_number = .Item("doc")
                     ' Only an entry_type of exactly "B" becomes "FROM BOND". Every other value,
                     ' including blank, becomes "ORIGINAL".
-                    If .Item("entry_type") = "B" Then mentry_type = "FROM BOND" Else mentry_type = "ORIGINAL"
-                    If .Item("declaration_type") = "" Or IsDBNull(.Item("declaration_type")) Then mdeclaration_type = "IM4" _
+                    If Not IsDBNull(.Item("entry_type")) AndAlso .Item("entry_type") = "B" Then mentry_type = "FROM BOND" Else mentry_type = "ORIGINAL"
+                    If IsDBNull(.Item("declaration_type")) OrElse .Item("declaration_type") = "" Then mdeclaration_type = "IM4" _
                         Else mdeclaration_type = .Item("declaration_type")
-                    If .Item("transaction_master") = "" Or IsDBNull(.Item("transaction_master")) Then mtransaction_master = 1 _
+                    If IsDBNull(.Item("transaction_master")) OrElse .Item("transaction_master") = "" Then mtransaction_master = 1 _
                         Else mtransaction_master = Val(.Item("transaction_master"))
 
                     ' The port code is the country prefix joined to last_port. For example,
                     ' originate "US" with last_port "MIA" gives "USMIA". A null originate falls
                     ' back to "US", and a blank last_port uses "USMIA" as a whole.
-                    If .Item("last_port") = "" Or IsDBNull(.Item("last_port")) Then mlast_port = "USMIA" _
+                    If IsDBNull(.Item("last_port")) OrElse .Item("last_port") = "" Then mlast_port = "USMIA" _
                         Else mlast_port = IIf(IsDBNull(.Item("originate")), "US", .Item("originate")) & .Item("last_port")
 
                     ' The account is the trimmed bank_code, then "-", then bank_branch untrimmed.
                     ' For example, "12345 " with branch "ALB" gives "12345-ALB".
-                    If .Item("bank_code") = "" Or IsDBNull(.Item("bank_code")) Then mbank_account = "76003750111-ALB" Else _
+                    If IsDBNull(.Item("bank_code")) OrElse .Item("bank_code") = "" Then mbank_account = "76003750111-ALB" Else _
                         mbank_account = Trim(.Item("bank_code")) + "-" + .Item("bank_branch")
 
                     ' Mid keeps at most the first 10 characters of the vessel name. Shorter names
@@ -127,6 +127,7 @@ Partial Public Class BrokerageDBImport
             cnDB.Close()
             MessageBox.Show(" records have been imported into the header table.", "Imported Datafile", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch
+            cnDB.Close()
             MessageBox.Show(Err.Description, "Errors Encountered", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -354,6 +355,7 @@ Partial Public Class BrokerageDBImport
             ' progress through the ledger.
             wait.SetCaption(mbonding_number)
         Next
+        cnDB.Close()
         wait.Close()
         MessageBox.Show("Done", "Replace Bonding numbers")
     End Sub
