@@ -23,6 +23,7 @@ Partial Public Class BrokerageDBImport
         ' This local connection hides the form-level myconnection, which stays untouched here.
         Dim myconnection As New MySqlConnection(get_connection_string)
         myconnection.Open()
+        Try
         select_command.Connection = myconnection
         ' Only the rows the grid view currently holds are written, one UPDATE each.
         For x As Integer = 0 To GridView1.RowCount - 1
@@ -52,7 +53,9 @@ Partial Public Class BrokerageDBImport
             select_command.Parameters.Add("@ratio", MySqlDbType.Double, 18, 5).Value = ratio
             select_command.ExecuteNonQuery()
         Next
-        myconnection.Close()
+        Finally
+            myconnection.Close()
+        End Try
     End Sub
 
     Private Sub btnentrydates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnentrydates.Click
@@ -71,7 +74,7 @@ Partial Public Class BrokerageDBImport
         mcommand += " ifnull(e.delivery_date, approval_date) as delivery_date, ifnull(d.date_submitted, approval_date) as date_submitted, d.date_in"
         ' Comma joins act as inner joins, so only entries present in log_ent, entries and datafile
         ' all at once are listed or updated. Missing payment, delivery and submission dates fall
-        ' back to the approval date; date_in has no fallback.
+        ' back to the approval date; date_in does so only in the upload below.
         mcommand += " from log_ent l, entries e, datafile d where l.entry_no = e.entry_no and l.entry_no = d.entry_no;"
         If current_mode = "DISPLAY" Then
             GridControl1.DataSource = select_records(mcommand, myconnection).Tables(0)
@@ -85,6 +88,7 @@ Partial Public Class BrokerageDBImport
             mentry_no = 0
             Dim update_connection As New MySqlConnection(get_connection_string)
             update_connection.Open()
+            Try
             ' The upload runs the query again instead of reading the grid, so edits or filters in
             ' the grid do not change which dates are written.
             For Each dr As DataRow In select_records(mcommand, myconnection).Tables(0).Rows
@@ -97,7 +101,7 @@ Partial Public Class BrokerageDBImport
                     payment_date = .Item("payment_date")
                     delivery_date = .Item("delivery_date")
                     date_submitted = .Item("date_submitted")
-                    arrival_date = .Item("date_in")
+                    arrival_date = IIf(IsDBNull(.Item("date_in")), date_assessed, .Item("date_in"))
                 End With
                 ' This names its target schema, while import_charges writes to data_entryheader in
                 ' whatever database its connection opens by default.
@@ -118,7 +122,9 @@ Partial Public Class BrokerageDBImport
                 ' An entry_no with no header row updates nothing and raises no error.
                 myCommand.ExecuteNonQuery()
             Next
-            update_connection.Close()
+            Finally
+                update_connection.Close()
+            End Try
         End If
     End Sub
 
