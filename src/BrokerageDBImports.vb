@@ -35,8 +35,7 @@ Partial Public Class BrokerageDBImport
         Dim dest_code As String = ""
         Dim status As String = "CLOSED"
         Dim cust_status As String = "APPROVED"
-        ' A null date keeps whatever this variable already holds: 1/1/1900 for the first row,
-        ' otherwise the last non-null date read.
+        ' A null date is stored as 1/1/1900.
         Dim approval_date = #1/1/1900#
         Dim payment_date = #1/1/1900#
         Dim delivery_date = #1/1/1900#
@@ -48,6 +47,7 @@ Partial Public Class BrokerageDBImport
         Dim myconnectionnew As New MySqlConnection(utilities.get_connection_string)
         myconnectionnew.Open()
         datafile = utilities.select_records(strsql, myconnection)
+        myconnectionnew.Close()
         Dim statements = ""
         For Each datafilerow As DataRow In datafile.Tables(0).Rows
             With datafilerow
@@ -75,9 +75,9 @@ Partial Public Class BrokerageDBImport
                     ' An entry with no cust_id is recorded as PENDING, with an empty customer id.
                     cust_status = IIf(IsDBNull(.Item("cust_id")), "PENDING", "APPROVED")
                     status = "CLOSED"
-                    approval_date = IIf(IsDBNull(.Item("approval_date")), approval_date, .Item("approval_date"))
-                    payment_date = IIf(IsDBNull(.Item("payment_date")), payment_date, .Item("payment_date"))
-                    delivery_date = IIf(IsDBNull(.Item("delivery_date")), delivery_date, .Item("delivery_date"))
+                    approval_date = IIf(IsDBNull(.Item("approval_date")), #1/1/1900#, .Item("approval_date"))
+                    payment_date = IIf(IsDBNull(.Item("payment_date")), #1/1/1900#, .Item("payment_date"))
+                    delivery_date = IIf(IsDBNull(.Item("delivery_date")), #1/1/1900#, .Item("delivery_date"))
 
                     ' Arguments are positional. Both creation dates are today, and the marks text
                     ' is always "Without Marks".
