@@ -38,10 +38,13 @@ Public Class DataAccessLayer
         msearch_string = "sp_entry_controls"
         load_control_files = New DataSet
         mconnection.Open()
+        Try
         dataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(msearch_string, mconnection)
         dataAdapter.SelectCommand.CommandType = CommandType.StoredProcedure
         dataAdapter.Fill(load_control_files)
-        mconnection.Close()
+        Finally
+            mconnection.Close()
+        End Try
     End Function
     Public Shared Function GetDataTable(ByVal sql As String, ByVal parameterNames As String() _
                                            , ByVal parameterVals As String()) As DataTable
@@ -167,6 +170,7 @@ Public Class DataAccessLayer
         Dim mdataset As New DataSet
 
         mconnection.Open()
+        Try
         dataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(msearch_string, mconnection)
         dataAdapter.SelectCommand.CommandType = CommandType.Text
         ' Each parameter is added only when its flag is set. The caller's SQL must use exactly
@@ -185,7 +189,9 @@ Public Class DataAccessLayer
         End If
 
         dataAdapter.Fill(mdataset)
-        mconnection.Close()
+        Finally
+            mconnection.Close()
+        End Try
 
         ' Only the first result set is returned.
         stock_search = mdataset.Tables(0)
@@ -267,7 +273,7 @@ Public Class DataAccessLayer
                 tax_array(dr("duty_type")).mcalculated_tax = 0
                 tax_array(dr("duty_type")).mrrd_mode = dr("rrd_mode") & ""
                 tax_array(dr("duty_type")).mfull_duties = dr("full_taxes")
-                tax_array(dr("duty_type")).mrrd_units = dr("rrd_units") & ""
+                tax_array(dr("duty_type")).mrrd_units = If(IsDBNull(dr("rrd_units")), 0D, dr("rrd_units"))
                 tax_array(dr("duty_type")).mentry_code = dr("entry_code") & ""
             Next
             ' Net duty is full duty less the exemption percentage, rounded to two places. For
