@@ -97,6 +97,7 @@ Partial Public Class FormAlreNoMain
         fconsingee.Text = "Control Files:IMPORTERS"
         ' Opened as a modal dialog, not an MDI child, so no open-form check is made.
         fconsingee.ShowDialog(Me)
+        fconsingee.Dispose()
 
 
     End Sub
@@ -247,6 +248,7 @@ Partial Public Class FormAlreNoMain
         ' Vehicle types open modally, unlike the country and package code screens, which open as
         ' MDI children.
         fcontrol.ShowDialog(Me)
+        fcontrol.Dispose()
     End Sub
 
     Private Sub barmenuxml_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barmenuxml.ItemClick
@@ -501,6 +503,7 @@ Partial Public Class FormAlreNoMain
                 Dim fusers As New formUsers
 
                 fusers.ShowDialog()
+                fusers.Dispose()
 
         End Select
     End Sub
@@ -510,6 +513,7 @@ Partial Public Class FormAlreNoMain
         Dim fbrokerimport As New BrokerageDBImport
 
         fbrokerimport.ShowDialog()
+        fbrokerimport.Dispose()
 
     End Sub
 End Class
