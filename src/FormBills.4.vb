@@ -125,6 +125,8 @@ Partial Public Class FormBills
             Me.AddOwnedForm(frm_previouscost)
             frm_previouscost.mcounter = GridView3.RowCount
             frm_previouscost.ShowDialog()
+            Me.RemoveOwnedForm(frm_previouscost)
+            frm_previouscost.Dispose()
         Catch
             merror_message = Err.Description & "Error occurred while Adding Cost Sheet Items (Customer Invoicing Manager).  Process attempted by :" & musername & "/" & gdb_customer & "."
             Call alreno_email(gsupport_email, "Ce Errors - " & gdb_name, merror_message, "")
