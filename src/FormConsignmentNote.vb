@@ -170,6 +170,10 @@ Public Class FormConsignmentNote
         ' Once saved, the initials cannot be edited again on this form, and the note fields become
         ' editable.
         btninitials.Enabled = False
+        If moperation = "ADDITION" Then
+            textreference.Text = textinitials.Text & Year(marrival_date) & mentry_no
+            textvoyagenumber.EditValue = mcountry_origin & textinitials.Text & macronym & Year(marrival_date) & mentry_no
+        End If
         tickerpanel.Enabled = False
         datapanel.Enabled = True
         btnsave.Enabled = True
