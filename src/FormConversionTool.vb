@@ -46,6 +46,7 @@ Public Class FormConversionTool
             End If
             If mcaller = "ADMIN" Then
                 meditmode = "EDIT"
+                mmessage = "Change formula ?"
                 ' MODIFY later uses this as the record to update.
                 mselectedrecord = row("record_number")
                 Me.TextEdit1.EditValue = row("description")
@@ -66,6 +67,11 @@ Public Class FormConversionTool
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         If MessageBox.Show("Do you want to " & mmessage, "Continue ?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+            Return
+        End If
+
+        If String.IsNullOrEmpty(Convert.ToString(Me.TextEdit2.EditValue)) OrElse String.IsNullOrEmpty(Convert.ToString(Me.TextEdit3.EditValue)) Then
+            MessageBox.Show("Please enter the multiplier and divide by values.", "Missing value")
             Return
         End If
 
