@@ -97,9 +97,10 @@ Public Class FormDeclarants
     End Sub
 
     Private Sub btnacquire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnacquire.Click
-        Dim mtab As New FormSignature
-        mtab.mlogin_name = textcode.EditValue
-        mtab.ShowDialog(Me)
+        Using mtab As New FormSignature
+            mtab.mlogin_name = textcode.EditValue
+            mtab.ShowDialog(Me)
+        End Using
     End Sub
 
 End Class
