@@ -139,8 +139,8 @@ Public Class FormEntryCostings
             For i = 0 To GridView2.RowCount - 1
                 myrow = GridView2.GetDataRow(i)
                 If myrow.Item("selected") = "Y" Then
-                    mcif_value = myrow.Item("cif_value")
-                    mgross_weight = myrow.Item("gross_weight")
+                    mcif_value += myrow.Item("cif_value")
+                    mgross_weight += myrow.Item("gross_weight")
                 End If
             Next
         Else
@@ -151,9 +151,8 @@ Public Class FormEntryCostings
         'if we have a cif value assigned then go ahead 
         mtempcif_value = 0
         mline_amount = 0
-        ' In LINE scope the first loop leaves the values of the last selected row, so the ratio
-        ' posted with the header at 1279 comes from that row. The per-line ratio is worked out
-        ' again at 1309 from the summed selection.
+        ' In LINE scope the first loop sums the selected rows, so the ratio posted with the
+        ' header matches the per-line ratio worked out again from the summed selection.
         mcost_ratio = calculate_costing_ratio(textscope.EditValue, lookupcalculationmode.EditValue, mcif_value, mgross_weight, textcost.EditValue)
         'capture the grouping id for posting the items
         mrecord_number = issue_batch_number()
@@ -308,8 +307,8 @@ Public Class FormEntryCostings
             .ValueMember = "fee_code"
         End With
         ' The first fee and the first calculation mode become the defaults. Setting the fee raises
-        ' lookupexpensetype_EditValueChanged before mthird_schedule_rate is loaded at the end of
-        ' this method.
+        ' lookupexpensetype_EditValueChanged, so mthird_schedule_rate is loaded before it.
+        mthird_schedule_rate = mdataset.Tables(9).Rows(0).Item("third_schedule")
         lookupexpensetype.EditValue = mdataset.Tables(0).Rows(0).Item("fee_code")
         lookupcalculationmode.EditValue = mdataset.Tables(1).Rows(0).Item("calculation_code")
         'this line populates the free break down line of the document 
@@ -370,6 +369,7 @@ Public Class FormEntryCostings
         ' Constraint checking is switched off so that child rows without a matching parent cannot
         ' raise an error on this dataset.
         mydata.EnforceConstraints = False
+        mydata.Relations.Add("breakdown", mparent, mchild)
 
     End Sub
     Private Sub GridControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
