@@ -13,6 +13,7 @@ Public Class FormErrorChecker
 
         Dim wait As DevExpress.Utils.WaitDialogForm = New DevExpress.Utils.WaitDialogForm(main.gprograme_name)
         wait.SetCaption("Locating Errors . . .")
+        Try
         Dim mentry_group As Integer = 0
         Dim mtemp_exchange_rate As Decimal = 0
         Dim mtemp_package_code As String = ""
@@ -79,6 +80,10 @@ Public Class FormErrorChecker
 
         Me.GridColumn2.GroupIndex = 0
         GridView1.ExpandAllGroups()
+        Catch
+            wait.Close()
+            Throw
+        End Try
     End Sub
     Private Sub btnchange_Click(sender As System.Object, e As System.EventArgs) Handles btnchange.Click
         Dim mtable As DataSet = CType(utilities.sp_entry_verify_rates("COMPARE_RATES", mentrynumber, 0, 0, 0, 0, 0, 0, "", "", "", 0), DataSet)
@@ -112,7 +117,7 @@ Public Class FormErrorChecker
 
         Dim mcurrency_row As DataRowView = CType(Me.lookupcurrencies.Properties.GetDataSourceRowByKeyValue(Me.lookupcurrencies.EditValue), DataRowView)
         ' With no matching currency, Update Rate stays disabled.
-        If mcurrency_row Is Nothing Then Exit Sub
+        If mcurrency_row Is Nothing Then btnupdaterate.Enabled = False : Exit Sub
         Me.textexchangerate.Text = mcurrency_row.Item("exchange_rate")
         btnupdaterate.Enabled = True
 
@@ -126,6 +131,8 @@ Public Class FormErrorChecker
             utilities.sp_entry_verify_rates("UPDATE_EXCHANGE", mentrynumber, mrecord_number, 0, 0, 0, 0, 0, "", "", Me.lookupcurrencies.EditValue, Me.textexchangerate.EditValue)
             ' Only the exchange rate on the shown row changes, and the flags are recomputed only
             ' on the next reload.
+            Dim mshown_rows() As DataRow = CType(Me.GridControl1.DataSource, DataTable).Select("record_number = " & mrecord_number)
+            If mshown_rows.Length > 0 Then selected_row = mshown_rows(0)
             With selected_row
                 .Item("exchange_rate") = Me.textexchangerate.EditValue
 
