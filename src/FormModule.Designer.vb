@@ -327,7 +327,7 @@ Partial Class FormModule
         '
         'btnexit
         '
-        Me.btnexit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnexit.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnexit.ImageIndex = 11
         Me.btnexit.ImageList = Me.ImageList1
         Me.btnexit.Location = New System.Drawing.Point(965, 588)
@@ -340,6 +340,7 @@ Partial Class FormModule
         'btnPrintListing
         '
         Me.btnPrintListing.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrintListing.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnPrintListing.Appearance.Options.UseFont = True
         Me.btnPrintListing.ImageIndex = 16
         Me.btnPrintListing.ImageList = Me.ImageList1
