@@ -22,6 +22,7 @@ Public Class FormModule
         Dim MySQLDa As New MySqlDataAdapter()
         Dim MySQLDs As New DataSet()
 
+        Try
         MySQLConn.Open()
         MySQLCmd.Connection = MySQLConn
         ' The view groups on the page column, so this order shows up within each page group.
@@ -34,7 +35,10 @@ Public Class FormModule
 
         ' Only the first result set, the module list, is bound to the grid.
         GridControl4.DataSource = MySQLDs.Tables(0)
-        MySQLConn.Close()
+        Finally
+            MySQLConn.Close()
+            MySQLConn.Dispose()
+        End Try
     End Sub
 
     Private Sub BtnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnew.Click
@@ -105,13 +109,13 @@ Public Class FormModule
             Return
         End If
 
-        moperation = "MODIFY"
         Dim row As DataRow
         row = modulesview.GetDataRow(modulesview.FocusedRowHandle)
         ' Clicking a group header focuses a group row, which has no data row behind it.
         If row Is Nothing Then
             Return
         End If
+        moperation = "MODIFY"
 
         btnSave.Enabled = True
         textmoduleid.Text = row("module_name").ToString
