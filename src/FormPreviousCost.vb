@@ -31,7 +31,9 @@ Public Class FormPreviousCost
         '
         '   Refresh grid.
         '
-        CType(Me.Owner, FormBills).GridControl2.DataSource = CType(Me.Owner, FormBills).ds.Tables(0)
+        If CType(Me.Owner, FormBills).ds.Tables.Count > 0 Then
+            CType(Me.Owner, FormBills).GridControl2.DataSource = CType(Me.Owner, FormBills).ds.Tables(0)
+        End If
         CType(Me.Owner, FormBills).btnissue.Enabled = True
         Me.Close()
     End Sub

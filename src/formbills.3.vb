@@ -265,7 +265,9 @@ Partial Public Class FormBills
                 dt.Rows.Add(dr)
             End If
         Next
-        GridControl2.DataSource = ds.Tables(0)
+        If ds.Tables.Count > 0 Then
+            GridControl2.DataSource = ds.Tables(0)
+        End If
     End Sub
     Private Sub btnissue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnissue.Click
         Dim mbill As Integer
