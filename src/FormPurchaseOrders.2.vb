@@ -47,6 +47,7 @@ Partial Public Class FormPurchaseOrders
                     ' returned is used.
                     ds = sp_cat_tariff_book("RATES", mtariff_code, "", cboagreement.EditValue, "", "", "", "", "", _
                                              "", "", "", "")
+                    If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then Continue For
                     ' Currency, exchange rate, country, supplier and order number come from the
                     ' form, so every item added in this call shares them.
                     update_entry_items("ADDITION", "", mstock_code, mtariff_code, mvqty, GridView1.GetRowCellValue(i, "description"), _

@@ -409,7 +409,8 @@ msystem_message, "Posting of Entries", MessageBoxButtons.OK, MessageBoxIcon.Info
 
 
         Dim mrowx As DataRow
-        ' Only the first matching tariff row is used. An empty result makes Rows(0) throw.
+        ' Only the first matching tariff row is used; with none, the rates are left as they are.
+        If mdata_set.Tables(0).Rows.Count = 0 Then Exit Sub
         mrowx = mdata_set.Tables(0).Rows(0)
         mtariff_no = mrowx("tariff_no").ToString
         mdescription = mrowx("description").ToString
