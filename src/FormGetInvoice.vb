@@ -18,6 +18,6 @@ Public Class FormGetInvoice
         ' fails on the next call.
         lfrm = CType(Me.Owner, FormPurchaseOrders)
         lfrm.attach_items_to_entry(textinvoicenumber.Text, gdefault_regime, gdefault_cpc, gdefault_procedure, "")
-        Me.Close()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

@@ -177,8 +177,7 @@ Partial Public Class FormPurchaseOrders
 
                     ' Only other_name is guarded with & "" against DBNull; a DBNull in any other
                     ' field fails conversion to that parameter's type and throws before any editor
-                    ' is filled. The agreement argument passes the combo's own current value, so
-                    ' the combo keeps its selection instead of taking one from the row.
+                    ' is filled. The agreement argument is taken from the row like the others.
                     Call init_po_items(.Item("quantity"), _
                                        .Item("received"), _
                                        .Item("stock_no"), _
@@ -195,7 +194,7 @@ Partial Public Class FormPurchaseOrders
                                        .Item("supplementary1"), _
                                        .Item("rpt_unit"), _
                                        .Item("package_code"), _
-                                       cbo_cat_agreements.EditValue, _
+                                       .Item("agreement_code"), _
                                        .Item("gross_weight"), _
                                        .Item("net_weight"), _
                                        .Item("bonded"), _
@@ -541,10 +540,9 @@ Partial Public Class FormPurchaseOrders
 
         mget_invoice = New FormGetInvoice
 
-        mget_invoice.ShowDialog(Me)
+        If mget_invoice.ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
-        ' This runs after the invoice dialog closes, whatever result it closed with, because the
-        ' ShowDialog result is not checked.
+        ' This runs after the invoice dialog closes, unless it was cancelled.
         mform.load_selection(mentry_number)
 
         ' Closed once the selection has been handed to the main form.
