@@ -10,7 +10,11 @@ Public Class FormSignature
     Private Sub btnlocate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlocate.Click
         mpath = get_image_path()
         If mpath = "" Then Exit Sub
-        PictureEdit1.Image = New System.Drawing.Bitmap(mpath)
+        Dim old_image As System.Drawing.Image = PictureEdit1.Image
+        Using file_image As New System.Drawing.Bitmap(mpath)
+            PictureEdit1.Image = New System.Drawing.Bitmap(file_image)
+        End Using
+        If old_image IsNot Nothing Then old_image.Dispose()
         ' Save only becomes possible once a new file has been loaded.
         btnsave.Enabled = True
     End Sub
