@@ -13,9 +13,9 @@ Public Class FormSocialExemptions
     Private Sub FormSocialExemptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The save step reuses this query so the grid is refreshed from the same statement batch.
         sql1_view = "SELECT e.record_number, e.regime_code, e.cpc_code, e.tariff_code, "
-        sql1_view &= "  concat(t.item, ' --', t.description) as tariff_desc,  e.fee_code, a.description, "
-        sql1_view &= " e.current_status, e.date_created, code_type FROM  cat_social_extensions e, cat_fees_additional a, cat_tariff_book t"
-        sql1_view &= "  where e.fee_code = a.fee_code and e.tariff_code = t.tariff_no order by e.record_number desc;"
+        sql1_view &= "  concat(t.item, ' --', t.description) as tariff_desc,  e.fee_code, coalesce(a.description, m.description) as description, "
+        sql1_view &= " e.current_status, e.date_created, code_type FROM  cat_social_extensions e left join cat_fees_additional a on e.fee_code = a.fee_code and e.code_type = 'SOCIAL' left join cat_fees_admin m on e.fee_code = m.fee_code and e.code_type <> 'SOCIAL', cat_tariff_book t"
+        sql1_view &= "  where (a.fee_code is not null or m.fee_code is not null) and e.tariff_code = t.tariff_no order by e.record_number desc;"
         Dim ds_results As DataSet
         ' Three statements in one batch, so table order matters: 0 is additional fees, 1 is admin
         ' fees, 2 is the grid list.
@@ -88,6 +88,7 @@ Public Class FormSocialExemptions
         newform.StartPosition = FormStartPosition.CenterParent
         Me.AddOwnedForm(newform)
         newform.ShowDialog()
+        newform.Dispose()
     End Sub
     Private Sub btntariff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntariff.Click
         Dim newform = New frmTariff
@@ -96,6 +97,7 @@ Public Class FormSocialExemptions
         newform.StartPosition = FormStartPosition.CenterParent
         Me.AddOwnedForm(newform)
         newform.ShowDialog()
+        newform.Dispose()
     End Sub
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         If Not DxValidationProvider1.Validate() Then
