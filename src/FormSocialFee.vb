@@ -9,6 +9,7 @@ Public Class FormSocialFee
     End Sub
 
     Private Sub btnregular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnregular.Click
+        moperation = "ADDITION"
         textcalculationmode.Text = "REGULAR"
         textfeecode.Text = ""
         textregime.Text = "ALL"
@@ -122,8 +123,9 @@ Public Class FormSocialFee
 
   
     Private Sub btnregime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnregime.Click
-        Dim mform As New formregimes
-        mform.ShowDialog()
+        Using mform As New formregimes
+            mform.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
