@@ -164,6 +164,7 @@ Public Class FormSocialExemptions
         End If
         Dim sql01 As String = ""
         Dim objrow As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+        If objrow Is Nothing Then Exit Sub
         labelmode.Text = "MODIFY"
         moperation = "MODIFY"
         With objrow

@@ -43,6 +43,7 @@ Public Class FormSocialFee
         ' GetDataRow needs a focused row, so an empty grid ends here.
         If GridView1.RowCount = 0 Then Exit Sub
         Dim mdrow As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle())
+        If mdrow Is Nothing Then Exit Sub
         Select Case Me.mcurrent_mode
 
 

@@ -58,6 +58,7 @@ Public Class FormVessels
         If GridView1.RowCount = 0 Then Exit Sub
 
         Dim myrow As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+        If myrow Is Nothing Then Exit Sub
 
         With myrow
             textvesselid.EditValue = .Item("vessel_code")
