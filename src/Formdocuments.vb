@@ -33,8 +33,13 @@ Public Class Formdocuments
                 lblpath.Text = dialogfile.FileName
 
                 Cursor = Cursors.WaitCursor
-                ' A Bitmap made from a file keeps that file locked while the image is in use.
-                pictimage.Image = New Bitmap(dialogfile.FileName)
+                ' A Bitmap made from a file keeps that file locked while the image is in use,
+                ' so a copy is shown and the file is released at once.
+                bitmImage = pictimage.Image
+                Using fileImage As New Bitmap(dialogfile.FileName)
+                    pictimage.Image = New Bitmap(fileImage)
+                End Using
+                If bitmImage IsNot Nothing Then bitmImage.Dispose()
             End If
 
         Catch ex As Exception
@@ -52,17 +57,23 @@ Public Class Formdocuments
             Handles btnsave.Click
 
         Try
-            ' Only these three callers save. For any other called_by value, the click does
+            ' Only these callers save. For any other called_by value, the click does
             ' nothing.
             Select Case called_by
                 Case "DEFAULT_VALUES"
                     savePicture(muser_id, pictimage.Image, "SAVE", called_by)
 
+                Case "USERS"
+                    savePicture(muser_id, pictimage.Image, "SAVE", called_by)
+
+                Case "COMPANY"
+                    savePicture(mcompanycode, pictimage.Image, "SAVE", called_by)
+
                 Case "STOCKIMAGE"
                     savePicture(muser_id, pictimage.Image, "SAVE", called_by)
                     ' This needs an Owner of type FrmDefaultValues. A failed cast here is reported
                     ' after the database save has already happened.
-                    CType(Me.Owner, FrmDefaultValues).PictureEdit1.Image = pictimage.Image
+                    CType(Me.Owner, FrmDefaultValues).PictureEdit1.Image = If(pictimage.Image Is Nothing, Nothing, New Bitmap(pictimage.Image))
 
                 Case "COAT_OF_ARMS"
                     savePicture(muser_id, pictimage.Image, "SAVE", called_by)
@@ -139,6 +150,8 @@ Public Class Formdocuments
                         dtPicture.Rows(0)("stockimage") = data
                     Case "COAT_OF_ARMS"
                         dtPicture.Rows(0)("emblem") = data
+                    Case "USERS"
+                        dtPicture.Rows(0)("photograph") = data
                     Case Else
                         dtPicture.Rows(0)("companylogo") = data
                 End Select
@@ -159,6 +172,7 @@ Public Class Formdocuments
             insertCommand = Nothing
             myInfo = Nothing
             myDa = Nothing
+            cn.Dispose()
         End Try
     End Sub
 
