@@ -16,8 +16,10 @@ Public Class Formgetspreadsheet
         Dim i As Integer
         ' These labels count from 0, while Excel numbers its sheets from 1.
         For i = 0 To mworkbook.Sheets.Count - 1
-            ListBoxControl1.Items.Add(i & "  " & mworkbook.Name)
+            ListBoxControl1.Items.Add(i & "  " & CStr(CallByName(mworkbook.Sheets(i + 1), "Name", CallType.Get)))
         Next
+        mworkbook.Close(False)
+        excelapp.Quit()
     End Sub
 
     Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click

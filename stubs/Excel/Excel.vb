@@ -7,6 +7,9 @@ Imports System.Text
 Namespace Microsoft.Office.Interop.Excel
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
+
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class ApplicationClass
@@ -35,9 +38,9 @@ Namespace Microsoft.Office.Interop.Excel
 
         Friend Sub New(ByVal Filename As String)
             mpath = Filename
-            Sheets.Add(New Worksheet(File.ReadAllText(Filename), Filename.EndsWith(".xls", StringComparison.OrdinalIgnoreCase)))
+            Sheets.Add(New Worksheet(File.ReadAllText(Filename), Filename.EndsWith(".xls", StringComparison.OrdinalIgnoreCase)) With {.Name = Path.GetFileNameWithoutExtension(Filename)})
             While File.Exists(sheet_path(Filename, Sheets.Count + 1))
-                Sheets.Add(New Worksheet(File.ReadAllText(sheet_path(Filename, Sheets.Count + 1)), Sheets(1).mold_format))
+                Sheets.Add(New Worksheet(File.ReadAllText(sheet_path(Filename, Sheets.Count + 1)), Sheets(1).mold_format) With {.Name = Path.GetFileNameWithoutExtension(sheet_path(Filename, Sheets.Count + 1))})
             End While
         End Sub
 
@@ -52,7 +55,7 @@ Namespace Microsoft.Office.Interop.Excel
             Next
         End Sub
 
-        Public Sub Close()
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 
@@ -76,6 +79,8 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Worksheet
         Friend ReadOnly mrows As New List(Of List(Of Object))
         Friend ReadOnly mold_format As Boolean
+        ' Excel names a sheet opened from a CSV file after the file.
+        Public Property Name As String
 
         Friend Sub New(ByVal mcsv As String, ByVal mxls As Boolean)
             mold_format = mxls
