@@ -111,6 +111,7 @@ Public Class FrmCPC
         dbconexion = New MySqlConnection(get_connection_string())
         ds = New DataSet
 
+        Try
         dbconexion.Open()
         adp = New MySqlDataAdapter("sp_cat_cpcs", dbconexion)
         adp.SelectCommand.CommandType = CommandType.StoredProcedure
@@ -139,7 +140,11 @@ Public Class FrmCPC
             .ValueMember = "fee_code"
             .NullText = "Admin Fee"
         End With
-        dbconexion.Close()
+        Finally
+            If adp IsNot Nothing Then adp.Dispose()
+            dbconexion.Close()
+            dbconexion.Dispose()
+        End Try
 
     End Sub
 
@@ -206,7 +211,8 @@ Public Class FrmCPC
     End Sub
 
     ''' <summary>
-    ''' A single click only shows the row. It leaves moperation and the Save button as they were.
+    ''' A single click only shows the row. It leaves the Save button as it was, and a pending
+    ''' addition becomes a modification of the shown row.
     ''' </summary>
     Private Sub GridControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.Click
         If GridView1.RowCount = 0 Then
@@ -223,5 +229,8 @@ Public Class FrmCPC
         cbosocialfee.EditValue = dr("default_social_fee_code")
         cboadminfee.EditValue = dr("default_admin_fee_code")
         textcpc.Properties.ReadOnly = True
+        If moperation = "ADDITION" Then
+            moperation = "MODIFY"
+        End If
     End Sub
 End Class
