@@ -99,11 +99,13 @@ Partial Public Class FormPurchaseOrders
         bind_lookup(cbo_cat_agreements, ds.Tables(17), "description", "code")
         bind_lookup(cbo_cat_document_type, ds.Tables(18), "description", "code")
         RepositoryPackages.DataSource = ds.Tables(12)
+        If ds.Tables(24).Rows.Count > 0 Then
         With ds.Tables(24).Rows(0)
             mcustomername = .Item("CustomerName").ToString
             maddress = .Item("BusinessAddress").ToString
             mcity = .Item("City").ToString
         End With
+        End If
         BtnAttach.Enabled = (mcalled_by = "ENTRY")
         btninclude.Enabled = BtnAttach.Enabled
         GridControl2.DataSource = update_order_header("ACTIVES", 0, "N", musername, "", 0, 0, 0, 0, "", "", "", 0, 0, "", "", 0, "", "", "", "", "", "").Tables(0)

@@ -65,7 +65,7 @@ Partial Public Class FormWarehouseManager
                 .ValueMember = mlookups(m + 3)
             End With
         Next
-        mlocal_currency = ds.Tables(24).Rows(0).Item("currency_code").ToString
+        If ds.Tables(24).Rows.Count > 0 Then mlocal_currency = ds.Tables(24).Rows(0).Item("currency_code").ToString
         btnattach.Enabled = (mcalling_mode = "ENTRY")
         btnnew.Visible = (mcalling_mode = "MENU") : btnsave.Visible = btnnew.Visible : btnconfirmation.Visible = btnnew.Visible
         display_ledger("CONFIRMED")

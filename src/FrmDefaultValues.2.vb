@@ -190,7 +190,7 @@ Partial Public Class FrmDefaultValues
             .Properties.DataSource = ds.Tables(27)
             .Properties.DisplayMember = "description"
             .Properties.ValueMember = "code"
-            .Properties.NullText = "Departments" 'shows item 0
+            .Properties.NullText = "Package Types" 'shows item 0
         End With
 
         With cbo_cat_agreements
@@ -229,8 +229,8 @@ Partial Public Class FrmDefaultValues
             .ValueMember = "fee_code"
             .NullText = ""
         End With
-        ' This needs at least one row in table 24 for the stored defaults. With no row, Rows(0)
-        ' throws an IndexOutOfRangeException and the rest of Load does not run.
+        ' The stored defaults come from table 24 and are loaded only when it returns a row.
+        If ds.Tables(24).Rows.Count > 0 Then
         With ds.Tables(24).Rows(0)
             textcustomername.Text = .Item("CustomerName").ToString
             textbusinessaddress.Text = .Item("BusinessAddress").ToString
@@ -297,20 +297,21 @@ Partial Public Class FrmDefaultValues
             LookUpSocialFee.EditValue = .Item("social_fee_code") & ""
             lookupadminfee.EditValue = .Item("admin_fee_code") & ""
             ' Only the exact text "Y" ticks the box; any other stored value leaves it unticked.
-            checkincludeLanding.Checked = IIf(.Item("Include_landing") = "Y", True, False)
+            checkincludeLanding.Checked = IIf(.Item("Include_landing").ToString = "Y", True, False)
             ' Once a stored row has loaded, the form switches to modifying the existing defaults.
             btnNew.Text = "Update Values"
             ' This is the form's own moperation field, separate from the "moperation" parameter
             ' key sent to the stored procedure.
             moperation = "MODIFY"
         End With
+        End If
 
         ' The financial row is optional, so these fields are set only when table 25 returns a row.
         If ds.Tables(25).Rows.Count > 0 Then
             With ds.Tables(25).Rows(0)
                 texttransactionid.EditValue = .Item("financial_id")
-                textfinancials.Text = .Item("financial_description")
-                textsubclassification.Text = .Item("subtransaction")
+                textfinancials.Text = .Item("financial_description") & ""
+                textsubclassification.Text = .Item("subtransaction") & ""
             End With
         End If
 
