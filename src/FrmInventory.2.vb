@@ -204,7 +204,7 @@ Partial Public Class FrmInventory
                     mreorder_no = "%" & textreorder.Text.Trim & "%"
                     mstock_query &= " and supplier_reorder like @mreorder_no "
                 Else
-                    mreorder_no = textitemname.Text.Trim
+                    mreorder_no = textreorder.Text.Trim
                     mstock_query &= " and supplier_reorder = @mreorder_no "
                 End If
             End If
@@ -240,6 +240,7 @@ Partial Public Class FrmInventory
                 MessageBox.Show("Cannot perform blank search.  Please enter the Stock Number or Item Name", "Missing Criteria", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Else
                 myconn.Open()
+                Try
                 mDA = New MySqlDataAdapter(mstock_query, myconn)
                 With mDA.SelectCommand
                     .CommandType = CommandType.Text
@@ -252,12 +253,14 @@ Partial Public Class FrmInventory
                     .Parameters.AddWithValue("@mwarehouse_code", cbo_cat_warehouses.EditValue)
                     .Parameters.AddWithValue("@mcountry_code", cbo_cat_country.EditValue)
                     .Parameters.AddWithValue("@mcatalogue_code", cbo_cat_category.EditValue)
-                    .Parameters.AddWithValue("@mreorder_no", textreorder.EditValue)
+                    .Parameters.AddWithValue("@mreorder_no", mreorder_no)
                     .Parameters.AddWithValue("@msupplier_code", lookupsupplier.EditValue)
                 End With
                 mDA.Fill(myDs)
                 GridControl1.DataSource = myDs.Tables(0)
-                myconn.Close()
+                Finally
+                    myconn.Close()
+                End Try
                 XtraTabControl1.SelectedTabPage = XtraTabPage1
                 ' One match is loaded straight into the editor. None shows a message, and several
                 ' leave the user to pick from the grid.
@@ -337,7 +340,7 @@ Partial Public Class FrmInventory
         ' The invoice defaults to the last one used. ORDER mode replaces it with the PO number, so
         ' mponumber 1042 gives "PO# 1042".
         textinvoice.Text = mlast_invoice
-        checkbond.Checked = IIf(myitem_row("bond") = "Y", True, False)
+        checkbond.Checked = IIf(myitem_row("bond").ToString = "Y", True, False)
 
         Select Case mcalling_mode
             Case "ENTRY"
