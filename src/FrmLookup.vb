@@ -54,8 +54,11 @@ Public Class FrmLookup
         dataadapter_tariffs.SelectCommand.CommandType = CommandType.StoredProcedure
         dataadapter_tariffs.SelectCommand.Parameters.AddWithValue("moperation", search_mode)
         dataadapter_tariffs.SelectCommand.Parameters.AddWithValue("msearch_string", search_string)
-        dataadapter_tariffs.Fill(returned_dataset)
-        mysql_conn.Close()
+        Try
+            dataadapter_tariffs.Fill(returned_dataset)
+        Finally
+            mysql_conn.Close()
+        End Try
 
 
         ' Only the first result set of the procedure is shown.
@@ -111,8 +114,11 @@ Public Class FrmLookup
             dataadapter_cpcs.SelectCommand.Parameters.AddWithValue("mdescription", "X")
             dataadapter_cpcs.SelectCommand.Parameters.AddWithValue("mcfz", "X")
             dataadapter_cpcs.SelectCommand.Parameters.AddWithValue("mperformed_by", main.musername)
-            dataadapter_cpcs.Fill(returned_dataset)
-            mysql_conn.Close()
+            Try
+                dataadapter_cpcs.Fill(returned_dataset)
+            Finally
+                mysql_conn.Close()
+            End Try
 
             GridControl1.DataSource = returned_dataset.Tables(0)
             If GridView1.RowCount > 0 Then
@@ -144,8 +150,11 @@ Public Class FrmLookup
             dataadapter_tariffs.SelectCommand.Parameters.AddWithValue("mdescription", "X")
             dataadapter_tariffs.SelectCommand.Parameters.AddWithValue("mcfz", "X")
             dataadapter_tariffs.SelectCommand.Parameters.AddWithValue("mperformed_by", main.musername)
-            dataadapter_tariffs.Fill(returned_dataset)
-            mysql_conn.Close()
+            Try
+                dataadapter_tariffs.Fill(returned_dataset)
+            Finally
+                mysql_conn.Close()
+            End Try
             GridControl1.DataSource = returned_dataset.Tables(0)
             If GridView1.RowCount > 0 Then
                 GridView1.Focus()
