@@ -297,7 +297,7 @@ Partial Public Class FrmMain
                     BEIEntry_no.EditValue = textentrynumber.EditValue
                     BEISupplier.EditValue = cbo_cat_suppliers.Text
                     BEIArrival.EditValue = DtArrival_Date.Text
-                    BEISelectedEntry.EditValue = textprocessingstage.Text
+                    BEISelectedEntry.EditValue = textentrynumber.Text
                     LineItemGridControl.DataSource = mdataset2.Tables(1)
                     GridView1.BestFitColumns()
 
