@@ -348,6 +348,8 @@ Partial Public Class FrmMain
         ' The tariff form is registered as owned by this form before it is shown modally.
         Me.AddOwnedForm(mform)
         mform.ShowDialog()
+        Me.RemoveOwnedForm(mform)
+        mform.Dispose()
         Exit Sub
 
     End Sub
@@ -364,6 +366,8 @@ Partial Public Class FrmMain
 
         Me.AddOwnedForm(mform)
         mform.ShowDialog()
+        Me.RemoveOwnedForm(mform)
+        mform.Dispose()
         Exit Sub
 
     End Sub
