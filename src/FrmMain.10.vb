@@ -96,9 +96,8 @@ Partial Public Class FrmMain
 
                 End If
             End If
-            ' The entry number is sorted as text, so descending 9, 10 and 100 come back as "9",
-            ' "100", "10".
-            mcriteria = mcriteria & " order by transaction_type, convert(entry_no, char)   desc;"
+            ' The entry number is sorted as a number, so descending order puts the newest entries first.
+            mcriteria = mcriteria & " order by transaction_type, entry_no   desc;"
             ' Names and values are matched by position, so both arrays must stay aligned. Every
             ' parameter is always sent, even when the query does not use it.
             Dim mparameter_list() As String = {"@mentry_number", "@mtracking", "@msupplier", "@mstarting_date", "@mending_date", "@mimporter", "@mvessel", "@massessment"}

@@ -191,7 +191,7 @@ Partial Public Class FrmMain
         Dim weight_adjust As New frmWeightAdjuster
         weight_adjust.mentry_number = mentryNumber
         weight_adjust.dateInvoice.EditValue = dtInvoice_date.EditValue
-        weight_adjust.Show(Me)
+        weight_adjust.ShowDialog(Me)
         ' Any mchange value other than "packages" or "weight" is shown as "NEEDS GROUPING".
         If weight_adjust.mregroup_required Then
             Select Case weight_adjust.mchange
@@ -337,9 +337,8 @@ Partial Public Class FrmMain
 
         End If
 
-        ' entry_no is converted to text before sorting, so the order is by characters, not by
-        ' number. For example, descending order puts 9 before 10 because "9" sorts after "1".
-        msql += " order by transaction_type, convert(entry_no, char) desc;"
+        ' entry_no is sorted as a number, so descending order puts the newest entries first.
+        msql += " order by transaction_type, entry_no desc;"
 
 
 
@@ -373,6 +372,9 @@ Partial Public Class FrmMain
         End If
         Dim datarow As DataRow
         datarow = GridView2.GetDataRow(GridView2.FocusedRowHandle)
+        If datarow Is Nothing Then
+            Exit Sub
+        End If
         textselectedentry.Text = datarow.Item("entry_no")
     End Sub
 
@@ -387,12 +389,11 @@ Partial Public Class FrmMain
         If mbooleanvalue Then
             Me.Close()
 
-        End If
-
-        ' Entries not opened read-only send "UNLOCK" for mentryNumber when this routine runs.
-        If Not mread_only Then
-            'PERFORM HOUSECLEANING
-            sp_data_entry_items_loader("UNLOCK", mentryNumber, 0, "", 0D, "")
+            ' Entries not opened read-only send "UNLOCK" for mentryNumber when the close is confirmed.
+            If Not mread_only Then
+                'PERFORM HOUSECLEANING
+                sp_data_entry_items_loader("UNLOCK", mentryNumber, 0, "", 0D, "")
+            End If
         End If
     End Sub
 
