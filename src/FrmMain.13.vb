@@ -153,7 +153,12 @@ Partial Public Class FrmMain
         ' Owning the dialog keeps it tied to this form. ShowDialog blocks until the line-entry
         ' screen closes.
         Me.AddOwnedForm(efilers)
-        efilers.ShowDialog()
+        Try
+            efilers.ShowDialog()
+        Finally
+            Me.RemoveOwnedForm(efilers)
+            efilers.Dispose()
+        End Try
     End Sub
 
     Private Sub BarButtonApplication_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonApplication.ItemClick
