@@ -177,8 +177,8 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Component is not set here, so this prints whatever component the link last held, for example
-    ''' GridControl5 after a document print.
+    ''' Component is not set here, so this prints the component the link is assigned; the document
+    ''' print restores that assignment after its preview.
     ''' </summary>
     Private Sub btnprintdeclarationList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnprintdeclarationList.Click
 
@@ -278,10 +278,10 @@ Partial Public Class FrmMain
         If SecuritySystem.check_rights("DETACH_DOCUMENT", main.musergroup, main.permissions_table) = False Then
             Exit Sub
         End If
-        btndeletedocument.Enabled = False
         If MessageBox.Show("Please confirm that this attachment is to Deleted", "Attachment Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
+        btndeletedocument.Enabled = False
         ' Removal is keyed by mattachment_rowid. The other fields are passed only to fill the
         ' parameter list.
         Call write_attachment("REMOVAL", mentryNumber, textentrycode.EditValue, lookupattachmenttypes.EditValue, textattacheddocument.Text, utilities.convert_date_to_string(dateAttacheddocumentdate.EditValue), "N", mattachment_rowid, main.musername)
@@ -289,12 +289,14 @@ Partial Public Class FrmMain
 
     Private Sub btnprintdocuments_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnprintdocuments.Click
         ' Printing entry details
+        Dim mprevious_component As System.ComponentModel.IComponent = Me.PrintableComponentLink1.Component
         Me.PrintableComponentLink1.Component = GridControl5
         Me.PrintableComponentLink1.PaperKind = System.Drawing.Printing.PaperKind.Letter
         Me.PrintableComponentLink1.Landscape = False
 
         Me.PrintableComponentLink1.CreateDocument()
         Me.PrintableComponentLink1.ShowPreviewDialog()
+        Me.PrintableComponentLink1.Component = mprevious_component
 
 
     End Sub
@@ -371,7 +373,9 @@ Partial Public Class FrmMain
         End If
         btnprintcertificate.Enabled = False
         mcertificate_operation = "REMOVAL"
+        Dim mCertificateDataSet As DataSet = _
         update_entry_certificate(mcertificate_operation, mentryNumber, textentrycode.EditValue, texttemplateid.EditValue, Me.Memocertificate.Text, main.musername, mcertificate_rowid)
+        Me.GridCertificate.DataSource = mCertificateDataSet.Tables(0)
         btnsavecertificate.Enabled = False
         texttemplateid.Text = ""
         texttemplatedescription.Text = ""
