@@ -113,7 +113,7 @@ Partial Public Class FrmMain
             Dim mcounter As Integer = 0
             Dim mdata As String
             Do While mcounter < mitems.Length
-                mdata = mitems(mcounter)
+                mdata = mitems(mcounter).ToString
                 ' Commas inside values become semicolons so they cannot split a field, because
                 ' fields are not quoted. For example, values "ABC" and "1,5" are written as
                 ' ABC,1;5
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
             Dim mcounter As Integer = 0
             Dim mdata As String
             Do While mcounter < mitems.Length
-                mdata = mitems(mcounter)
+                mdata = mitems(mcounter).ToString
                 msheet = msheet & mdata.ToString.Replace(",", ";") & ","
                 mcounter = mcounter + 1
             Loop
@@ -418,19 +418,19 @@ msystem_message, "Posting of Entries", MessageBoxButtons.OK, MessageBoxIcon.Info
         msupplement2 = mrowx("supplementary2").ToString
         mrptunit = mrowx("rpt_unit").ToString
         ' Each value is read as text and converted to Decimal or Integer using the current
-        ' culture. A null column gives empty text, which cannot be converted.
-        mid_rate = mrowx("id_rate").ToString
+        ' culture. A null numeric column is skipped and keeps its zero default.
+        If Not IsDBNull(mrowx("id_rate")) Then mid_rate = mrowx("id_rate").ToString
         mcalculation_mode = mrowx("calculation_mode").ToString
-        mgst_rate = mrowx("gst_rate").ToString
-        met_rate = mrowx("et_rate").ToString
-        mexcise_rate = mrowx("excise_rate").ToString
-        mex_rate = mrowx("ex_rate").ToString
-        mexcise_divisor = mrowx("excise_divisor").ToString
+        If Not IsDBNull(mrowx("gst_rate")) Then mgst_rate = mrowx("gst_rate").ToString
+        If Not IsDBNull(mrowx("et_rate")) Then met_rate = mrowx("et_rate").ToString
+        If Not IsDBNull(mrowx("excise_rate")) Then mexcise_rate = mrowx("excise_rate").ToString
+        If Not IsDBNull(mrowx("ex_rate")) Then mex_rate = mrowx("ex_rate").ToString
+        If Not IsDBNull(mrowx("excise_divisor")) Then mexcise_divisor = mrowx("excise_divisor").ToString
         mexcise_symbol = mrowx("excise_symbol").ToString
-        mrrdrate_id = mrowx("rrdrate_id").ToString
+        If Not IsDBNull(mrowx("rrdrate_id")) Then mrrdrate_id = mrowx("rrdrate_id").ToString
         mrrd_base = mrowx("rrd_base").ToString
-        mrrd_unit = mrowx("rrd_units").ToString
-        mrrd_rate = mrowx("rrd_rate").ToString
+        If Not IsDBNull(mrowx("rrd_units")) Then mrrd_unit = mrowx("rrd_units").ToString
+        If Not IsDBNull(mrowx("rrd_rate")) Then mrrd_rate = mrowx("rrd_rate").ToString
 
         ' Only TO_SCREEN writes anything. Any other operation reads the row and then discards the
         ' values.
@@ -524,8 +524,11 @@ msystem_message, "Posting of Entries", MessageBoxButtons.OK, MessageBoxIcon.Info
         ' once the call returns.
         Dim d_wait As New DevExpress.Utils.WaitDialogForm(gprograme_name)
         d_wait.SetCaption("Assigning tax rates for classified items . . .")
-        utilities.refresh_tax_rates(mentryNumber, True)
-        d_wait.Close()
+        Try
+            utilities.refresh_tax_rates(mentryNumber, True)
+        Finally
+            d_wait.Close()
+        End Try
     End Sub
 
     Private Sub bbtnGenericFromExcel_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtnGenericFromExcel.ItemClick
