@@ -520,7 +520,7 @@ Partial Class FrmMain
         Me.lookupattachmenttypes.Properties.NullText = "Enter Document Type"
         Me.lookupattachmenttypes.Size = New System.Drawing.Size(430, 23)
         Me.lookupattachmenttypes.TabIndex = 271
-        ConditionValidationRule68.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.NotEquals
+        ConditionValidationRule68.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule68.ErrorText = "This value is not valid"
         ConditionValidationRule68.Value1 = "Enter Document Type"
         Me.DxValidationProvider4.SetValidationRule(Me.lookupattachmenttypes, ConditionValidationRule68)
