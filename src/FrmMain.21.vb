@@ -48,6 +48,7 @@ Partial Public Class FrmMain
     Private Sub btnAsycudaImport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAsycudaImport.ItemClick
         Dim importer As New formxmlimporter()
         importer.ShowDialog()
+        importer.Dispose()
 
     End Sub
 
@@ -231,6 +232,7 @@ Partial Public Class FrmMain
         processform.cbogroupingmode.Properties.DataSource = cbogroupingmode.Properties.DataSource
 
         processform.ShowDialog()
+        processform.Dispose()
     End Sub
 #End Region
 
