@@ -84,7 +84,7 @@ Partial Public Class FrmMain
 
 
                 ' The last matching row wins. With no match, focus falls back to row 0. This
-                ' branch does not refresh the detail fields.
+                ' branch refreshes only the line-number field among the detail fields.
                 For mcount = 0 To rows - 1
 
                     If GridView1.GetRowCellValue(mcount, Column) = mrecord_number Then
@@ -92,6 +92,7 @@ Partial Public Class FrmMain
                     End If
 
                 Next
+                Me.textlinenumber.EditValue = Me.GridView1.GetRowCellValue(mrecord, "line_number")
 
 
             End If
