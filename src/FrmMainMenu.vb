@@ -453,7 +453,7 @@ Partial Public Class FrmMain
         textetrate.Text = 0.0
         textetexemptrate.Text = 0.0
         textenvironmental.Text = 0.0
-        lookuprrdtax.EditValue = 0.0
+        textrrdrate.Text = 0.0
         lookuprrdtax.EditValue = 0.0
         textrrdexemptrate.Text = 0.0
         textrrdcalculationMode.Text = ""
