@@ -76,8 +76,8 @@ Public Class SecuritySystem
         parameters_name(2) = "mending_date"
         Dim parameters_values(2) As String
         parameters_values(0) = moperation
-        parameters_values(1) = mstarting_date
-        parameters_values(2) = mending_date
+        parameters_values(1) = utilities.convert_date_to_string(mstarting_date)
+        parameters_values(2) = utilities.convert_date_to_string(mending_date)
         Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
