@@ -43,5 +43,6 @@ Public Class FormMissingClassification
 
         Next index
         wbXl.Close()
+        appXL.Quit()
     End Sub
 End Class

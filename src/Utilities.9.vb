@@ -326,9 +326,12 @@ Partial Module utilities
             End If
 
         Next
+        mobjBook.Close(False)
+        mobjXLapp.Quit()
         mxlsheet = Nothing
         mobjBook = Nothing
         mobjXLapp = Nothing
+        Exit Sub
 L0:
         Resume Next
 

@@ -478,6 +478,8 @@ Partial Module utilities
                     End If
 
                 Next
+                oExcelWB.Close(False)
+                oExcelApp.Quit()
 
                 oSheetWS = Nothing
                 oExcelWB = Nothing
