@@ -70,4 +70,19 @@ Public Class XtraPOWorkSheet
         xrtotalcif.Text = CStr(mtotalcif)
         xrtotalrrd.Text = CStr(mtotalrrd)
     End Sub
+
+    ''' <summary>
+    ''' The report prints before any band each time the document is built, so the numbering and
+    ''' running totals start again from zero.
+    ''' </summary>
+    Private Sub XtraPOWorkSheet_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        mcounter = 0
+        mcif_value = 0
+        mtotalfob = 0
+        mtotalimport = 0
+        mtotalgst = 0
+        mtotalet = 0
+        mtotalrrd = 0
+        mtotalcif = 0
+    End Sub
 End Class
