@@ -69,7 +69,7 @@ Partial Public Class Xtraworksheet
             ' vbCr splits the text onto two printed lines, with RRD first and then Ex.
             XrLabel74.Text = "RRD: " & GetCurrentColumnValue("rrd_description").ToString & vbCr & "Ex: " & GetCurrentColumnValue("excise_description").ToString
             XrLabel74.Visible = True
-            XrLabel4.WordWrap = True
+            XrLabel74.WordWrap = True
         Else
             taxes = GetCurrentColumnValue("rrd_taxes") > 0
             If taxes Then
