@@ -72,6 +72,7 @@ Module data_importation
 
         mfile = New FileStream(selected_filename, FileMode.Open, FileAccess.Read, FileShare.Read)
         mtext = New StreamReader(mfile)
+        Try
         Do While mtext.Peek() > -1
             If mrowcount > 200 Then
                 mrowcount = 0
@@ -96,7 +97,7 @@ Module data_importation
             minvoice_no = Mid(mline, 18, 10)
             mdocument_ref = Mid(mline, 10, 8)
             marea_code = Mid(mline, 28, 8)
-            mgrn_date = Trim(Mid(mline, 36, 5))
+            mgrn_date = Trim(Mid(mline, 36, 4))
             mgrn_number_type = Mid(mline, 40, 3)
             mgrn_additional = Mid(mline, 43, 2)
             mmarket_code = Mid(mline, 45, 1) ' flag for local and inter province invoices
@@ -149,6 +150,10 @@ Module data_importation
                 mfirst_time = "N"
             End If
         Loop
+        Finally
+            mtext.Close()
+            mfile.Close()
+        End Try
 
         write_vallario_record("UPDATE_INVNUM", mtransaction_date, mtransaction_time, mdocument_ref, minvoice_no, marea_code, mgrn_date, mgrn_number_type, mgrn_additional, mmarket_code, mstore_type, mstock_code, mbatch_number, moriginal_grn_date, CDec(mgrn_number), CDec(mreturned_expired_quantities), moriginal_stock_no, moriginal_docket_no, mcurrent_rate, moriginal_grn_type, mline_count, CInt(mnetkg_qty), CInt(mnetkg_rate), mgrosskg_qty, mgrosskg_rate, mgross_qty, mgross_weight, mbottle_qty, mbottle_rate, mrecord_type, mproduct_type, mnarrative, my_count, "N", current_user, "Y", "N", msales_afp, mnext_invoice_no, "", "", 0, mentry_number, "", "", "", 0D, "", "", 0D)
 
