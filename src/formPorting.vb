@@ -246,7 +246,8 @@ Public Class formPorting
 
         Dim mdatarow As DataRow
 
-        If GridView4.RowCount = 0 Then
+        ' Nothing can be looked up until Connect has set myconnection.
+        If GridView4.RowCount = 0 OrElse myconnection Is Nothing Then
         Else
 
             mdatarow = Me.GridView4.GetDataRow(GridView4.FocusedRowHandle)
