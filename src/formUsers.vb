@@ -26,6 +26,7 @@ Public Class formUsers
         cmd = New MySqlCommand
         da = New MySqlDataAdapter
         ds = New DataSet
+        Try
         mycon.Open()
         Dim i As Integer
         With cmd
@@ -45,7 +46,9 @@ Public Class formUsers
             mypla.ValueMember = "district_code"
             mypla.DisplayMember = "district_name"
         End If
-        mycon.Close()
+        Finally
+            mycon.Close()
+        End Try
         If ds.Tables(3).Rows(0)("users") = 0 Then
             textloginname.Properties.ReadOnly = True
             textfullname.Properties.ReadOnly = True
@@ -123,6 +126,7 @@ Public Class formUsers
             mlimit_district = "N"
         End If
         If moperation = "ADDITION" Then
+            mclosed = "N"
             ssql = "insert into security_officers (login_name, fullname, group_code, comments,  "
             ssql = ssql + " created_by, date_created, closed, auditor, email_address, district_code, limit_to_district, show_all) values"
             ssql = ssql + " (@mlogin_name, @mfullname,  @mgroup_code, @mcomments,"
@@ -140,7 +144,7 @@ Public Class formUsers
         ssql = ssql + " group_code, comments,"
         ssql = ssql + " created_by, date_created, closed, auditor, email_address, district_code, limit_to_district, show_all) values"
         ssql = ssql + " (@mlogin_name, @mfullname,  @mgroup_code, @mcomments,"
-        ssql = ssql + " @musername, @mdate_created, 'N', @mauditor, @memail_address, @mdistrict_code, @mlimit_district, @mshow_all)"
+        ssql = ssql + " @musername, @mdate_created, @mclosed, @mauditor, @memail_address, @mdistrict_code, @mlimit_district, @mshow_all)"
         Dim command As New MySqlCommand(ssql, mycon)
         Try
             command.CommandType = CommandType.Text
@@ -194,7 +198,7 @@ Public Class formUsers
             Dim ssql As String
             Dim cmd As MySqlCommand
             ssql = "update security_officers set password = @mpassword where login_name = @mlogin_name"
-            Dim mycon As New MySqlConnection(utilities.get_connection_string)
+            Using mycon As New MySqlConnection(utilities.get_connection_string)
             cmd = New MySqlCommand
             Dim command As New MySqlCommand(ssql, mycon)
             command.CommandType = CommandType.Text
@@ -203,6 +207,7 @@ Public Class formUsers
             mycon.Open()
             command.ExecuteNonQuery()
             mycon.Close()
+            End Using
             btnpassword.Enabled = False
             MessageBox.Show("The Password has been Changed / Updated", "System Security", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch
@@ -224,7 +229,8 @@ Public Class formUsers
         Dim myloop As Integer = 0
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@mlogin_name", currentDataRow("login_name").ToString)
-        Dim reader As MySqlDataReader
+        Dim reader As MySqlDataReader = Nothing
+        Try
         mycon.Open()
         reader = cmd.ExecuteReader()
         With reader
@@ -262,7 +268,10 @@ Public Class formUsers
         btnsignature.Enabled = True
         btnshowaccess.Enabled = True
         textloginname.Properties.ReadOnly = True
-        mycon.Close()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            mycon.Close()
+        End Try
         textfullname.Focus()
     End Sub
 
