@@ -8,6 +8,8 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public Class FormBills
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private mselection_declined As Boolean = False
+
     Private Sub load_billing_controls()
         Dim dsx As DataSet
         Dim drx As DataRow
@@ -98,6 +100,7 @@ Partial Public Class FormBills
         'initializing variables
         mselected = ""
         mrecord_entries = ""
+        mselection_declined = False
 
         For k = 0 To GridView2.DataRowCount - 1
             item = GridView2.GetRowCellValue(k, GridView2.Columns("selected"))
@@ -135,6 +138,7 @@ Partial Public Class FormBills
         If mselected = "VARIOUS IMPORTERS" Then
             If MessageBox.Show("You are combining different importers on this invoice.  Do you want to proceed?", "Different importers selected.", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                 ' Returning here leaves the header fields as they were before this selection.
+                mselection_declined = True
                 Return
             End If
         Else
@@ -277,9 +281,12 @@ Partial Public Class FormBills
             Return
         End If
         ' Rebuilds the client, entry list and line count from the current selection so the header
-        ' sent with the invoice matches the entries flagged below; the answer to the
-        ' mixed-importer prompt is not checked here.
+        ' sent with the invoice matches the entries flagged below; answering No to the
+        ' mixed-importer prompt stops the issue.
         check_selection()
+        If mselection_declined Then
+            Return
+        End If
 
         If MessageBox.Show("Please confirm that you want to create this invoice.", "Issue Invoice", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Return
