@@ -6,6 +6,7 @@ Public Class formgroups
     ''' anything else.
     ''' </summary>
     Dim moperation As String = ""
+    Dim mopened_group As String = ""
     Private Sub load_groups()
         Dim mydataadapter As MySqlDataAdapter
         Dim mycommand As MySqlCommand
@@ -16,6 +17,7 @@ Public Class formgroups
         mycommand = New MySqlCommand()
         mydataadapter = New MySqlDataAdapter()
         msearchdata = New DataSet
+        Try
         myconnect.Open()
         mycommand.Connection = myconnect
         ' The group list is ordered by group code and is read-only in the grid. Groups are edited
@@ -25,7 +27,10 @@ Public Class formgroups
         mydataadapter.SelectCommand = mycommand
         mydataadapter.Fill(msearchdata)
         GridControl1.DataSource = msearchdata.Tables(0)
-        myconnect.Close()
+        Finally
+            myconnect.Close()
+            myconnect.Dispose()
+        End Try
     End Sub
     Private Sub BtnStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnnew.Click
         datapanel.Enabled = True
@@ -80,6 +85,7 @@ Public Class formgroups
             myconnect.Open()
             mycommand1.ExecuteNonQuery()
             myconnect.Close()
+            mopened_group = Textgroupid.Text
             ' This line runs only when the statement succeeded. After a database error the
             ' exception skips it, Save stays enabled and the user can retry.
             btnSave.Enabled = False
@@ -117,6 +123,7 @@ Public Class formgroups
         mycommand = New MySqlCommand()
         mydataadapter = New MySqlDataAdapter()
         msearchdata = New DataSet
+        Try
         myconnect.Open()
         mycommand.Connection = myconnect
         mycommand.CommandText = stringstatement
@@ -124,13 +131,16 @@ Public Class formgroups
         mydataadapter.Fill(msearchdata)
         GridControl3.DataSource = msearchdata.Tables(0)
         GridControl2.DataSource = msearchdata.Tables(1)
-        myconnect.Close()
+        Finally
+            myconnect.Close()
+            myconnect.Dispose()
+        End Try
     End Sub
 
     Private Sub btnattach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnattach.Click
         Dim mselected_option As String = "N"
         Dim mrow_counter As Integer
-        Dim mgroup_name As String = Textgroupid.Text
+        Dim mgroup_name As String = mopened_group
         Dim mmodules As String = ""
         Dim myconnect2 As New MySqlConnection(utilities.get_connection_string)
         Dim mstringstatement As String = "insert into security_rights (group_code, module_name, rights_status) "
@@ -147,6 +157,7 @@ Public Class formgroups
         ' the loop ends.
         Dim crdlFilterCriteria As New DevExpress.XtraGrid.Columns.ColumnFilterInfo(String.Format("[{0}] = '{1}'", mycolumn.FieldName, "Y"))
         GridView2.ActiveFilter.Add(mycolumn, crdlFilterCriteria)
+        Try
         myconnect2.Open()
         For t = 0 To GridView2.DataRowCount - 1
             moption = GridView2.GetRowCellValue(t, GridView2.Columns("selected"))
@@ -160,11 +171,13 @@ Public Class formgroups
                 End If
             End If
         Next
+        Finally
         myconnect2.Close()
         ' Removing the filter before reloading keeps it from hiding rows in the refreshed
         ' available list.
         GridView2.ActiveFilter.Remove(mycolumn)
-        Call load_group_rights(Textgroupid.Text)
+        End Try
+        Call load_group_rights(mopened_group)
     End Sub
     ''' <summary>
     ''' This returns True when the group already has any rights row for the module, whatever its
@@ -179,6 +192,7 @@ Public Class formgroups
         mycommand.CommandType = CommandType.Text
         mycommand.Parameters.AddWithValue("@mgroup_name", mgroup_name)
         mycommand.Parameters.AddWithValue("@mmodule_name", mmodule_name)
+        Try
         myconnect2.Open()
         Dim MyDataReader As MySqlDataReader
         MyDataReader = mycommand.ExecuteReader()
@@ -187,7 +201,10 @@ Public Class formgroups
                 mpresent = True
             End If
         End With
+        Finally
         myconnect2.Close()
+        myconnect2.Dispose()
+        End Try
         Return mpresent
     End Function
     Private Sub btnupdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnupdate.Click
@@ -206,16 +223,20 @@ Public Class formgroups
         Dim mycommand2 As New MySqlCommand(mstringstatement, myconnect2)
         Dim minsertcount As Integer = 0
         Dim mrowcount As Integer = 0
+        Try
         myconnect2.Open()
         mycommand2.Parameters.Clear()
-        mycommand2.Parameters.AddWithValue("@mgroup_code", Textgroupid.Text)
+        mycommand2.Parameters.AddWithValue("@mgroup_code", mopened_group)
         ' The module comes from the text box filled by clicking a row in the granted grid. The
-        ' group comes from the group last opened by double-click.
+        ' group comes from the group last opened by double-click or saved.
         mycommand2.Parameters.AddWithValue("@mmodule_name", textselectedmodule.Text)
         mycommand2.Parameters.AddWithValue("@mrights_status", mrights_status)
         mycommand2.ExecuteNonQuery()
+        Finally
         myconnect2.Close()
-        Call load_group_rights(Textgroupid.Text)
+        myconnect2.Dispose()
+        End Try
+        Call load_group_rights(mopened_group)
         ' The button stays off until another granted row is clicked, so the same stale selection
         ' cannot be re-applied.
         btnupdate.Enabled = False
@@ -276,7 +297,8 @@ Public Class formgroups
         Else
             checkinactive.Checked = False
         End If
-        Call load_group_rights(Textgroupid.Text)
+        mopened_group = Textgroupid.Text
+        Call load_group_rights(mopened_group)
         textdescription.Focus()
     End Sub
 
