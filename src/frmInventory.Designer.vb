@@ -1870,7 +1870,7 @@ Partial Class FrmInventory
         ConditionValidationRule15.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule15.ErrorText = "This value is not valid"
         Me.DxValidationProvider1.SetValidationRule(Me.cbo_cat_warehouses, ConditionValidationRule15)
-        ConditionValidationRule17.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule17.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.NotEquals
         ConditionValidationRule17.ErrorText = "This value is not valid"
         ConditionValidationRule17.Value1 = "0000"
         Me.DxValidationProvider2.SetValidationRule(Me.cbo_cat_warehouses, ConditionValidationRule17)
