@@ -428,6 +428,8 @@ Partial Public Class FrmMain
         ' Owned before the modal call so the dialog can reach this form while open.
         AddOwnedForm(obj)
         obj.ShowDialog()
+        RemoveOwnedForm(obj)
+        obj.Dispose()
 
     End Sub
     Private Sub show_exemptions()
@@ -436,6 +438,8 @@ Partial Public Class FrmMain
         obj.mcurrent_mode = "EXEMPTION"
         AddOwnedForm(obj)
         obj.ShowDialog()
+        RemoveOwnedForm(obj)
+        obj.Dispose()
 
     End Sub
     Private Sub show_transactions()
@@ -445,6 +449,8 @@ Partial Public Class FrmMain
         ' Owned by this form, as show_regimes does: Mono makes the MDI parent the owner of ShowDialog(Me).
         AddOwnedForm(obj)
         obj.ShowDialog()
+        RemoveOwnedForm(obj)
+        obj.Dispose()
 
 
     End Sub
