@@ -279,6 +279,7 @@ Partial Public Class frmTariff
         checkprice.Checked = False
         checkpermit.Checked = False
         checkdiscontinued.Checked = False
+        checkvin.Checked = False
         btnsavetariff.Enabled = True
 
         moperation = "ADDITION"
