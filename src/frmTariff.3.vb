@@ -11,6 +11,9 @@ Partial Public Class frmTariff
         ElseIf texthsdescription.Text.Trim.Length = 0 Then
             MessageBox.Show("Please enter the tariff description in the description field", "Description Field", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
+            If SecuritySystem.check_rights(msecurity_name, main.musergroup, main.permissions_table) = False Then
+                Exit Sub
+            End If
             'here we want to update the tariff information in the item header
             Dim mdiscontinued, mpermited, mpricecontroled, msecurityrequired As String
             Dim scmd As MySql.Data.MySqlClient.MySqlCommand
@@ -48,15 +51,23 @@ Partial Public Class frmTariff
             scmd.Parameters.AddWithValue("mvin_required", msecurityrequired)
             scmd.Parameters.AddWithValue("mstock_number", "XXX")
 
-            cconx.Open()
-            scmd.ExecuteReader()
-            cconx.Close()
+            Try
+                cconx.Open()
+                scmd.ExecuteReader()
+            Catch ex As Exception
+                MessageBox.Show("Errors were encountered while Saving Customs Tariff Record.  Please check with the Systems Administrator.  Process Halted.", "Error encountered while Saving Customs Tariff Record.", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            Finally
+                cconx.Close()
+                scmd.Dispose()
+            End Try
 
             'update the grid header with the relevant information
             Dim irow As DataRow
 
             ' The focused row of GridView3 is taken to be the entry just saved.
             irow = GridView3.GetDataRow(GridView3.FocusedRowHandle)
+            If irow Is Nothing Then Exit Sub
 
 
             irow.Item("item") = Texthsitem.Text
@@ -163,7 +174,7 @@ Partial Public Class frmTariff
             Exit Sub
         End If
         'here we want to load the gridcontrol 1 with the selected values
-        GridControl1.DataSource = utilities.sp_cat_tariff_book("DESCRIPTION", "", "", "%" & texthsdescription.Text & "%", "", "", "", "", "", "", "", "", "").Tables(0)
+        GridControl1.DataSource = utilities.sp_cat_tariff_book("DESCRIPTION", "", "", "%" & textdescription.Text & "%", "", "", "", "", "", "", "", "", "").Tables(0)
     End Sub
 
     Private Sub GridControl1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridControl1.KeyDown
