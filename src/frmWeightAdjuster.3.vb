@@ -123,16 +123,19 @@ Partial Public Class frmWeightAdjuster
         wait.SetCaption("Reseting packages to zero . . .")
 
         Dim mconnection As New MySql.Data.MySqlClient.MySqlConnection(utilities.get_connection_string)
-        mconnection.Open()
-        ' The adapter's SelectCommand only carries a non-query here. Nothing is filled.
-        Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
-        mysql_command.SelectCommand = mconnection.CreateCommand()
-        mysql_command.SelectCommand.CommandText = mcommand
-        mysql_command.SelectCommand.CommandType = CommandType.Text
-        mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
-        mysql_command.SelectCommand.ExecuteNonQuery()
-        mconnection.Close()
-        wait.Close()
+        Try
+            mconnection.Open()
+            ' The adapter's SelectCommand only carries a non-query here. Nothing is filled.
+            Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
+            mysql_command.SelectCommand = mconnection.CreateCommand()
+            mysql_command.SelectCommand.CommandText = mcommand
+            mysql_command.SelectCommand.CommandType = CommandType.Text
+            mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
+            mysql_command.SelectCommand.ExecuteNonQuery()
+        Finally
+            mconnection.Close()
+            wait.Close()
+        End Try
 
         mregroup_required = True
         mchange = "packages"
@@ -157,15 +160,18 @@ Partial Public Class frmWeightAdjuster
         wait.SetCaption("Reseting packages to equal invoice quantity . . .")
 
         Dim mconnection As New MySql.Data.MySqlClient.MySqlConnection(utilities.get_connection_string)
-        mconnection.Open()
-        Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
-        mysql_command.SelectCommand = mconnection.CreateCommand()
-        mysql_command.SelectCommand.CommandText = mcommand
-        mysql_command.SelectCommand.CommandType = CommandType.Text
-        mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
-        mysql_command.SelectCommand.ExecuteNonQuery()
-        mconnection.Close()
-        wait.Close()
+        Try
+            mconnection.Open()
+            Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
+            mysql_command.SelectCommand = mconnection.CreateCommand()
+            mysql_command.SelectCommand.CommandText = mcommand
+            mysql_command.SelectCommand.CommandType = CommandType.Text
+            mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
+            mysql_command.SelectCommand.ExecuteNonQuery()
+        Finally
+            mconnection.Close()
+            wait.Close()
+        End Try
 
         mregroup_required = True
         mchange = "packages"
@@ -243,15 +249,18 @@ Partial Public Class frmWeightAdjuster
         wait.SetCaption("Reseting Entry Code to 1 . . .")
 
         Dim mconnection As New MySql.Data.MySqlClient.MySqlConnection(utilities.get_connection_string)
-        mconnection.Open()
-        Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
-        mysql_command.SelectCommand = mconnection.CreateCommand()
-        mysql_command.SelectCommand.CommandText = mcommand
-        mysql_command.SelectCommand.CommandType = CommandType.Text
-        mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
-        mysql_command.SelectCommand.ExecuteNonQuery()
-        mconnection.Close()
-        wait.Close()
+        Try
+            mconnection.Open()
+            Dim mysql_command As New MySql.Data.MySqlClient.MySqlDataAdapter
+            mysql_command.SelectCommand = mconnection.CreateCommand()
+            mysql_command.SelectCommand.CommandText = mcommand
+            mysql_command.SelectCommand.CommandType = CommandType.Text
+            mysql_command.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
+            mysql_command.SelectCommand.ExecuteNonQuery()
+        Finally
+            mconnection.Close()
+            wait.Close()
+        End Try
 
         mregroup_required = True
 
