@@ -279,7 +279,7 @@ Partial Public Class FrmInventory
     End Sub
 
     Private Sub textitemsearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles textitemsearch.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso textitemsearch.Text.Trim.Length > 0 Then
             Dim mdataset As DataSet
 
             'item-like search using like with wild cards
