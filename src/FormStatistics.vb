@@ -261,7 +261,7 @@ Public Class FormStatistics
         Dim paramvalues() As String
 
         dstart = utilities.convert_date_to_string(CDate(datestarting.EditValue))
-        dend = utilities.convert_date_to_string(CDate(dateending.EditValue))
+        dend = utilities.convert_date_to_string(CDate(dateending.EditValue).Date.AddDays(1).AddSeconds(-1))
 
         msql = "select * from view_data_entry_performance "
         Dim dateselection As String = ""

@@ -72,7 +72,7 @@ Partial Public Class FrmMain
                     mcriteria = mcriteria & " and date_created >= @mstarting_date"
                     mcriteria = mcriteria & " and date_created <= @mending_date"
                     mstarting_date = convert_date_to_string(Datestartdate.EditValue)
-                    mending_date = convert_date_to_string(DateEndDate.EditValue)
+                    mending_date = convert_date_to_string(CDate(DateEndDate.EditValue).Date.AddDays(1).AddSeconds(-1))
                 End If
                 ' Index 0 only shows the status column and filters nothing. Indexes 1 to 3 filter
                 ' on the literal status text.

@@ -303,7 +303,7 @@ Partial Public Class FrmMain
                 ' Dates are bound as strings produced by convert_date_to_string, not as date
                 ' parameters.
                 mstartingdate = convert_date_to_string(CDate(Datestartdate.EditValue))
-                mselect = convert_date_to_string(CDate(DateEndDate.EditValue))
+                mselect = convert_date_to_string(CDate(DateEndDate.EditValue).Date.AddDays(1).AddSeconds(-1))
 
 
             End If

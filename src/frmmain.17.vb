@@ -230,10 +230,10 @@ Partial Public Class FrmMain
             blnSwitch = True
             msql += " and date_created >= @mstarting_date"
             msql += " and date_created <= @mending_date"
-            ' Both bounds get a time of 00:00:00, so the end day only matches rows stamped at its
-            ' midnight; later times that day fall outside the range.
+            ' convert_date_to_string already gives a time, so the end bound is built from the last
+            ' second of the end day (23:59:59), and the whole end day is inside the range.
             mtstartdate = convert_date_to_string(Me.Datestartdate.EditValue) + " 00:00:00"
-            MtEndDate = convert_date_to_string(Me.DateEndDate.EditValue) + " 00:00:00"
+            MtEndDate = convert_date_to_string(CDate(Me.DateEndDate.EditValue).Date.AddDays(1).AddSeconds(-1))
         End If
 
 
@@ -432,7 +432,7 @@ Partial Public Class FrmMain
         textrptunits_sum.Text = supplier_line("rpt_unit")
         textsupplWeight_sum.Text = supplier_line("suppl_weight")
         textsuppl_qty_unit_sum.Text = supplier_line("suppl_weight_unit")
-        textsuppl_weight_unit_sum.Text = supplier_line("suppl_weight")
+        textsuppl_weight_unit_sum.Text = supplier_line("suppl_weight_unit")
         textsupplDescription_sum.Text = supplier_line("suppl_desc")
         textsupplementaryqty_sum.Text = supplier_line("suppl_qty")
         textsuppvalue.EditValue = supplier_line("cif_value")
