@@ -86,7 +86,7 @@ Public Class frmratio
             Return
         End If
         mitem_table = New DataTable
-        mquery = "update data_entry_items set additional_charge = (invoice_amount - discount) * @madditional_ratio " & _
+        mquery = "update data_entry_items set additional_charge = invoice_amount * @madditional_ratio " & _
                 " where record_number = @mrecord"
 
         mrecord_query = "update data_entry_items set additional_charge = additional_charge + @mdifference where record_number = @mrecord"
