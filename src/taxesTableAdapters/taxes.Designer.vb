@@ -141,7 +141,7 @@ Namespace taxesTableAdapters
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "select  entry_no, entry_code,  sum(original_taxes) as original_taxes, sum(taxes) as"& _ 
-                " taxes, sum(original_taxes - taxes) as revenue_loss from data_entry_duties"
+                " taxes, sum(original_taxes - taxes) as revenue_loss from data_entry_duties group by entry_no, entry_code"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
