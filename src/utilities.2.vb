@@ -82,8 +82,8 @@ Partial Module utilities
                            mcif_value, mimptduty, mgst, mrrd,
            met, mfreight, mbz_cost, mlandcost, mtransfer, mexcise_mode, mexcise_divisor, mexcise_rate, msupplier_fob, mconsolidator_id, mupc, msocial_fee_code, madmin_fee_code}
 
-        ' A failure is only shown in a message box and then swallowed. The caller gets no signal
-        ' and carries on as if the line were saved.
+        ' A failure is shown in a message box and then passed on to the caller, so the caller
+        ' does not carry on as if the line were saved.
         Try
             Dim dataset As DataSet = DataAccessLayer.generic_dataset(DataAccessLayer.InsertUpdate, "sp_data_entry_items", parameter_names, parameter_values)
             parameter_names = Nothing
@@ -91,6 +91,7 @@ Partial Module utilities
 
         Catch
             MessageBox.Show(Err.Description, "Error Saving the Current record", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -289,6 +290,7 @@ Partial Module utilities
         Dim qstring As String = "update data_entry_items set package_code = 'BO'  where entry_no = @mentry_no and entry_code = @mentry_code and bond = 'Y' and packing_list > quantity"
 
         Dim conn As New MySqlConnection(get_connection_string())
+        Try
         conn.Open()
 
         Dim DBDA As New MySqlDataAdapter
@@ -298,7 +300,9 @@ Partial Module utilities
         DBDA.SelectCommand.Parameters.AddWithValue("@mentry_no", mentry_number)
         DBDA.SelectCommand.Parameters.AddWithValue("@mentry_code", mentry_code)
         DBDA.SelectCommand.ExecuteNonQuery()
+        Finally
         conn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -349,7 +353,7 @@ Partial Module utilities
         ' case totalparts is 0 and the SUM is NULL.
         Qstring = "select count(entry_no) as totalparts, sum(case when assessment_status  = 'APPROVED' then 1 else 0 end) as approved from data_entry_bodies where entry_no = @mentry_number "
         dataset = DataAccessLayer.generic_dataset(DataAccessLayer.ReadOnly, Qstring, {"@mentry_number"}, {mentry_number})
-        If dataset.Tables(0).Rows.Count > 0 Then
+        If dataset.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(dataset.Tables(0).Rows(0).Item("approved")) Then
 
             With dataset.Tables(0).Rows(0)
                 ' The header is closed only when every body part is APPROVED. A single unapproved
@@ -361,9 +365,12 @@ Partial Module utilities
                     DBCOMM.CommandType = CommandType.Text
                     DBCOMM.Parameters.AddWithValue("@mentry_number", mentry_number)
 
+                    Try
                     DBCONN.Open()
                     DBCOMM.ExecuteNonQuery()
+                    Finally
                     DBCONN.Close()
+                    End Try
                 Else
                     close_entry = " Additonal part entries remain to be approved"
                 End If
