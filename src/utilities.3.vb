@@ -57,10 +57,9 @@ Partial Module utilities
                 ' The loop never exits early, so the last matching child wins. If children 0 and 2
                 ' both match, main.openmdiindex ends as 2.
                 For findex = 0 To callingform.MdiChildren.Length - 1
-                    ' Is compares object references, so a child matches only when its Tag holds
-                    ' the very same String instance as tag. An equal string built at run time does
-                    ' not match.
-                    If (callingform.MdiChildren(findex).Tag Is tag) Then
+                    ' Object.Equals compares values, so a child matches when its Tag holds a String
+                    ' equal in text to tag, even one built at run time.
+                    If (Object.Equals(callingform.MdiChildren(findex).Tag, tag)) Then
                         mopened = True
                         main.openmdiindex = findex
                     End If
@@ -69,7 +68,7 @@ Partial Module utilities
                 ' Any form not named FormAlreNoMain must be an MDI child here. Otherwise
                 ' MdiParent is Nothing and this line throws.
                 For findex = 0 To callingform.MdiParent.MdiChildren.Length - 1
-                    If (callingform.MdiParent.MdiChildren(findex).Tag Is tag) Then
+                    If (Object.Equals(callingform.MdiParent.MdiChildren(findex).Tag, tag)) Then
                         mopened = True
                         main.openmdiindex = findex
                     End If
