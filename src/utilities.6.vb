@@ -45,8 +45,11 @@ Partial Module utilities
         command.Parameters("@mimage").Value = imagedata
 
         command.Connection.Open()
-        command.ExecuteNonQuery()
-        command.Connection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            command.Connection.Close()
+        End Try
 
     End Sub
     Public Function locate_employee_signature(ByVal mcode As String) As Image
@@ -308,6 +311,7 @@ Partial Module utilities
 
         Dim connection As New MySqlConnection(get_connection_string)
         connection.Open()
+        Try
         Dim cmd As MySqlDataAdapter = New MySqlDataAdapter
 
         cmd.SelectCommand = connection.CreateCommand
@@ -338,7 +342,9 @@ Partial Module utilities
 
         cmd.SelectCommand.ExecuteNonQuery()
 
-        connection.Close()
+        Finally
+            connection.Close()
+        End Try
 
     End Sub
 
