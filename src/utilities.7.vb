@@ -21,8 +21,10 @@ Partial Module utilities
                 Dim group As Double = Int(iNum / 1000)
                 Dim [rem] As Integer = iNum - group * 1000
                 iNum = group
-                result = GroupToWords([rem]) & " " & _
-                    multipliers(multipler) & ", " & result
+                If [rem] > 0 Then
+                    result = GroupToWords([rem]) & " " & _
+                        multipliers(multipler) & ", " & result
+                End If
                 multipler = multipler + 1
             Loop
             ' Remove a trailing ", " if present.
@@ -42,7 +44,7 @@ Partial Module utilities
         Static dig0to19() As String = {"zero", "one", "two", _
             "three", "four", "five", "six", "seven", "eight", "nine", _
             "ten", "eleven", "twelve", "thirteen", "fourteen", _
-            "fifteen", "sixteen", "seventeen", "eightteen", "nineteen"}
+            "fifteen", "sixteen", "seventeen", "eighteen", "nineteen"}
         Static tens() As String = {"twenty", "thirty", "forty", _
             "fifty", "sixty", "seventy", "eighty", "ninety"}
 
@@ -480,8 +482,11 @@ Partial Module utilities
         mcomm.Parameters.AddWithValue("@mentry_no", mentry_no)
         mcomm.Parameters.AddWithValue("@mrecord_number", mrecord_number)
         mconn.Open()
-        mcomm.ExecuteNonQuery()
-        mconn.Close()
+        Try
+            mcomm.ExecuteNonQuery()
+        Finally
+            mconn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns a single row of sums. For an entry with no items, MySQL still returns that row, with
