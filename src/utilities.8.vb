@@ -207,7 +207,7 @@ Partial Module utilities
 
             ' These values pair with mparameters by position, so both lists must keep the same
             ' order. invoice_group and agreement_code exist only as aliases in the grouping query.
-            mvalues = {.Item("entry_no"), .Item("entry_code"), .Item("country_code"), .Item("tariff_no"), .Item("invoice_group"), .Item("currency_code"),
+            Dim mitems() As Object = {.Item("entry_no"), .Item("entry_code"), .Item("country_code"), .Item("tariff_no"), .Item("invoice_group"), .Item("currency_code"),
                        .Item("exchange_rate"), .Item("regime_code"), .Item("cpc_code"), .Item("procedure_code"), .Item("ec_code"), .Item("package_code"), .Item("preceeding_code"),
                        .Item("rpt_unit"), .Item("license_number"), .Item("id_rate"), .Item("gst_rate"), .Item("et_rate"), .Item("rrd_rate"),
             .Item("rrd_mode"), .Item("suppl_desc"), .Item("suppl_weight_unit"), .Item("quantity"), .Item("packages"), .Item("gross_weight"),
@@ -216,6 +216,7 @@ Partial Module utilities
             .Item("cif_value"), .Item("freight"), .Item("description"), .Item("agreement_code"), .Item("excise_taxes"), .Item("rrdrate_id"), .Item("exciserate_id"), .Item("vin_number") & "",
             .Item("id_rate_exemption"), .Item("excise_rate"), .Item("excise_rate_exemption"), .Item("excise_mode"), .Item("excise_divisor"), .Item("rrd_rate_exemption"), .Item("rrd_unit"), .Item("consolidator_id"),
             .Item("et_rate_exemption"), .Item("gst_rate_exemption"), .Item("social_fee"), .Item("admin_fee")}
+            mvalues = Array.ConvertAll(Of Object, String)(mitems, Function(x) If(IsDBNull(x), Nothing, CStr(x)))
 
             Dim mres = generic_dataset(1, msql, mparameters, mvalues)
         End With
