@@ -27,10 +27,10 @@ Public Class xtraPerformance
         ' These fields are only ever added to here, never reset, so printing the same instance
         ' again adds onto the earlier totals. Example: interval_process values 2 and 5 give
         ' mprocess 7 with mcounter 2.
-        mprocess += GetCurrentColumnValue("interval_process")
-        msubmission += GetCurrentColumnValue("interval_submission")
-        mapproval += GetCurrentColumnValue("interval_approval")
-        mdelivery += GetCurrentColumnValue("interval_delivery")
+        If Not IsDBNull(GetCurrentColumnValue("interval_process")) Then mprocess += GetCurrentColumnValue("interval_process")
+        If Not IsDBNull(GetCurrentColumnValue("interval_submission")) Then msubmission += GetCurrentColumnValue("interval_submission")
+        If Not IsDBNull(GetCurrentColumnValue("interval_approval")) Then mapproval += GetCurrentColumnValue("interval_approval")
+        If Not IsDBNull(GetCurrentColumnValue("interval_delivery")) Then mdelivery += GetCurrentColumnValue("interval_delivery")
 
     End Sub
 
@@ -84,7 +84,7 @@ Public Class xtraPerformance
     End Sub
 
     Private Sub xrsubmitted_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrsubmitted.BeforePrint
-        If GetCurrentColumnValue("actual_dropoff") >= mstarting And GetCurrentColumnValue("actual_dropoff") <= mending Then
+        If Not IsDBNull(GetCurrentColumnValue("actual_dropoff")) AndAlso GetCurrentColumnValue("actual_dropoff") >= mstarting AndAlso GetCurrentColumnValue("actual_dropoff") <= mending Then
             Me.xrsubmitted.Text = "✓"
         Else
             Me.xrsubmitted.Text = ""
@@ -93,7 +93,7 @@ Public Class xtraPerformance
     End Sub
 
     Private Sub xrapproved_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrapproved.BeforePrint
-        If GetCurrentColumnValue("assessment_date") >= mstarting And GetCurrentColumnValue("assessment_date") <= mending Then
+        If Not IsDBNull(GetCurrentColumnValue("assessment_date")) AndAlso GetCurrentColumnValue("assessment_date") >= mstarting AndAlso GetCurrentColumnValue("assessment_date") <= mending Then
             Me.xrapproved.Text = "✓"
         Else
             Me.xrapproved.Text = ""
