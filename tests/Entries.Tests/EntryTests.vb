@@ -131,4 +131,30 @@ Public Class EntryTests
         Assert.Single(mrows)
         Assert.Equal({1D, 8D, 5D}, {CDec(mrows(0)("line_number")), CDec(mrows(0)("id_rate")), CDec(mrows(0)("changed_id_rate"))})
     End Sub
+
+    ' Build Entry Summary on lines whose duties and taxes are not yet worked out: the summary is still built, one row per group.
+    <Fact>
+    Public Sub Summary_is_built_before_the_taxes_are_worked_out()
+        Assert.Equal(2, utilities.select_entry_summary(new_entry()).Tables(0).Rows.Count)
+    End Sub
+
+    ' Entry approval closes the header through close_entry; an entry without parts gets the cannot-locate message.
+    <Fact>
+    Public Sub Closing_an_entry_without_parts_says_it_cannot_be_located()
+        Assert.Equal("Well this is embarassing - cannot locate selected entry header", utilities.close_entry(new_entry()))
+    End Sub
+
+    ' Find Entry from today to today: an entry created now is found and opens, and the status bar shows its number.
+    <Fact>
+    Public Sub Entry_created_now_is_found_by_dates_ending_today_and_opens()
+        Dim mentry = new_entry()
+        sql("update data_entryheader set reference_number = concat('T1-', @e), date_created = now() where entry_no = @e", mentry)
+        Dim f = entry_form(mentry)
+        member(f, "texttracking").EditValue = "T1-" & mentry
+        member(f, "Datestartdate").EditValue = Today : member(f, "DateEndDate").EditValue = Today
+        f.load_entries("MODIFY", True, "N", main.musername)
+        Assert.Equal(CStr(mentry), member(f, "textentrynumber").Text)
+        Assert.Equal(CStr(mentry), member(f, "BEISelectedEntry").EditValue)
+        f.Close()
+    End Sub
 End Class

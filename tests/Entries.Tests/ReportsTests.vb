@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Windows.Forms
 Public Class ReportsTests
     Private Shared Function rows(ByVal cols As String, ParamArray values As Object()()) As DataTable
         Dim t As New DataTable
@@ -45,5 +46,25 @@ Public Class ReportsTests
         Assert.DoesNotContain("Revenue Loss", mtext)
         member("XrSubreport3").Visible = True
         Assert.Matches("Total Revenue Loss +50\.00", text_of(r))
+    End Sub
+
+    ' Reports ▾ Out of Charge Note: the package count is printed in words on both copies of the note.
+    <Fact>
+    Public Sub Out_of_charge_note_prints_the_package_count_in_words()
+        main.musergroup = "ADMINISTRATOR"
+        Dim f As New Entries.FrmMain
+        f.Show()
+        Dim member = Function(n As String) f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+        member("LineItemGridControl").DataSource = rows("line_number", {1})
+        For Each mcase In {({1000000, "one million"}), ({18, "eighteen"})}
+            member("texttotal_packages").EditValue = mcase(0)
+            Dim mopen = Application.OpenForms.Cast(Of Form).ToList()
+            f.GetType().GetMethod("BarButtonOutofCharge_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, Nothing})
+            Dim mpreview = Application.OpenForms.Cast(Of Form).Except(mopen).Single()
+            Dim mtext = mpreview.Controls(0).Text
+            mpreview.Close()
+            Assert.Matches("(?m)in words " & mcase(1) & " .* in words " & mcase(1) & "\r?$", mtext)
+        Next
+        f.Close()
     End Sub
 End Class
