@@ -41,7 +41,8 @@ Public Class OperationsTests
         Return e
     End Function
 
-    ' Cost Sheet (Add Costs for the entry): 80 spread by CIF gives 20 and 60; the cost sheet adds them to each line's CIF, duties and GST.
+    ' Cost Sheet (Add Costs for the entry): 80 spread by CIF gives 20 and 60, the breakdown the cost list's row opens on (the grid level's
+    ' relation); the cost sheet adds them to each line's CIF, duties and GST.
     ' Lines in US dollars at the catalogue's rate: each line's US CIF is its CIF / 2.0175, as on the worksheet.
     <Fact>
     Public Sub Entry_cost_is_spread_over_the_lines_by_cif()
@@ -54,7 +55,11 @@ Public Class OperationsTests
         member(f, "btnnewcostings").PerformClick()
         member(f, "textcost").EditValue = 80D
         member(f, "btnsavecostings").PerformClick()
-        t.Stop() : f.Close()
+        t.Stop()
+        Dim mcosts = member(f, "GridControl1")
+        Dim mbreakdown = CType(mcosts.DataSource, DataTable).Rows(0).GetChildRows(CStr(mcosts.LevelTree.Nodes(0).RelationName))
+        f.Close()
+        Assert.Equal({20D, 60D}, mbreakdown.Select(Function(r) CDec(r("amount"))))
         Dim mrows = sql("select total_cost, us_cif from view_cost_sheet where entry_no = @p0 order by cif_local", e).Rows.Cast(Of DataRow)
         Assert.Equal({142.5D, 427.5D}, mrows.Select(Function(r) CDec(r(0))))
         Assert.Equal({Math.Round(100D / 2.0175D, 2), Math.Round(300D / 2.0175D, 2)}, mrows.Select(Function(r) CDec(r(1))))
@@ -146,26 +151,54 @@ Public Class OperationsTests
         Assert.Contains("ROT-0001", ds.Tables(2).Rows.Cast(Of DataRow).Select(Function(r) r("rotation_number").ToString))
     End Sub
 
-    ' Port Over Data: connected to the legacy database (tests/data/legacy_brokerage.sql), its importers and inventory are imported.
-    <Fact>
-    Public Sub Port_over_data_brings_legacy_importers_and_inventory()
+    ' Port Over Data: the legacy database (tests/data/legacy_brokerage.sql) loaded afresh.
+    Private Shared Sub load_legacy_database()
         Dim mscript As String = IO.Path.GetFullPath("../../../data/legacy_brokerage.sql")
         Process.Start("bash", "-c ""mysql -u root -e 'drop database if exists legacy_brokerage; create database legacy_brokerage;" &
             " grant all on legacy_brokerage.* to entries@localhost' && mysql -u root legacy_brokerage < '" & mscript & "'""").WaitForExit()
-        sql("delete from cat_importers where code = 'L-IMP1'; delete from cat_inventory where stock_no = 'L-100'")
+    End Sub
+    ' Port Over Data connected to the legacy database: each preview button given shows its legacy table, and Import brings it over.
+    Private Shared Sub port_over(ParamArray mpreviews As String())
         Dim t = answer_boxes()
         Dim f As New BrokerageDBImport
         f.Show()
         member(f, "textserveraddress").Text = "localhost" : member(f, "textdatabase").Text = "legacy_brokerage"
         member(f, "textusername").Text = "entries" : member(f, "textpassword").Text = "entries"
         member(f, "btnconnect").PerformClick()
-        For Each mpreview In {"btmimporters", "btninventory"}
+        For Each mpreview In mpreviews
             member(f, mpreview).PerformClick()
             member(f, "btnImportTable").PerformClick()
         Next
         t.Stop() : f.Close()
+    End Sub
+
+    ' Port Over Data: connected to the legacy database, its importers and inventory are imported.
+    <Fact>
+    Public Sub Port_over_data_brings_legacy_importers_and_inventory()
+        load_legacy_database()
+        sql("delete from cat_importers where code = 'L-IMP1'; delete from cat_inventory where stock_no = 'L-100'")
+        port_over("btmimporters", "btninventory")
         Assert.Equal("LEGACY IMPORTER LTD", sql("select name from cat_importers where code = 'L-IMP1'").Rows(0)(0))
         Assert.Equal("NOTEBOOK COMPUTER", sql("select item_name from cat_inventory where stock_no = 'L-100'").Rows(0)(0))
+    End Sub
+
+    ' Port Over Data, entry bodies then entry lines. Legacy entry 1003, with no approval, payment or delivery date, comes after 1001, which has
+    ' all three: its body gets 1/1/1900 for each. The legacy lines are only the entry's two (placeorder is read as their quantity): its car
+    ' (line 3) brings its vehicle, the spare parts after it (no vehicles row) bring none.
+    <Fact>
+    Public Sub Port_over_data_gives_entries_and_lines_no_dates_or_vehicle_of_the_one_before()
+        Dim e = new_entry()
+        load_legacy_database()
+        sql("insert into legacy_brokerage.datafile (entry_no, vessel) values (@p0, 'SEA TRADER'); insert into legacy_brokerage.entries (entry_no, cust_id) values (@p0, 'L-IMP1');" &
+            " delete from legacy_brokerage.ce; insert into legacy_brokerage.ce (entry_no, line_no, item_description, hsnum, placeorder, invoice_date) values" &
+            " (@p1, 3, 'PORTED CAR', '8703.2300', '1', '2024-02-20'), (@p1, 4, 'PORTED SPARE PARTS', '8708.2900', '4', '2024-02-20');" &
+            " insert into legacy_brokerage.vehicles (entry_no, line_no, vin, make, mileage) values (@p1, 3, 'JH4KA7650MC000001', 'ACURA', '30000')", 1003, e)
+        port_over("btnBodies", "btnLines")
+        Dim mdates = sql("select assessment_date, date_paid, date_delivered from data_entry_bodies where entry_no = @p0 and entry_code = 0", 1003).Rows(0).ItemArray
+        sql("delete from data_entry_bodies where entry_no in (@p0, @p1) and entry_code = 0", 1001, 1003)
+        Assert.Equal({#1/1/1900#, #1/1/1900#, #1/1/1900#}, mdates.Select(Function(x) CDate(x)))
+        Dim mvehicles = sql("select description, concat(ifnull(vin_number, ''), vehicle_make) from data_entry_items where entry_no = @p0 and description like 'PORTED%' order by line_number", e)
+        Assert.Equal({"PORTED CAR JH4KA7650MC000001ACURA", "PORTED SPARE PARTS "}, mvehicles.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
     End Sub
 
     ' Client Invoices: two bills made one after the other in one window each show and save their own two lines, numbered 1 and 2.
@@ -244,5 +277,23 @@ Public Class OperationsTests
         t.Stop() : f.Close()
         Assert.Equal({"STK001,,Laptop,1.000,1.000,100.00,122.50,122.5000", "STK001,,Laptop,3.000,1.000,300.00,367.50,122.5000"},
                      IO.File.ReadAllLines(IO.Path.Combine(main.gexport_path, "CE_" & e & ".TXT")))
+    End Sub
+
+    ' Ratio (entry workstation): the invoice's lines 100 (discount 50), 300 and 200 all selected, Additional 60 is spread by their gross amounts:
+    ' 10, 30 and 20.
+    <Fact>
+    Public Sub Additional_charge_is_spread_over_the_selected_lines_by_their_amounts()
+        Dim e = new_entry(), t = answer_boxes()
+        sql("update data_entry_items set discount = 50 where entry_no = @p0 and line_number = 1;" &
+            " insert into data_entry_items (entry_no, line_number, invoice_number, stock_no, tariff_no, quantity, description, invoice_amount, currency_code," &
+            " exchange_rate, gross_weight, cif_value, created_by) values (@p0, 3, 'INV-OP', 'STK001', '8471.3000', 2, 'Laptop', 200, 'BZD', 1, 20, 200, 'OPTEST')", e)
+        Dim f As New frmratio With {.mentry_number = e}
+        f.Show()
+        handler(f, "ratioView_Click")
+        member(f, "btnselect").PerformClick()
+        member(f, "textadditional").EditValue = 60D
+        member(f, "btnadditional").PerformClick()
+        t.Stop() : f.Close()
+        Assert.Equal({10D, 30D, 20D}, sql("select additional_charge from data_entry_items where entry_no = @p0 order by line_number", e).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
     End Sub
 End Class
