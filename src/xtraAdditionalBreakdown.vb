@@ -1,4 +1,4 @@
-''' <summary>The additional-charges breakdown. Only btnprintChargelisting_Click (frmmain.17.vb), which no control
+''' <summary>The additional-charges breakdown. Only btnprintChargelisting_Click (FrmMain.ChargesAndHeaderLookups.vb), which no control
 ''' calls, prints it, so it holds no bands of its own.</summary>
 Public Class xtraAdditionalBreakdown
     Inherits DevExpress.XtraReports.UI.XtraReport

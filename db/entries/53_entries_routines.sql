@@ -427,7 +427,7 @@ BEGIN
   WHEN 'DISPLAY_AUDIT' THEN
     SELECT *, 'DELETED' AS operation, 'N' AS selected FROM data_entry_items_deleted WHERE entry_no = mentry ORDER BY line_number;
   WHEN 'EXPORT_ITEMS' THEN
-    -- Export to POS: each line's stock, quantity and costs, none NULL (FrmMain.19.vb copies each into a String)
+    -- Export to POS: each line's stock, quantity and costs, none NULL (FrmMain.ExportApprovalAndRates.vb copies each into a String)
     SELECT l.stock_no, l.upc_code, l.description, l.quantity, l.units_per_pack AS stock_quantity, l.cif_value,
       l.duty_paid + l.gst_paid + l.added_cost AS shipment_cost, ROUND((l.duty_paid + l.gst_paid + l.added_cost) / IF(l.quantity = 0, 1, l.quantity), 4) AS unit_cost
       FROM view_cost_lines l WHERE l.entry_no = mentry ORDER BY l.invoice_number, l.line_number;

@@ -81,7 +81,7 @@ Public Class EntryTests
         f.Close()
     End Sub
 
-    ' The header shows the names of its previous and loading ports, and dates FrmMain.10.vb can read though none were given.
+    ' The header shows the names of its previous and loading ports, and dates FrmMain.LoadEntries.vb can read though none were given.
     <Fact>
     Public Sub Header_loader_names_the_ports()
         Dim mheader = utilities.sp_data_entryheader_loader("RELOAD", new_entry(), "X", 0).Tables(0).Rows(0)
