@@ -1,4 +1,0 @@
-Partial Class FormAlreNoMain
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class FormPurchaseOrders
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
