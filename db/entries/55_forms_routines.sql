@@ -1,4 +1,4 @@
--- Forms (issue 15): procedures of frmControlsGeneric, frmlocodes, FormRegimeSearch, FormVehicleGrid and FormVerifyPartEntry.
+-- Forms: procedures of frmControlsGeneric, frmlocodes, FormRegimeSearch, FormVehicleGrid and FormVerifyPartEntry.
 DELIMITER //
 
 -- frmControlsGeneric: mcontrol_mode is the menu caption; it picks one (code, description) table. Values are bound, never spliced.
