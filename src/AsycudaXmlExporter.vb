@@ -90,7 +90,7 @@ Module AsycudaXmlExporter
 
         If mdataset.Tables.Contains("attachment") Then
             For Each a As DataRow In mdataset.Tables("attachment").Rows
-                DataAccessLayer.generic_dataset(4, "sp_data_entry_attachments", {"moperation", "mentry_no", "mentry_code", "mcode", "mreference", "mdocument_date", "mattach_all", "mrowid", "musername"},
+                DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_attachments", {"moperation", "mentry_no", "mentry_code", "mcode", "mreference", "mdocument_date", "mattach_all", "mrowid", "musername"},
                     {"ADDITION", mentry, v(a, "entry_code"), v(a, "code"), v(a, "reference"), utilities.convert_date_to_string(v(a, "document_date")), v(a, "attach_all"), 0, muser})
             Next
         End If

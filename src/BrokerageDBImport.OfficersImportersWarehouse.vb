@@ -126,7 +126,7 @@ Partial Public Class BrokerageDBImport
                     ' they get no & "" to turn null into an empty string.
                     values = {"ADDITION", new_row("code_number"), new_row("name"), new_row("street") & "", new_row("city") & "", new_row("district") & "", new_row("pobox") & "", new_row("phone") & "", new_row("fax") & "", new_row("email") & "", new_row("contact") & "", new_row("inactive") & "", new_row("cpc_dutyfree") & "", new_row("cpc_dutypaid") & "", new_row("Tin_number") & "", new_row("default_account") & "", "", "", musername, "XXX", "US"}
 
-                    d_set = generic_dataset(4, sp, params, values)
+                    d_set = generic_dataset(CommandType.StoredProcedure, sp, params, values)
 
                     params = Nothing
                     values = Nothing

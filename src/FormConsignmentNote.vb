@@ -166,7 +166,7 @@ Public Class FormConsignmentNote
                                      "", "", "", "", "", _
                                     "", "", "", "", "", _
                                     "", "", "", main.musername, textinitials.EditValue, ""}
-        Dim mdataset As DataSet = DataAccessLayer.generic_dataset(4, "sp_cat_importers", mfields, mdata_row)
+        Dim mdataset As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_importers", mfields, mdata_row)
         ' Once saved, the initials cannot be edited again on this form, and the note fields become
         ' editable.
         btninitials.Enabled = False

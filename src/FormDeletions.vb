@@ -29,7 +29,7 @@ Public Class FormDeletions
         mquery += " record_number, 'N' as selected  from data_entry_items_deleted where entry_no = @mentry_number;"
         Dim mArguments1() As String = {"@mentry_number"}
         Dim mValues1() As String = {mentry_number}
-        Dim tresults As DataSet = DataAccessLayer.generic_dataset(1, mquery, mArguments1, mValues1)
+        Dim tresults As DataSet = DataAccessLayer.generic_dataset(CommandType.Text, mquery, mArguments1, mValues1)
         mArguments1 = Nothing
         mValues1 = Nothing
         Return tresults
@@ -42,7 +42,7 @@ Public Class FormDeletions
         mquery += "delete from data_entry_items where record_number = @mrecord_number"
         Dim mArguments1() As String = {"@mrecord_number"}
         Dim mValues1() As String = {mrecord_number}
-        Dim tresults As DataSet = DataAccessLayer.generic_dataset(1, mquery, mArguments1, mValues1)
+        Dim tresults As DataSet = DataAccessLayer.generic_dataset(CommandType.Text, mquery, mArguments1, mValues1)
         mArguments1 = Nothing
         mValues1 = Nothing
     End Sub

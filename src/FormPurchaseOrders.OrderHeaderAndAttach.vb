@@ -88,7 +88,7 @@ Partial Public Class FormPurchaseOrders
     End Sub
 
     Private Sub FormPurchaseOrders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ds As DataSet = generic_dataset(4, "sp_entry_controls", New String() {"moperation", "mcurrent_user", "mentry_no"}, New String() {"ENTRIES", musername, "0"})
+        Dim ds As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_entry_controls", New String() {"moperation", "mcurrent_user", "mentry_no"}, New String() {"ENTRIES", musername, "0"})
         bind_lookup(lookupcountry, ds.Tables(0), "description", "code")
         bind_lookup(LookUpSupplier, ds.Tables(2), "name", "code")
         bind_lookup(lookupcurrency, ds.Tables(3), "description", "code")
@@ -133,7 +133,7 @@ Partial Public Class FormPurchaseOrders
         Dim mselectedvalue() As String = {moperation, morder_number, mclosed, musername, mcomments, mfreight, mxchrate, mentry_ratio, mfob_value, _
             msupplier_code, mcountry, mreference, minsurance_rate, minsurance, mexpected_arrival, mexpected_vessel, mentry_number, mcurrency_code, _
             magreement_code, mdocument_type, mdocument_number, minvoice_number, mregime_code}
-        Return generic_dataset(4, "sp_data_purchase_orders", mselectedparameter, mselectedvalue)
+        Return generic_dataset(CommandType.StoredProcedure, "sp_data_purchase_orders", mselectedparameter, mselectedvalue)
     End Function
 
     Private Sub btnneworder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnneworder.Click

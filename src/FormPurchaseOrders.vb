@@ -229,7 +229,7 @@ Partial Public Class FormPurchaseOrders
 
         mparameters(0) = "@morder_number"
         mvalues(0) = textordernumber.EditValue
-        mdataset = DataAccessLayer.generic_dataset(1, mpurchases_sql, mparameters, mvalues)
+        mdataset = DataAccessLayer.generic_dataset(CommandType.Text, mpurchases_sql, mparameters, mvalues)
 
         myreport.DataSource = mdataset.Tables(0)
 
@@ -478,7 +478,7 @@ Partial Public Class FormPurchaseOrders
 
         ' The line numbers are read fresh, so lines added or removed since the grid was loaded are
         ' included.
-        mdataset = DataAccessLayer.generic_dataset(1, "select line_no from data_purchase_orders_items where order_number = @morder_number", New String(0) {"@morder_number"}, New String(0) {mpurchase_order})
+        mdataset = DataAccessLayer.generic_dataset(CommandType.Text, "select line_no from data_purchase_orders_items where order_number = @morder_number", New String(0) {"@morder_number"}, New String(0) {mpurchase_order})
 
         For Each mrow In mdataset.Tables(0).Rows
 

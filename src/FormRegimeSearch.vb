@@ -19,7 +19,7 @@ Public Class FormRegimeSearch
                 Me.Text = "Financial Transactions"
                 Dim mselectedparameter() As String = {"moperation"}
                 Dim mselectedvalue() As String = {"SELECTION"}
-                GridControl3.DataSource = DataAccessLayer.generic_dataset(4, "sp_cat_financial_transactions", mselectedparameter, mselectedvalue).Tables(0)
+                GridControl3.DataSource = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_financial_transactions", mselectedparameter, mselectedvalue).Tables(0)
         End Select
     End Sub
 

@@ -36,7 +36,7 @@ Public Class FormReopen
             ' Values pair with the field names above by position, so both arrays must keep the
             ' same order and length.
             Dim values() As String = {"REOPEN_ENTRY", mentry_no, 0, "", convert_date_to_string(Date.Today), musername, convert_date_to_string(Date.Today), convert_date_to_string(Date.Today), "", convert_date_to_string(Now)}
-            Dim result_ds As DataSet = generic_dataset(4, "sp_approve_entry", fields, values)
+            Dim result_ds As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_approve_entry", fields, values)
 
             MessageBox.Show("Process Completed.  The Entry has been reopened.", "Reopen Transaction", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -21,7 +21,7 @@ Public Class FormSocialExemptions
         ' fees, 2 is the grid list.
         Dim sql01 As String = "select fee_code, description from cat_fees_additional; select fee_code, description from cat_fees_admin; " & sql1_view
         Dim marr_parnames(-1) As String, marr_parvalues(-1) As String
-        ds_results = generic_dataset(1, sql01, marr_parnames, marr_parvalues)
+        ds_results = generic_dataset(CommandType.Text, sql01, marr_parnames, marr_parvalues)
         labelmode.Text = ""
         If mcode_type = "SOCIAL" Then
             With cbosocialfee.Properties
@@ -55,7 +55,7 @@ Public Class FormSocialExemptions
             sql01 = "select fee_code, description from cat_fees_admin; "
         End If
         Dim marr_parnames(-1) As String, marr_parvalues(-1) As String
-        ds_results = generic_dataset(1, sql01, marr_parnames, marr_parvalues)
+        ds_results = generic_dataset(CommandType.Text, sql01, marr_parnames, marr_parvalues)
 
         With cbosocialfee.Properties
             .DataSource = ds_results.Tables(0)
@@ -154,7 +154,7 @@ Public Class FormSocialExemptions
         marr_parvalue(6) = mrecord_number
         marr_parvalue(7) = mcode_type
 
-        ds_results = generic_dataset(1, sql01, marr_parnames, marr_parvalue)
+        ds_results = generic_dataset(CommandType.Text, sql01, marr_parnames, marr_parvalue)
         Return ds_results
     End Function
     Private Sub GridControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
@@ -183,7 +183,7 @@ Public Class FormSocialExemptions
             Dim marr_parvalue(0) As String
             marr_parvalue(0) = objrow("record_number")
             Dim ds_results As DataSet
-            ds_results = generic_dataset(1, sql01, marr_parnames, marr_parvalue)
+            ds_results = generic_dataset(CommandType.Text, sql01, marr_parnames, marr_parvalue)
 
             ' The fee list is bound before EditValue is set below, so the lookup can show the
             ' matching description.

@@ -186,7 +186,7 @@ Public Class FormStatistics
         ' Convert.ToString turns an unset EditValue (Nothing) into an empty string.
         paramfields = {"msupplier", "mimporter", "mregime", "mtariff"}
         paramvalues = {Convert.ToString(Lookupsuppliers.EditValue), Convert.ToString(Lookupimporters.EditValue), Convert.ToString(Lookupregimes.EditValue), Convert.ToString(lookuptariff.EditValue)}
-        ds = DataAccessLayer.generic_dataset(1, queryset1, paramfields, paramvalues)
+        ds = DataAccessLayer.generic_dataset(CommandType.Text, queryset1, paramfields, paramvalues)
         paramfields = Nothing
         paramvalues = Nothing
         Return ds
@@ -288,7 +288,7 @@ Public Class FormStatistics
         msql = msql & " avg(interval_delivery) as average_rec FROM view_data_entry_performance " & dateselection & ";"
         paramfields = {"mstarting_date", "mending"}
         paramvalues = {dstart, dend}
-        ds = DataAccessLayer.generic_dataset(1, msql, paramfields, paramvalues)
+        ds = DataAccessLayer.generic_dataset(CommandType.Text, msql, paramfields, paramvalues)
         paramfields = Nothing
         paramvalues = Nothing
         'display report
@@ -405,7 +405,7 @@ Public Class FormStatistics
         ' The values are written into the SQL text, so no parameters are bound.
         paramfields = {}
         paramvalues = {}
-        ds = DataAccessLayer.generic_dataset(1, msql, paramfields, paramvalues)
+        ds = DataAccessLayer.generic_dataset(CommandType.Text, msql, paramfields, paramvalues)
         paramfields = Nothing
         paramvalues = Nothing
         maxi.Xrheading.Text = "Value of Imports Assessed for period " & datestarting.Text & " to " & dateending.Text

@@ -17,7 +17,7 @@ Public Class FormVehicleGrid
                 mselectedvalue(i) = mrow.Item(mselectedparameter(i).Substring(1)) & ""
             Next
         End If
-        Return DataAccessLayer.generic_dataset(4, "sp_vehicle_grid", mselectedparameter, mselectedvalue)
+        Return DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_vehicle_grid", mselectedparameter, mselectedvalue)
     End Function
 
     Private Sub FormVehicleGrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -9,7 +9,7 @@ Public Class FormVerifyPartEntry
     Private Sub FormVerifyPartEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mselectedparameter() As String = {"mentry_no", "mentry_code"}
         Dim mselectedvalue() As String = {mentry_number, mpartentry}
-        Dim myds As DataSet = DataAccessLayer.generic_dataset(4, "sp_verify_part_entry", mselectedparameter, mselectedvalue)
+        Dim myds As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_verify_part_entry", mselectedparameter, mselectedvalue)
         ' Table 0: the part's summary lines with the bond flag of their regime / CPC; table 1: what the warehouse ledger holds for the part.
         GridControl1.DataSource = myds.Tables(0)
         GridControl2.DataSource = myds.Tables(1)

@@ -53,7 +53,7 @@ Partial Public Class FormWarehouseManager
     End Sub
 
     Private Sub FormWarehouseManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ds As DataSet = generic_dataset(4, "sp_entry_controls", New String() {"moperation", "mcurrent_user", "mentry_no"}, New String() {"ENTRIES", musername, "0"})
+        Dim ds As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_entry_controls", New String() {"moperation", "mcurrent_user", "mentry_no"}, New String() {"ENTRIES", musername, "0"})
         Dim mlookups() As Object = {lookupcountry, 0, "description", "code", lookupsupplier, 2, "name", "code", lookupcurrency, 3, "description", "code", _
             lookupregimes, 4, "description", "code", lookuppackages, 12, "description", "code", lookupcpc, 14, "description", "code", _
             lookupprocedures, 15, "description", "code", lookupwarehouses, 20, "description", "code", lookupBondedWhouse, 20, "description", "code", _

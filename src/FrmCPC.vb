@@ -93,7 +93,7 @@ Public Class FrmCPC
         arrV(7) = mdefault_social_fee_code
         arrV(8) = mdefault_admin_fee_code
 
-        objDs = generic_dataset(4, "sp_cat_cpcs", arrN, arrV)
+        objDs = generic_dataset(CommandType.StoredProcedure, "sp_cat_cpcs", arrN, arrV)
 
         Erase arrN
         Erase arrV

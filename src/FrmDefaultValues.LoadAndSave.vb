@@ -26,7 +26,7 @@ Partial Public Class FrmDefaultValues
         ' The stored procedure's result sets are read by position, so the order of its SELECTs
         ' must match every Tables(n) index below. Inserting or removing a result set shifts all
         ' the later indexes.
-        ds = generic_dataset(4, "sp_entry_controls", mkey, mvalue)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_entry_controls", mkey, mvalue)
 
         XtraTabControl1.Enabled = True
         btnSave.Enabled = True

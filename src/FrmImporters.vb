@@ -7,7 +7,7 @@ Public Class FrmImporters
             Dim dssuppliers As DataSet
             ' Tables(1) feeds the importer box and Tables(0) the supplier box, so that order must
             ' be kept.
-            dssuppliers = generic_dataset(4, "sp_refresh_importers_suppliers", New String() {}, New String() {})
+            dssuppliers = generic_dataset(CommandType.StoredProcedure, "sp_refresh_importers_suppliers", New String() {}, New String() {})
             ' When mcalled_by is "ENTRIES" the owner must be FrmMain, or this cast fails.
             With CType(Me.Owner, FrmMain)
                 .cbo_cat_importers.Properties.DataSource = dssuppliers.Tables(1)
@@ -56,7 +56,7 @@ Public Class FrmImporters
         mchoicelist = {"SELECTION", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", musername, "X", "X"}
         ' Tables(0) is the listing, Tables(1) the countries and Tables(2) the warehouses.
         ' Tables(2) is read only in importer mode.
-        dssuppliers = generic_dataset(4, stored_proc, mparameterlist, mchoicelist)
+        dssuppliers = generic_dataset(CommandType.StoredProcedure, stored_proc, mparameterlist, mchoicelist)
         Me.GridControl1.DataSource = dssuppliers.Tables(0)
         Me.GridView1.Columns("code").Caption = "ID Number"
         Me.GridView1.Columns("name").Caption = "Name"
@@ -114,7 +114,7 @@ Public Class FrmImporters
             ' The ticker and country go through CStr of EditValue rather than Text, so the country
             ' sent is the lookup's code and not its description.
             mchoicelist = {moperation, textcode.Text, textname.Text, textstreet.Text, textcity.Text, textdistrict.Text, textpobox.Text, textphone.Text, textfax.Text, textemail.Text, textcontact.Text, minactive, textcpc_dutyfree.Text, textcpc_dutypaid.Text, textTin_number.Text, mdefault_account, textcellular.Text, textwebsite.Text, musername, CStr(Me.textticker.EditValue), CStr(Me.lookupcountry.EditValue)}
-            Dim dssaveobject As DataSet = generic_dataset(4, stored_proc, mparameterlist, mchoicelist)
+            Dim dssaveobject As DataSet = generic_dataset(CommandType.StoredProcedure, stored_proc, mparameterlist, mchoicelist)
             Dim mSaveMessage As String = ""
             ' Save stays disabled after a successful call until New or a grid double-click enables
             ' it again. If the call throws, the button stays enabled.
@@ -182,7 +182,7 @@ Public Class FrmImporters
         ' LOCATE sends the code from the focused row. Ticker and country are sent as empty strings
         ' here, not "X".
         mchoicelist = {"LOCATE", dr("code").ToString, "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", "X", musername, "", ""}
-        dssuppliers = generic_dataset(4, stored_proc, mparameterlist, mchoicelist)
+        dssuppliers = generic_dataset(CommandType.StoredProcedure, stored_proc, mparameterlist, mchoicelist)
         '/FINE TO LOAD
         With Me
             ' This assumes LOCATE returned at least one row for the code.
@@ -251,7 +251,7 @@ Public Class FrmImporters
         ' The grant uses whatever code is in the edit box, meaning the importer last loaded or
         ' typed.
         mchoicelist = {"ADDITION", textcode.Text, textselection.Text}
-        dssuppliers = generic_dataset(4, "sp_cat_importer_warehouse", mparameterlist, mchoicelist)
+        dssuppliers = generic_dataset(CommandType.StoredProcedure, "sp_cat_importer_warehouse", mparameterlist, mchoicelist)
         ' The returned table replaces the attached-warehouse grid.
         GridControl3.DataSource = dssuppliers.Tables(0)
         ' Grant stays disabled until another warehouse row is clicked.

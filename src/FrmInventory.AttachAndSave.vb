@@ -304,7 +304,7 @@ Partial Public Class FrmInventory
             Dim sSQL As String = "select tariff_no from cat_tariff_book where tariff_no = @mtariff_no "
             Dim mlistp() As String = {"mtariff_no"}
             Dim mlists() As String = {texttariff_no.Text}
-            Dim mDataSet As DataSet = generic_dataset(1, sSQL, mlistp, mlists)
+            Dim mDataSet As DataSet = generic_dataset(CommandType.Text, sSQL, mlistp, mlists)
             If mDataSet.Tables(0).Rows.Count = 0 Then
                 MessageBox.Show("Please verify/Check the Tariff Number.  Record not saved", "Invalid Tariff #",
                MessageBoxButtons.OK, MessageBoxIcon.Information)

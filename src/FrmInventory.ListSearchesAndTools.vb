@@ -260,7 +260,7 @@ Partial Public Class FrmInventory
         ' a parameter.
         Dim PARAMETERS(-1) As String
         Dim VALUES(-1) As String
-        MDATASET = DataAccessLayer.generic_dataset(1, O_sql, PARAMETERS, VALUES)
+        MDATASET = DataAccessLayer.generic_dataset(CommandType.Text, O_sql, PARAMETERS, VALUES)
         Dim DIALOG01 As New formtaxrate
         DIALOG01.texthsnumber.Text = drv("tariff_no") & ""
         DIALOG01.GridControl1.DataSource = MDATASET.Tables(0)

@@ -114,7 +114,7 @@ Partial Public Class FrmMain
         msql = "select * from view_data_entry_additional where entry_no = @mentry_no order by batch_number, entry_line_number"
 
         Dim xtraAdditionalBreakdown1 As New xtraAdditionalBreakdown
-        mdset = generic_dataset(1, msql, marray1, marray2)
+        mdset = generic_dataset(CommandType.Text, msql, marray1, marray2)
         btnmodifyentryheader.Enabled = False
         xtraAdditionalBreakdown1.DataSource = mdset.Tables(0)
         xtraAdditionalBreakdown1.ShowPreview()
@@ -246,7 +246,7 @@ Partial Public Class FrmMain
             ' contains-match on the name.
             Dim marray2() As String = {Me.textdeclaration.EditValue, Me.texttracking.EditValue, "%" + Me.textsupplier.Text.Trim() + "%", mtstartdate, MtEndDate}
             Dim mdset As DataSet
-            mdset = generic_dataset(1, msql, marray1, marray2)
+            mdset = generic_dataset(CommandType.Text, msql, marray1, marray2)
             Me.mainsearchcontrolgrid.DataSource = mdset.Tables(0)
         End If
 

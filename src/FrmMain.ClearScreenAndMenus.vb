@@ -350,7 +350,7 @@ Partial Public Class FrmMain
         marguments_values = New String() {textdeclaration.EditValue, texttracking.EditValue, "%" & textsupplier.Text.Trim & "%", mstartingdate, mselect, "%" & textImporter.Text.Trim & "%", "%" & textvessel.Text.Trim & "%", "%" & textassessment.Text.Trim & "%"}
 
 
-        mdataset = generic_dataset(1, msql, marguments_names, marguments_values)
+        mdataset = generic_dataset(CommandType.Text, msql, marguments_names, marguments_values)
         marguments_names = Nothing
         marguments_values = Nothing
         mainsearchcontrolgrid.DataSource = mdataset.Tables(0)

@@ -124,7 +124,7 @@ Partial Public Class FrmMain
         paramater(0) = "@mentry_number"
         paramatervalues(0) = mentryNumber
 
-        Dim dts As DataSet = generic_dataset(1, mysql, paramater, paramatervalues)
+        Dim dts As DataSet = generic_dataset(CommandType.Text, mysql, paramater, paramatervalues)
 
         btnmodifyentryheader.Enabled = False
 
@@ -171,7 +171,7 @@ Partial Public Class FrmMain
         paramater(0) = "@mentry_number"
         paramatervalues(0) = mentryNumber
 
-        Dim dts As DataSet = generic_dataset(1, mysql, paramater, paramatervalues)
+        Dim dts As DataSet = generic_dataset(CommandType.Text, mysql, paramater, paramatervalues)
 
         btnmodifyentryheader.Enabled = False
         xtracostsheetitems.DataSource = dts.Tables(0)
@@ -397,7 +397,7 @@ Partial Public Class FrmMain
             Dim mysql As String = "update data_entryheader set entry_status = 'CANCELLED', used_by = 'UNLOCKED' where  entry_no =  @mentry_no;"
             Dim paramater() As String = {"@musername", "@mentry_no"}
             Dim paramatervalues() As String = {musername, mentryNumber}
-            generic_dataset(1, mysql, paramater, paramatervalues)
+            generic_dataset(CommandType.Text, mysql, paramater, paramatervalues)
 
             textstatus.Text = "CANCELLED"
 
@@ -457,7 +457,7 @@ Partial Public Class FrmMain
 
         ' The procedure must return at least six result sets: 0 items, 1 expenses, 2 duties, 4
         ' revenue loss and 5 the ratio row read below; set 3 is not used here.
-        Dim dts As DataSet = generic_dataset(4, "sp_get_worksheet_items", paramater, paramatervalues)
+        Dim dts As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_get_worksheet_items", paramater, paramatervalues)
 
         Dim xtracmz As New XtraCMZWorksheet
 

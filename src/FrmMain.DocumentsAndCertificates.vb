@@ -267,7 +267,7 @@ Partial Public Class FrmMain
         values(8) = mcurrent_user
 
 
-        Dim dst As DataSet = DataAccessLayer.generic_dataset(4, "sp_data_entry_attachments", key, values)
+        Dim dst As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_attachments", key, values)
         ' The procedure returns the entry's current attachment list, which replaces the grid
         ' contents after every add, modify or removal.
         Me.GridControl5.DataSource = dst.Tables(0)
@@ -417,7 +417,7 @@ Partial Public Class FrmMain
         ' The part number is sent as the procedure's mmultiple parameter.
         value(1) = msub_entry
 
-        Dim dst As DataSet = DataAccessLayer.generic_dataset(4, "sp_asycuda_selection", key, value)
+        Dim dst As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_asycuda_selection", key, value)
         Return dst
     End Function
 

@@ -243,7 +243,7 @@ Partial Public Class FrmMain
         ReDim p_Param_value(0)
         p_Param_value(0) = mentryNumber
 
-        mdata_set = generic_dataset(1, mcommand_text, p_Param_name, p_Param_value)
+        mdata_set = generic_dataset(CommandType.Text, mcommand_text, p_Param_name, p_Param_value)
 
         'erase the parameters
         p_Param_name = Nothing

@@ -141,7 +141,7 @@ Partial Public Class FrmMain
             ssql = "update data_entryheader set used_by = 'UNLOCKED' where used_by = @musername"
             sParam(0) = "@musername"
             sValue(0) = musername
-            Call generic_dataset(1, ssql, sParam, sValue)
+            Call generic_dataset(CommandType.Text, ssql, sParam, sValue)
             Erase sParam, sValue
 
             Call load_startup_files("STARTUP", mcaller_routine, mcaller_number)

@@ -106,7 +106,7 @@ Partial Public Class FrmMain
             Dim mvalue_list() As String = {textdeclaration.EditValue, texttracking.EditValue, "%" & textsupplier.Text.Trim & "%", mstarting_date, mending_date, "%" & textImporter.Text.Trim & "%", "%" & textvessel.Text.Trim & "%", "%" & textassessment.Text.Trim & "%"}
 
 
-            Dim mdataset As DataSet = generic_dataset(1, mcriteria, mparameter_list, mvalue_list)
+            Dim mdataset As DataSet = generic_dataset(CommandType.Text, mcriteria, mparameter_list, mvalue_list)
             mparameter_list = Nothing
             mvalue_list = Nothing
             GridView2.ExpandAllGroups()

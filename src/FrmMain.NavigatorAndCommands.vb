@@ -89,7 +89,7 @@ Partial Public Class FrmMain
         MKEYNAMES(2) = "mentry_no" : MKEYVALUES(2) = mentry_no
         MKEYNAMES(3) = "mrecord_number" : MKEYVALUES(3) = mrecord_number
 
-        mdataset = DataAccessLayer.generic_dataset(4, "sp_records_navigation", MKEYNAMES, MKEYVALUES)
+        mdataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_records_navigation", MKEYNAMES, MKEYVALUES)
 
 
         Erase MKEYNAMES
@@ -258,7 +258,7 @@ Partial Public Class FrmMain
         ' The order number is sent as "0" with the ACTIVES operation.
         MKEYNAMES(1) = "morder_number" : MKEYVALUES(1) = 0
 
-        mdataset = DataAccessLayer.generic_dataset(4, "sp_purchase_orders_controls", MKEYNAMES, MKEYVALUES)
+        mdataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_purchase_orders_controls", MKEYNAMES, MKEYVALUES)
         Erase MKEYNAMES
         Erase MKEYVALUES
         GridControl1.DataSource = mdataset.Tables(0)

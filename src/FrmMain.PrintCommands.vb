@@ -191,7 +191,7 @@ Partial Public Class FrmMain
         Dim oCurrentValue As Object
 
         Dim oCurrentStatus As String = "Y"
-        Dim dsStatus As DataSet = generic_dataset(1, "select display_overleaf_message from cat_default_values", New String() {}, New String() {})
+        Dim dsStatus As DataSet = generic_dataset(CommandType.Text, "select display_overleaf_message from cat_default_values", New String() {}, New String() {})
 
         ' cat_default_values needs at least one row here, or Rows(0) throws before the question is
         ' asked.
@@ -216,7 +216,7 @@ Partial Public Class FrmMain
             ' The statement has no WHERE clause, so every row of cat_default_values gets the same
             ' Y or N value.
             Dim SQl As String = "Update cat_default_values set display_overleaf_message = '" & oCurrentStatus & "'"
-            generic_dataset(1, SQl, New String() {}, New String() {})
+            generic_dataset(CommandType.Text, SQl, New String() {}, New String() {})
         End If
     End Sub
     Private Sub textentrygroup_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles textentrygroup.DoubleClick

@@ -251,7 +251,7 @@ Partial Public Class FrmMain
                 ' one grid row. An empty result unbinds the grid.
                 Dim mdusty_fields() As String = New String() {"moperation", "mentry_no", "mrecord", "minvoice_number", "madditional_ratio", "mentry_code"}
                 Dim mdusty_values() As String = New String() {"SELECTION", mentryNumber, 0, "X", 0, ""}
-                Dim mnew_dataset As DataSet = generic_dataset(4, "sp_data_entry_items_loader", mdusty_fields, mdusty_values)
+                Dim mnew_dataset As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_data_entry_items_loader", mdusty_fields, mdusty_values)
 
                 If mnew_dataset.Tables(0).Rows.Count > 0 Then
                     Me.LineItemGridControl.DataSource = mnew_dataset.Tables(0)

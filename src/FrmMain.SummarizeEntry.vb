@@ -409,7 +409,7 @@ Partial Public Class FrmMain
         ReDim mcolvalue(0)
         mcolvalue(0) = CStr(mentry_number)
 
-        get_records_for_fees = DataAccessLayer.generic_dataset(4, "sp_summary_items_fees", mcols, mcolvalue)
+        get_records_for_fees = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_summary_items_fees", mcols, mcolvalue)
 
         mcols = Nothing
         mcolvalue = Nothing
@@ -435,7 +435,7 @@ Partial Public Class FrmMain
         mcolvalue(1) = CStr(mentry_number)
 
 
-        sp_update_modified_field = DataAccessLayer.generic_dataset(4, "sp_update_modified_field", mcols, mcolvalue)
+        sp_update_modified_field = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_update_modified_field", mcols, mcolvalue)
 
         mcols = Nothing
         mcolvalue = Nothing
@@ -455,7 +455,7 @@ Partial Public Class FrmMain
         ReDim mcolvalue(0)
         mcolvalue(0) = CStr(mentry_number)
 
-        alternate_tax_calc = DataAccessLayer.generic_dataset(4, "sp_calculate_duties", mcols, mcolvalue)
+        alternate_tax_calc = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_calculate_duties", mcols, mcolvalue)
 
         mcols = Nothing
         mcolvalue = Nothing

@@ -83,7 +83,7 @@ Partial Public Class FrmMain
 
         Dim mfield() As String = {"@mentry_no", "moperation_type"}
         Dim mvalue() As String = New String() {entry_number, "BUILD_SUMMARY"}
-        Dim mset As DataSet = generic_dataset(4, "sp_summary_control", mfield, mvalue)
+        Dim mset As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_summary_control", mfield, mvalue)
         Erase mfield
         Erase mvalue
         Return mset
@@ -118,7 +118,7 @@ Partial Public Class FrmMain
         Dim ltaxes As Decimal = 0.0
         mfield = {"mentry_no", "moperation_type"}
         mvalue = {selected_entry_number, "LOAD"}
-        mset = generic_dataset(4, "sp_summary_control", mfield, mvalue)
+        mset = generic_dataset(CommandType.StoredProcedure, "sp_summary_control", mfield, mvalue)
         If mset.Tables(0).Rows.Count > 0 Then
             Dim mrow = mset.Tables(0).Rows(0)
             texttotalfob.Text = mrow("totalvalue").ToString
@@ -269,7 +269,7 @@ Partial Public Class FrmMain
                   mcpc, mprocedure, mec, mlicense, _
                     mpreceeding, mcurrency, mgroup_number, mline_number, mentry_code, mvin}
 
-        mset = generic_dataset(4, "sp_group_updater", mfield, mvalue)
+        mset = generic_dataset(CommandType.StoredProcedure, "sp_group_updater", mfield, mvalue)
         Erase mfield
         Erase mvalue
     End Sub
@@ -282,7 +282,7 @@ Partial Public Class FrmMain
         ' Names and values must stay in the same order.
         mfield = {"mentry_number", "mselection_mode", "mgrouping_mode"}
         mvalue = {mentry, mselection_mode, mgrouping_mode}
-        mset = generic_dataset(4, "sp_group_entry", mfield, mvalue)
+        mset = generic_dataset(CommandType.StoredProcedure, "sp_group_entry", mfield, mvalue)
         Erase mfield
         Erase mvalue
         Return mset
@@ -293,7 +293,7 @@ Partial Public Class FrmMain
         Dim mset As DataSet
         mfield = {"moperation", "mentry_number"}
         mvalue = {"RESET", mentry_number}
-        mset = generic_dataset(4, "sp_summarize_taxes", mfield, mvalue)
+        mset = generic_dataset(CommandType.StoredProcedure, "sp_summarize_taxes", mfield, mvalue)
         Erase mfield
         Erase mvalue
     End Sub
@@ -306,7 +306,7 @@ Partial Public Class FrmMain
         Dim mset As DataSet
         mfield = {"moperation", "mentry_number"}
         mvalue = {"RESET", mentry_number}
-        mset = generic_dataset(4, "sp_summarize_taxes", mfield, mvalue)
+        mset = generic_dataset(CommandType.StoredProcedure, "sp_summarize_taxes", mfield, mvalue)
         Erase mfield
         Erase mvalue
     End Sub

@@ -167,7 +167,7 @@ Public Class formgroups
                     ' New rights always start as ACTIVE. The check_attachment call above skips any
                     ' module the group already holds, so clicking twice does not insert a
                     ' duplicate row.
-                    Call DataAccessLayer.generic_dataset(1, mstringstatement, New String() {"@mgroup_code", "@mmodule_name", "@mright_status"}, New String() {mgroup_name, mmodules, "ACTIVE"})
+                    Call DataAccessLayer.generic_dataset(CommandType.Text, mstringstatement, New String() {"@mgroup_code", "@mmodule_name", "@mright_status"}, New String() {mgroup_name, mmodules, "ACTIVE"})
                 End If
             End If
         Next

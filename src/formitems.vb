@@ -46,7 +46,7 @@ Public Class formitems
             ' Names and values pair by position, so both arrays must keep the same order.
             dscols = {"@mentry_number", "@mgroup"}
             dsdata = {mentry_number, mentry_group}
-            Ds = DataAccessLayer.generic_dataset(1, mSQL1, dscols, dsdata)
+            Ds = DataAccessLayer.generic_dataset(CommandType.Text, mSQL1, dscols, dsdata)
             GridControl1.DataSource = Ds.Tables(0)
         End If
     End Sub

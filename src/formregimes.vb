@@ -35,7 +35,7 @@ Public Class formregimes
         ' social fee last.
         Dim mfields As String() = New String() {"moperation", "mcode", "mdescription", "mdefault_cpc_code", "mzero_out", "madmin_fee", "mdue_date", "mbond", "mperformed_by", "msocial_fee"}
         Dim mvalues As String() = New String() {moperation, mcode, mdescription, mdefault_cpc_code, mzero_out, madmin_fee, mdue_date, mbond, mperformed_by, msocial_fee}
-        dsregimes = generic_dataset(4, "sp_cat_regimes", mfields, mvalues)
+        dsregimes = generic_dataset(CommandType.StoredProcedure, "sp_cat_regimes", mfields, mvalues)
         Return dsregimes
     End Function
     Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click

@@ -21,7 +21,7 @@ Public Class frmControlsGeneric
     Private Function sp_controls_generic(ByVal moperation As String) As DataSet
         Dim mselectedparameter() As String = {"moperation", "mcontrol_mode", "mcode", "mdescription", "mexchange_rate"}
         Dim mselectedvalue() As String = {moperation, control_mode, textcode.Text.Trim, textdescription.Text.Trim, textexchangerate.Text.Trim}
-        Return DataAccessLayer.generic_dataset(4, "sp_controls_generic", mselectedparameter, mselectedvalue)
+        Return DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_controls_generic", mselectedparameter, mselectedvalue)
     End Function
 
     Private Sub frmControlsGeneric_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

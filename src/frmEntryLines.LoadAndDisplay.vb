@@ -3,7 +3,7 @@ Partial Public Class frmEntryLines
 
     Private Sub frmEntryLines_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If textentrynumber.Text = "" Then textentrynumber.Text = mentry_number
-        RepositoryItemLookUpEdit1.DataSource = generic_dataset(1, "select code, description from cat_packages order by code", Nothing, Nothing).Tables(0)
+        RepositoryItemLookUpEdit1.DataSource = generic_dataset(CommandType.Text, "select code, description from cat_packages order by code", Nothing, Nothing).Tables(0)
         ComboSortOrder.EditValue = "record_number"
         Call display_hofius_records(ComboSortOrder.EditValue)
     End Sub
@@ -17,7 +17,7 @@ Partial Public Class frmEntryLines
         Dim mqry As String = "select * from temp_hofius_download where entry_no = @mentry_no order by " & msort_order
         Dim parArray() As String = {"@mentry_no"}
         Dim valArray() As String = {mentry_number}
-        gridds = generic_dataset(1, mqry, parArray, valArray)
+        gridds = generic_dataset(CommandType.Text, mqry, parArray, valArray)
         GridControl2.DataSource = gridds.Tables(0)
         textrecordcount.EditValue = gridds.Tables(0).Rows.Count
         btnSave.Enabled = False

@@ -78,7 +78,7 @@ Partial Public Class frmEntryLines
         Dim mqry As String = "delete from temp_hofius_download where entry_no = @mentry_no"
         Dim parArray() As String = {"@mentry_no"}
         Dim valArray() As String = {mentry_number}
-        generic_dataset(1, mqry, parArray, valArray)
+        generic_dataset(CommandType.Text, mqry, parArray, valArray)
     End Sub
 
     Private Sub btndisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndisplay.Click

@@ -231,7 +231,7 @@ Partial Public Class frmWeightAdjuster
         msql_data = "update data_entry_items set rpt_unit = @mrpt_unit where entry_no = @mentry_number and tariff_no = @mtariff_no"
         Dim msql_fields() As String = {"mrpt_unit", "mentry_number", "mtariff_no"}
         Dim msql_values() As String = {mrpt_unit, mentry_number, mtariff_no}
-        DataAccessLayer.generic_dataset(1, msql_data, msql_fields, msql_values)
+        DataAccessLayer.generic_dataset(CommandType.Text, msql_data, msql_fields, msql_values)
     End Sub
     Private Sub BtnResetCodes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetCodes.Click
         If MessageBox.Show("Please confirm that you want to reset all Entry Codes to 1.", _
@@ -285,7 +285,7 @@ Partial Public Class frmWeightAdjuster
         ' The country comes from the lookup's EditValue, not its displayed text. This action does
         ' not check the range.
         Dim msql_data1() As String = {cbo_Cat_countries.EditValue, textstartingnumber.EditValue, textendingnumber.EditValue, mentry_number}
-        DataAccessLayer.generic_dataset(1, msql_data, msql_field, msql_data1)
+        DataAccessLayer.generic_dataset(CommandType.Text, msql_data, msql_field, msql_data1)
         MessageBox.Show("The Country code has been reset as Indicated.", "Country Code", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
     End Sub
@@ -308,7 +308,7 @@ Partial Public Class frmWeightAdjuster
         msql_data = "update data_entry_items set social_fee_code = @mcode where entry_no = @mentry_number"
         Dim msql_fields() As String = {"mcode", "@mentry_number"}
         Dim mdata_values() As String = {lookupsocialfee.EditValue, mentry_number}
-        DataAccessLayer.generic_dataset(1, msql_data, msql_fields, mdata_values)
+        DataAccessLayer.generic_dataset(CommandType.Text, msql_data, msql_fields, mdata_values)
         ' Unlike the other reset actions, this window stays open afterward.
         MessageBox.Show("The Social code has been reset as Indicated.", "Social Fee Code", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class frmWeightAdjuster
         msql_data = "update data_entry_items set admin_fee_code = @mcode where entry_no = @mentry_number"
         Dim msql_fields() As String = {"mcode", "@mentry_number"}
         Dim mdata_values() As String = {Lookupadminfee.EditValue, mentry_number}
-        DataAccessLayer.generic_dataset(1, msql_data, msql_fields, mdata_values)
+        DataAccessLayer.generic_dataset(CommandType.Text, msql_data, msql_fields, mdata_values)
         MessageBox.Show("The Admin code has been reset as Indicated.", "Admin Fee Code", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub

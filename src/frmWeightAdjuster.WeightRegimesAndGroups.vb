@@ -223,7 +223,7 @@ Partial Public Class frmWeightAdjuster
         ' entry rather than one entry code.
         mvalues = {"GROUPS", mentry_number, "", "", "", "", ""}
 
-        ds = generic_dataset(4, "sp_reset_entry_regimes", mfields, mvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_reset_entry_regimes", mfields, mvalues)
 
         Erase mfields, mvalues
 

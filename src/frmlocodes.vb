@@ -9,7 +9,7 @@ Public Class frmlocodes
     Private Function sp_cat_locodes(ByVal moperation As String, ByVal msearch_string As String) As DataSet
         Dim mselectedparameter() As String = {"moperation", "msearch_string"}
         Dim mselectedvalue() As String = {moperation, msearch_string}
-        Return DataAccessLayer.generic_dataset(4, "sp_cat_locodes", mselectedparameter, mselectedvalue)
+        Return DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_locodes", mselectedparameter, mselectedvalue)
     End Function
 
     Private Sub frmlocodes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -14,7 +14,7 @@ Partial Module utilities
         ' therefore called with no parameters at all.
         Dim mparam_list(-1) As String
         Dim mvalue_list(-1) As String
-        show_source_documents = DataAccessLayer.generic_dataset(4, "sp_warehouse_source_documents", mparam_list, mvalue_list)
+        show_source_documents = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_warehouse_source_documents", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -26,7 +26,7 @@ Partial Module utilities
         ' by implicit conversion using the current culture. For example, 12.5 becomes "12,5" under
         ' a culture that uses a comma as the decimal separator.
         Dim mvalue_list() As String = {"REGIMES", mentry_number, mentry_code, mregime_code, mcpc_code, msocial_fee_code, madmin_fee_code}
-        reset_entry_regimes = DataAccessLayer.generic_dataset(4, "sp_reset_entry_regimes", mparam_list, mvalue_list)
+        reset_entry_regimes = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_reset_entry_regimes", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -39,7 +39,7 @@ Partial Module utilities
         ' mrecord_number is a Double and is converted to text like the other numbers before it
         ' reaches sp_data_summary.
         Dim mvalue_list() As String = {moperation, minvoice_group, malternate_group, mdescription, mlicense_number, mpreceeding_code, mquantity, mpackages, mgross_weight, mnet_weight, minvoice_amount, mrecord_number}
-        entry_summary_items = DataAccessLayer.generic_dataset(4, "sp_data_summary", mparam_list, mvalue_list)
+        entry_summary_items = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_summary", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -85,7 +85,7 @@ Partial Module utilities
         ' mentry_line_number is a Decimal. Any fractional part survives into the string sent to
         ' the procedure.
         Dim mvalue_list() As String = {moperation, mentry_no, mscope, mdocument_number, mcost, mratio, mcalculation_mode, mitem_code, mrecord_number, mentry_line_number, mexchlossrate}
-        entry_costing_editor = DataAccessLayer.generic_dataset(4, "sp_data_entry_costings", mparam_list, mvalue_list)
+        entry_costing_editor = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_costings", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -96,12 +96,12 @@ Partial Module utilities
         Dim mvalue_list(-1) As String
         ' This call passes a full SELECT statement instead of a procedure name, with a different
         ' first argument from the other helpers.
-        get_warehouse_contents = DataAccessLayer.generic_dataset(1, "select * from master_warehouse", mparam_list, mvalue_list)
+        get_warehouse_contents = DataAccessLayer.generic_dataset(CommandType.Text, "select * from master_warehouse", mparam_list, mvalue_list)
     End Function
     Public Function check_stock_number(ByVal mstock_number As String) As DataSet
         Dim mparam_list() As String = {"mstock_number"}
         Dim mvalue_list() As String = {mstock_number}
-        check_stock_number = DataAccessLayer.generic_dataset(4, "sp_inventory_search", mparam_list, mvalue_list)
+        check_stock_number = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_inventory_search", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -110,7 +110,7 @@ Partial Module utilities
         ' The two Date arguments go through convert_date_to_string, so their text form comes from
         ' that helper rather than from culture conversion.
         Dim mvalue_list() As String = {moperation, mcurrent_user, mentry_no, mstock_no, mtariff_no, mquantity, mdescription, mpackages, mgross_weight, mnet_weight, mpackage_code, minvoice_amount, madditional_charge, mdiscount, mcurrency_code, mregime_code, mcpc_code, mprocedure_code, msuppl_weight, msuppl_desc, mentry_code, mentry_group, mcountry_code, minvoice_number, minvoice_page, mlicense_number, mrecord_number, mline_number, mid_rate, mgst_rate, met_rate, mrrd_rate, mrrd_mode, mrrd_unit, mnatl_status, msuppl_weight_unit, mpacking_list, mid_taxes, mgst_taxes, met_taxes, mrrd_taxes, mcif_value, mfreight, mid_rate_exemption, mgst_rate_exemption, met_rate_exemption, mrrd_rate_exemption, mcalculation_mode, mselection, mec_code, mtemp_1, msuppl_qty, mvin_number, mvehicle_year, mvehicle_make, mvehicle_color, mvehicle_mileage, mvehicle_gvw, mvehicle_enginecapacity, mvehicle_class, mvehicle_passengers, mvehicle_license, mbill_of_sale, mvehicle_price, minsurance, mvehicle_type, mengine_size, convert_date_to_string(minvoice_date), msocial_fee, madmin_fee, malternate_group, mlocal_cost_global, mlocal_cost_item, mdrayage, mother, massessment_number, convert_date_to_string(massessment_date), mwarehouse_code, mbonding_number, mquantity_out, msupplier_code, mrepacking_quantity}
-        update_warehouse_contents = DataAccessLayer.generic_dataset(4, "sp_data_warehouse_ledger", mparam_list, mvalue_list)
+        update_warehouse_contents = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_warehouse_ledger", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -118,7 +118,7 @@ Partial Module utilities
         ' The mentry_number argument is sent under the name mentry_no.
         Dim mparam_list() As String = {"moperation", "mentry_no", "minvoice_number"}
         Dim mvalue_list() As String = {moperation, mentry_number, minvoice_number}
-        maintain_entry_ratio = DataAccessLayer.generic_dataset(4, "sp_entry_ratio", mparam_list, mvalue_list)
+        maintain_entry_ratio = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_entry_ratio", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -126,7 +126,7 @@ Partial Module utilities
         Dim mparam_list() As String = {"moperation", "mserver_name", "mdatabase_name", "muser_name", "mtable_name", "mquery_string"}
         ' mquery_string is sent as one parameter value. This helper does not build or run it.
         Dim mvalue_list() As String = {moperation, mserver_name, mdatabase_name, muser_name, mtable_name, mquery_string}
-        maintain_data_tranfers = DataAccessLayer.generic_dataset(4, "sp_maintain_data_transfers", mparam_list, mvalue_list)
+        maintain_data_tranfers = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_maintain_data_transfers", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -147,20 +147,20 @@ Partial Module utilities
         ' All eight Date arguments are converted through convert_date_to_string. An unused date
         ' must still be passed because Date cannot be Nothing in this signature.
         Dim mvalue_list() As String = {moperation, mentrynumber, mtransaction_type, mcountry_origin, mimporter_code, msupplier_code, mdefault_currency, mdeclaration_type, mlast_port, mdelivery_term, mbank_branch, mpayment_term, mgoods_location, mcustoms_office, mdeclarant_code, mloading_port, mdischarge_place, mmanifest_reference, minvoice_number, mreference_number, convert_date_to_string(marrival_date), convert_date_to_string(minvoice_date), convert_date_to_string(mdocument_date), minventory_mode, mcreated_by, convert_date_to_string(mdate_created), mused_by, mvessel_code, mentry_status, mfob_xch_rate, magreement_code, mgrouping_mode, mdocument_type_code, mdocument_number, mcontainer_number, convert_date_to_string(mdue_date), mcargo_description, mrepresentative, mdestination, mfinancial_id, musername, mloss_rate, mcomments, mdefault_lancurrency, mlanrate, mconsign_descrip, convert_date_to_string(mactual_drop_off), mmaster_document, convert_date_to_string(mdeparture_date), mbol_nature_code, mbol_type_code, mbol_freight_code, mvoyage, mmaster_start_number, mtotal_weight, mtotal_packages, mcontainer_count}
-        sp_data_entryheader = DataAccessLayer.generic_dataset(4, "sp_data_entryheader", mparam_list, mvalue_list)
+        sp_data_entryheader = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entryheader", mparam_list, mvalue_list)
     End Function
     Public Function sp_data_entry_items_loader(ByVal moperation As String, ByVal mentry_no As Integer, ByVal mrecord_number As Integer, ByVal minvoice_number As String, ByVal madditional_ratio As Decimal, ByVal mentry_code As String) As DataSet
         ' mrecord_number is sent under the name mrecord.
         Dim mparam_list() As String = {"moperation", "mentry_no", "mrecord", "minvoice_number", "madditional_ratio", "mentry_code"}
         Dim mvalue_list() As String = {moperation, mentry_no, mrecord_number, minvoice_number, madditional_ratio, mentry_code}
-        sp_data_entry_items_loader = DataAccessLayer.generic_dataset(4, "sp_data_entry_items_loader", mparam_list, mvalue_list)
+        sp_data_entry_items_loader = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_items_loader", mparam_list, mvalue_list)
     End Function
 
     Public Function sp_data_entryheader_loader(ByVal moperation As String, ByVal mentrynumber As Integer, ByVal musername As String, ByVal msubentry As Integer) As DataSet
         ' musername is sent under the name mcreated_by.
         Dim mparam_list() As String = {"moperation", "mentry_no", "mcreated_by", "msubentry"}
         Dim mvalue_list() As String = {moperation, mentrynumber, musername, msubentry}
-        sp_data_entryheader_loader = DataAccessLayer.generic_dataset(4, "sp_data_entryheader_loader", mparam_list, mvalue_list)
+        sp_data_entryheader_loader = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entryheader_loader", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -169,7 +169,7 @@ Partial Module utilities
         ' mentry_no is a String in this helper, so it is passed through without numeric
         ' conversion.
         Dim mvalue_list() As String = {moperation, mrecord_number, mline_number, minvoice_number, mentry_no}
-        sp_get_entry_line = DataAccessLayer.generic_dataset(4, "sp_get_entry_line", mparam_list, mvalue_list)
+        sp_get_entry_line = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_get_entry_line", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
@@ -178,14 +178,14 @@ Partial Module utilities
         ' Both ends of the range are converted the same way, so the range is only as consistent as
         ' convert_date_to_string.
         Dim mvalue_list() As String = {moperation, convert_date_to_string(mstarting_date), convert_date_to_string(mending_date)}
-        sp_payment_statistics = DataAccessLayer.generic_dataset(4, "sp_payment_statistics", mparam_list, mvalue_list)
+        sp_payment_statistics = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_payment_statistics", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function
     Public Function sp_generic_xml_selection(ByVal mentry_no As Integer) As DataSet
         Dim mparam_list() As String = {"mentry_no"}
         Dim mvalue_list() As String = {mentry_no}
-        sp_generic_xml_selection = DataAccessLayer.generic_dataset(4, "sp_generic_xml_selection", mparam_list, mvalue_list)
+        sp_generic_xml_selection = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_generic_xml_selection", mparam_list, mvalue_list)
         mparam_list = Nothing
         mvalue_list = Nothing
     End Function

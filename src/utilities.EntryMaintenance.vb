@@ -42,7 +42,7 @@ Partial Module utilities
         Dim mselectedvalue() As String = {moperation, mcustomer_name, mbusiness_address, mcity, mtelephone, mcellular, memail_address, mentry_type, mcountry_code, mimporter_code, msupplier_code, mcurrency_code, mregimes, mloading_port, mprevious_port, mdelivery_terms, mbank_code, mpayment_terms, mgoods_location, moffice_code, mdeclarants, mgrouping_mode, mfilter_text, mvehicle_type, mdestination_code, mcustoms_name, mloss, mtransaction_id, mvessels, mdischarge_place, mcpc_code, mdepartments, mpackage_type, mec_code, mgeneralprocedure, mcatalogue, mnetweight, mgrossweight, mtariffnumber, mregimes_code, mwarehouse_code, magreement_code, mshipment_document, masycuda_path, malreno_path, mline_length, mfrombond_supplier, mfrombond_vessel, mexport_path, mperformed_by, mlan_exchange, mthird_schedule, mwarehouse_limit_days, mbol_type_code, mbol_nature_code, mbol_freight_code, msocial_fee_code, minclude_landing, madmin_fee_code}
 
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_cat_default_values", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_default_values", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -57,7 +57,7 @@ Partial Module utilities
         ' text format is whatever that helper produces.
         Dim mselectedvalue() As String = {moperation, minvoice_number, mpurchase_order, utilities.convert_date_to_string(minvoice_date), minvoice_page, mstarting_line, mending_line, mentry_no, msequence}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_reset_entry_invoices", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_reset_entry_invoices", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -69,7 +69,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation"}
         Dim mselectedvalue() As String = {moperation}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_reset_entry_tariff", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_reset_entry_tariff", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -82,7 +82,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "morder_number", "mstock_no", "mquantity", "mprice", "musername", "mimport_duty", "mgst", "mrrd", "met", "mreceived", "mtariff_no", "mrowid", "mbonded", "mexcise", "mpackage_code", "magreement_code", "mgross_weight", "mnet_weight", "mline_no"}
         ' The order must match the name array above, position for position.
         Dim mselectedvalue() As String = {mcurrent_operation, m_order, mstock_no, mquantity, mprice, musername, mimport_duty, mgst, mrrd, met, mreceived, mtariff_no, mrowid, mbonded, mexcise_duty, mpackage_code, magreement_code, mgross_weight, mnet_weight, mline_no}
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_data_purchase_order_items", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_purchase_order_items", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -96,7 +96,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"mentry_number", "minsurance", "mfreight", "mdrayage", "mother_charges", "mlanding_charge", "mdrayage_xch_rate", "moth_xch_rate", "mlan_xch_rate", "mdra_xch_currency", "moth_xch_currency", "mlan_xch_currency", "mgrouping_mode", "mbz_ratio"}
         Dim mselectedvalue() As String = {mentry_number, minsurance, mfreight, mdrayage, mother_charges, mlanding_charge, mdrayage_xch_rate, moth_xch_rate, mlan_xch_rate, mdra_xch_currency, moth_xch_currency, mlan_xch_currency, mgrouping_mode, mbz_ratio}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_write_header_additional", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_write_header_additional", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -106,7 +106,7 @@ Partial Module utilities
         ' mentry_number is sent as "mentry_no" and mcertificate_rowid as "mrowid".
         Dim mselectedparameter() As String = {"moperation", "mentry_no", "mentry_code", "mcertificate_code", "mcertificate", "musername", "mrowid"}
         Dim mselectedvalue() As String = {moperation, mentry_number, mentry_code, mcertificate_code, mcertificate, musername, mcertificate_rowid}
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_data_entry_certificates", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_certificates", mselectedparameter, mselectedvalue)
         Return mydataset
     End Function
     Public Function sp_cat_vessels(ByVal moperation As String, ByVal mvessel_name As String, ByVal mcountry_code As String, ByVal mtransport_code As String, ByVal mvessel_code As String, ByVal musername As String, ByVal mperformed_by As String) As DataSet
@@ -114,7 +114,7 @@ Partial Module utilities
         ' musername is sent under the name "mcreated_by", next to a separate mperformed_by.
         Dim mselectedparameter() As String = {"moperation", "mvessel_name", "mcountry_code", "mtransport_code", "mvessel_code", "mcreated_by", "mperformed_by"}
         Dim mselectedvalue() As String = {moperation, mvessel_name, mcountry_code, mtransport_code, mvessel_code, musername, mperformed_by}
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_cat_vessels", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_vessels", mselectedparameter, mselectedvalue)
         Return mydataset
     End Function
     ''' <summary>
@@ -125,14 +125,14 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mentry_number", "mmanifest_number", "mvessel_code", "msupplier_code", "mcreated_by", "msource_entry", "mcontainer", "mdocument"}
         Dim mselectedvalue() As String = {moperation, mentry_number, mmanifest_number, mvessel_code, msupplier_code, mcreated_by, msource_entry, mcontainer, mdocument}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_data_entry_updater", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_updater", mselectedparameter, mselectedvalue)
         Return mydataset
     End Function
     Public Function select_warehouse_records(ByVal moperation As String, ByVal mstock_no As String) As DataSet
         Dim mselectedparameter() As String = {"moperation", "mstock_no"}
         Dim mselectedvalue() As String = {moperation, mstock_no}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_select_warehouse_records", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_select_warehouse_records", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -153,7 +153,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mdescription", "mmultiplier", "mrecord_number", "mdivisor"}
         Dim mselectedvalue() As String = {moperation, mdescription, mmultiplier, mrecord_number, mdivisor}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_cat_case_conversions", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_case_conversions", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -163,7 +163,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"mentry_number", "mentry_code"}
         Dim mselectedvalue() As String = {mentry_number, mentry_code}
         ' The procedure called is sp_calculate_item_count, whose name differs from this method's.
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_calculate_item_count", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_calculate_item_count", mselectedparameter, mselectedvalue)
         Return mydataset
     End Function
     ''' <summary>
@@ -173,7 +173,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mtariff_number", "mrrd_rate_id", "mrate_type"}
         Dim mselectedvalue() As String = {moperation, mtariff_number, mrrd_rate_id, mrate_type}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_cat_rrd_utility", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_cat_rrd_utility", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -186,7 +186,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mentry_no", "mrecord_number", "mid_rate", "met_rate", "mgst_rate", "mrrdrate_id", "mexciserate_id", "mtariff_no", "mrrd_mode", "mcurrency_code", "mexchange_rate"}
         Dim mselectedvalue() As String = {moperation, mentry_no, mrecord_number, mid_rate, met_rate, mgst_rate, mrrdrate_id, mexciserate_id, mtariff_no, mrrd_mode, mcurrency_code, mexchange_rate}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_entry_verify_rates", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_entry_verify_rates", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -199,7 +199,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mvin_number", "mvehicle_year", "mvehicle_make", "mvehicle_color", "mvehicle_mileage", "mvehicle_gvw", "mvehicle_enginecapacity", "mvehicle_class", "mvehicle_passengers", "mvehicle_license", "mbill_of_sale", "mvehicle_price", "mvehicle_type", "mengine_size", "mrecord_number"}
         Dim mselectedvalue() As String = {moperation, mvin_number, mvehicle_year, mvehicle_make, mvehicle_color, mvehicle_mileage, mvehicle_gvw, mvehicle_enginecapacity, mvehicle_class, mvehicle_passengers, mvehicle_license, mbill_of_sale, mvehicle_price, mvehicle_type, mengine_size, mrecord_number}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_update_vehicle_information", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_update_vehicle_information", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset
@@ -213,7 +213,7 @@ Partial Module utilities
         Dim mselectedparameter() As String = {"moperation", "mentry_no", "mentry_code", "mimporter_name", "mimporter_address", "mconsolidator_id"}
         Dim mselectedvalue() As String = {moperation, mentry_no, mentry_code, mimporter_name, mimporter_address, mconsolidator_id}
         Dim mydataset As DataSet
-        mydataset = DataAccessLayer.generic_dataset(4, "sp_data_entry_consolidator", mselectedparameter, mselectedvalue)
+        mydataset = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_data_entry_consolidator", mselectedparameter, mselectedvalue)
         mselectedparameter = Nothing
         mselectedvalue = Nothing
         Return mydataset

@@ -34,7 +34,7 @@ Partial Module utilities
         Dim mvalue_array(0) As String
         mvalue_array(0) = mentrynumber
 
-        Dim mdatasetx = generic_dataset(4, "sp_entry_items_selection", mstring_array, mvalue_array)
+        Dim mdatasetx = generic_dataset(CommandType.StoredProcedure, "sp_entry_items_selection", mstring_array, mvalue_array)
         minvoice_number = ""
         Dim mgst_paid_percentage As Decimal = 0
 
@@ -123,7 +123,7 @@ Partial Module utilities
         Dim mvalues() As String = {mentry_number, mline_no, mtax_code, mtax_percentage,
           mexemption_rate, mcalculation_mode, mcalculation_unit, mtaxes, moriginal_taxes, mentry_code}
         ' Mode 1 is used with SQL text, while the callers of mode 4 pass stored procedure names.
-        Dim mres = generic_dataset(1, msql, mparameters, mvalues)
+        Dim mres = generic_dataset(CommandType.Text, msql, mparameters, mvalues)
 
     End Sub
 
@@ -218,7 +218,7 @@ Partial Module utilities
             .Item("et_rate_exemption"), .Item("gst_rate_exemption"), .Item("social_fee"), .Item("admin_fee")}
             mvalues = Array.ConvertAll(Of Object, String)(mitems, Function(x) If(IsDBNull(x), Nothing, CStr(x)))
 
-            Dim mres = generic_dataset(1, msql, mparameters, mvalues)
+            Dim mres = generic_dataset(CommandType.Text, msql, mparameters, mvalues)
         End With
 
     End Sub
@@ -236,7 +236,7 @@ Partial Module utilities
         msql += " bill_of_sale, vehicle_price, vehicle_type, engine_size from data_entry_items where entry_no = @mentry_number "
         msql += " and vin_number is not null;"
         Dim mdataset As DataSet
-        mdataset = generic_dataset(1, msql, mparameters, mvalues)
+        mdataset = generic_dataset(CommandType.Text, msql, mparameters, mvalues)
         Return mdataset
 
     End Function
@@ -251,7 +251,7 @@ Partial Module utilities
         Dim mstringkeys() As String = {"moperation", "mfee_code", "mrate", "munit", "mcif",
                                        "mdescription", "mcoefficient", "mextension_mode", "musername"}
         Dim mstringvalues() As String = {moperation, mfee_code, mrate, munit, mcif, mdescription, mcoefficient, mextension_mode, musername}
-        Dim mdataset As DataSet = generic_dataset(4, "sp_cat_fees_additional", mstringkeys, mstringvalues)
+        Dim mdataset As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_cat_fees_additional", mstringkeys, mstringvalues)
         Return mdataset
     End Function
     ''' <summary>
@@ -265,7 +265,7 @@ Partial Module utilities
                                        "mdescription", "mcoefficient", "mextension_mode"}
         Dim mstringvalues() As String = {moperation, mfee_code, mrate, munit, mcif,
                                          mdescription, mcoefficient, mextension_mode}
-        Dim mdataset As DataSet = generic_dataset(4, "sp_cat_fees_admin", mstringkeys, mstringvalues)
+        Dim mdataset As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_cat_fees_admin", mstringkeys, mstringvalues)
         Return mdataset
     End Function
     ''' <summary>
@@ -333,7 +333,7 @@ Partial Module utilities
 
         Dim mvalues() As String = {mentry_number, mentry_code, mdocument_type, minvoice_number, convert_date_to_string(mdocument_date)}
 
-        Dim mdataset = generic_dataset(1, msql, mparameters, mvalues)
+        Dim mdataset = generic_dataset(CommandType.Text, msql, mparameters, mvalues)
         Return mdataset
     End Function
 

@@ -59,7 +59,7 @@ Partial Module utilities
                 Dim argvlr() As String = {mrpt_unit, mid_rate, mcalculation_mode, mgst_rate, met_rate, mexcise_divisor, mexcise_symbol, mrrdrate_id, _
                                           mrrd_base, mrrd_units, mrrd_rate, mex_rate, mrecid, mexciserate_id}
 
-                Dim msource As DataSet = generic_dataset(4, "sp_refresh_tax_rates", argfldr, argvlr)
+                Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_refresh_tax_rates", argfldr, argvlr)
 
             End If
         Next
@@ -125,7 +125,7 @@ Partial Module utilities
                     mentry_code, mentry_number, mvin, madditional, _
                     mcolor, msuppl_weight, msuppl_desc, msuppl_weight_unit, _
                     msuppl_qty}
-        Dim msource As DataSet = generic_dataset(4, "sp_vallario_download", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_vallario_download", argfldr, argvlr)
         Return msource
     End Function
     ''' <summary>
@@ -134,7 +134,7 @@ Partial Module utilities
     Public Function sp_flag_imported(ByVal mrow_number As Integer)
         Dim argfldr() As String = {"mrow_number"}
         Dim argvlr() As String = {mrow_number}
-        Dim msource As DataSet = generic_dataset(4, "sp_flag_imported", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_flag_imported", argfldr, argvlr)
         Return msource
     End Function
     Public Function sp_cat_bank_branches(ByVal moperation As String, ByVal mbank_code As String, ByVal mbranch_code As String, _
@@ -142,7 +142,7 @@ Partial Module utilities
                                          ByVal musername As String) As DataSet
         Dim argfldr() As String = {"moperation", "mbank_code", "mbranch_code", "mdescription", "maddress1", "maddress2", "musername"}
         Dim argvlr() As String = {moperation, mbank_code, mbranch_code, mdescription, maddress1, maddress2, musername}
-        Dim msource As DataSet = generic_dataset(4, "sp_cat_bank_branches", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_cat_bank_branches", argfldr, argvlr)
         Return msource
     End Function
     Public Sub ExportToXls(ByVal GridView As DevExpress.XtraGrid.Views.Grid.GridView)
@@ -372,7 +372,7 @@ Partial Module utilities
         Dim argvlr() As String = {moperation, mbill_number, mpayment_terms, missued_to, minvoice_total, mline_count, mquantity, mfee_code, _
                                    mcharges, mcomments, mcreated_by, mphysical_address, mtelephone, mheading_comments, mline_number, convert_date_to_string(mstarting_date), _
                                    convert_date_to_string(mending_date)}
-        Dim msource As DataSet = generic_dataset(4, "sp_data_bills", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_data_bills", argfldr, argvlr)
         Return msource
     End Function
 
@@ -384,7 +384,7 @@ Partial Module utilities
                                    "mex_exemption", "mgst_exemption", "mrrd_exemption", "mperformed_by", "mapply_alternate"}
         Dim argvlr() As String = {moperation, mcode, mdescription, mid_exemption, met_exemption, _
                                    mex_exemption, mgst_exemption, mrrd_exemption, mperformed_by, mapply_alternate}
-        Dim msource As DataSet = generic_dataset(4, "sp_cat_customs_procedures", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_cat_customs_procedures", argfldr, argvlr)
         Return msource
     End Function
     Public Function sp_cat_declarants(ByVal moperation As String, ByVal mcode As String, ByVal mdescription As String, ByVal mstreet As String, _
@@ -395,7 +395,7 @@ Partial Module utilities
                                      "mfax", "mcellular", "memailaddress", "mperformed_by", "macronym", "minactive"}
         Dim argvlr() As String = {moperation, mcode, mdescription, mstreet, mcity, mdistrict, mpobox, mworkphone, _
                                     mfax, mcellular, memailaddress, mperformed_by, macronym, minactive}
-        Dim msource As DataSet = generic_dataset(4, "sp_cat_declarants", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_cat_declarants", argfldr, argvlr)
         Return msource
     End Function
     Public Function sp_data_consignment_note(ByVal moperation As String, ByVal mentry_no As Integer, ByVal mmotor_carrier As String, ByVal mdeparture_date As Date, _
@@ -411,7 +411,7 @@ Partial Module utilities
         Dim argvlr() As String = {moperation, mentry_no, mmotor_carrier, convert_date_to_string(mdeparture_date), mcarrier_address, mdriver_name, mplate_number, mpackage_code, _
                                    mconveyance_agent, mgoods_description, mref_number, mvoyage_number, mcarrier_country, mvessel_nationality, mdestination_code, _
                                    mfreight_mode, mdriver_signature, magent_signature, mcarrier_signature, mperformed_by, mcarrier_agent}
-        Dim msource As DataSet = generic_dataset(4, "sp_data_consignment_note", argfldr, argvlr)
+        Dim msource As DataSet = generic_dataset(CommandType.StoredProcedure, "sp_data_consignment_note", argfldr, argvlr)
         Return msource
     End Function
 

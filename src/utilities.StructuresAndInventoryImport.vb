@@ -78,7 +78,7 @@ Partial Module utilities
         Dim myconnection As New MySqlConnection(get_connection_string)
         Dim mparams() As String = {}
         Dim mvalues() As String = {}
-        mdsiv = DataAccessLayer.generic_dataset(1, msql_command, mparams, mvalues)
+        mdsiv = DataAccessLayer.generic_dataset(CommandType.Text, msql_command, mparams, mvalues)
 
         For Each mrow As DataRow In mdsiv.Tables(0).Rows
             mstock_no = mrow.Item("stock_no")
@@ -92,7 +92,7 @@ Partial Module utilities
         Dim mvalues() As String = {mstock_number, mtariff_number}
         ' A stock number with no matching item updates nothing and raises no error.
         msql_command = "update cat_inventory set tariff_no = @mtariff_no where stock_no = @mstock_no"
-        DataAccessLayer.generic_dataset(1, msql_command, mparams, mvalues)
+        DataAccessLayer.generic_dataset(CommandType.Text, msql_command, mparams, mvalues)
     End Sub
     Public Sub get_previous_cost(ByVal mentry_no As Integer, ByVal mstock_no As String)
         Dim mrow_stock_no As String = ""
@@ -105,7 +105,7 @@ Partial Module utilities
         Dim myconnection As New MySqlConnection(get_connection_string)
         Dim mparams() As String = {}
         Dim mvalues() As String = {}
-        mdsiv = DataAccessLayer.generic_dataset(4, "sp_get_previous_cost", mparams, mvalues)
+        mdsiv = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_get_previous_cost", mparams, mvalues)
 
         For Each mrow As DataRow In mdsiv.Tables(0).Rows
             mrow_stock_no = mrow.Item("stock_no")
@@ -123,7 +123,7 @@ Partial Module utilities
         mvals(0) = mentry_number
         msql_command = "select invoice_number, last_invoice "
         msql_command = msql_command & " from data_entryheader where entry_no = @mentry_no"
-        mdsinv = DataAccessLayer.generic_dataset(1, msql_command, mparams, mvals)
+        mdsinv = DataAccessLayer.generic_dataset(CommandType.Text, msql_command, mparams, mvals)
         ' Appending "" turns a DBNull column into an empty string. Rows(0) requires a header row
         ' for the entry; with no match this throws.
         Dim minv_num As String = mdsinv.Tables(0).Rows(0).Item("invoice_number") & ""
@@ -144,13 +144,13 @@ Partial Module utilities
         ' converted using the current culture's number format.
         Dim mparamnames() As String = {"moperation", "mentry_number", "mcreated_by", "mexchange_rate", "mline_number", "mwholesale_rate", "minbond_rate"}
         Dim mparamvalues() As String = {moperation, mentry_number, mcreated_by, mexchange_rate, mline_number, mwholesale_rate, minbond_rate}
-        Dim mdsadjusters As DataSet = DataAccessLayer.generic_dataset(4, "sp_temp_cost_sheet", mparamnames, mparamvalues)
+        Dim mdsadjusters As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_temp_cost_sheet", mparamnames, mparamvalues)
         Return mdsadjusters
     End Function
     Public Function sp_get_cover_sheet(ByVal mentry_number As Integer) As DataSet
         Dim mparamnames() As String = {"mentry_number"}
         Dim mparamvalues() As String = {mentry_number}
-        Dim mdsadjusters As DataSet = DataAccessLayer.generic_dataset(4, "sp_get_cover_sheet", mparamnames, mparamvalues)
+        Dim mdsadjusters As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_get_cover_sheet", mparamnames, mparamvalues)
         Return mdsadjusters
     End Function
 
@@ -303,13 +303,13 @@ Partial Module utilities
                 End If
 
                 msql_command = "SELECT  * FROM cat_inventory where stock_no = @mstock_no"
-                Dim msqldata As DataSet = DataAccessLayer.generic_dataset(1, msql_command, New String() {"@mstock_no"}, New String() {Trim(mstock_no)})
+                Dim msqldata As DataSet = DataAccessLayer.generic_dataset(CommandType.Text, msql_command, New String() {"@mstock_no"}, New String() {Trim(mstock_no)})
                 ' Only stock numbers not yet in cat_inventory are added. Existing items are left
                 ' unchanged, so re-importing the same sheet does not overwrite them.
                 If msqldata.Tables(0).Rows.Count = 0 Then
                     'check tariff no 
                     msql_command = "SELECT  tariff_no FROM cat_tariff_book where tariff_no = @mtariff_no"
-                    msqldata = DataAccessLayer.generic_dataset(1, msql_command, New String() {"@mtariff_no"}, New String() {mtariff_code})
+                    msqldata = DataAccessLayer.generic_dataset(CommandType.Text, msql_command, New String() {"@mtariff_no"}, New String() {mtariff_code})
                     If msqldata.Tables(0).Rows.Count = 0 Then
                         ' A tariff code missing from cat_tariff_book is replaced by "0000.0000",
                         ' so the item is still added.

@@ -92,7 +92,7 @@ Partial Module utilities
                           "bonding_number from data_entry_items where entry_no =  @mentry_number order by record_number"
         Dim param_fields() As String = {"@mentry_number"}
         Dim field_values() As String = {mentry_number}
-        mdata = DataAccessLayer.generic_dataset(1, query, param_fields, field_values).Tables(0)
+        mdata = DataAccessLayer.generic_dataset(CommandType.Text, query, param_fields, field_values).Tables(0)
         '------------------------------Cycle through each item preceeding code field
         For Each mline In mdata.Rows
             If mline.Item("preceeding_code") <> "" Then
@@ -134,7 +134,7 @@ Partial Module utilities
                          "and alternate_group = @malternate_number"
         Dim param_fields() As String = {"@massessment_number", "malternate_number", "mrecord_number"}
         Dim field_values() As String = {massessment_number, malternate_number, mrecord_number}
-        mdata = DataAccessLayer.generic_dataset(1, query, param_fields, field_values).Tables(0)
+        mdata = DataAccessLayer.generic_dataset(CommandType.Text, query, param_fields, field_values).Tables(0)
         ' Only the first matching ledger row is used when several share the assessment number and
         ' alternate group. If none match, the item is left unchanged.
         If mdata.Rows.Count > 0 Then
@@ -145,7 +145,7 @@ Partial Module utilities
             query = "update data_entry_items set bonding_number = " & mbonding_number & ", "
             query = query & " source_entry = " & mentry_no
             query = query & " where record_number = " & mrecord_number
-            DataAccessLayer.generic_dataset(1, query, param_fields, field_values)
+            DataAccessLayer.generic_dataset(CommandType.Text, query, param_fields, field_values)
         End If
 
     End Sub

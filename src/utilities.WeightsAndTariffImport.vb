@@ -163,7 +163,7 @@ Partial Module utilities
         ' Numbers are passed as text.
         mparam_values = New String() {moperation, mentry_no, mentry_code, mstarting_group, mending_group}
 
-        dataset = generic_dataset(4, "sp_entry_splits", mparam_names, mparam_values)
+        dataset = generic_dataset(CommandType.StoredProcedure, "sp_entry_splits", mparam_names, mparam_values)
 
         Return dataset
     End Function
@@ -180,7 +180,7 @@ Partial Module utilities
         ' The fee amount becomes text in the current culture's format.
         mparam_values = New String() {moperation, mfee_description, mfee_amount, mdefault_cost, mfee_status, mfee_code, mcalculate_loss, mapply_gst, mthird_schedule}
 
-        dataset = generic_dataset(4, "sp_cat_fees_other", mparam_names, mparam_values)
+        dataset = generic_dataset(CommandType.StoredProcedure, "sp_cat_fees_other", mparam_names, mparam_values)
 
         Return dataset
     End Function
@@ -259,7 +259,7 @@ Partial Module utilities
         Dim mparam_values As String()
         mparam_values = New String() {mentry_number, "REFRESH_FOB"}
 
-        dataset = generic_dataset(4, "sp_summary_control", mparam_names, mparam_values)
+        dataset = generic_dataset(CommandType.StoredProcedure, "sp_summary_control", mparam_names, mparam_values)
         ' An empty result throws. The text is parsed using the current culture.
         refresh_fob = CType(dataset.Tables(0).Rows(0).Item(0).ToString, Decimal)
     End Function
@@ -278,7 +278,7 @@ Partial Module utilities
         ' Mode 1 of generic_dataset receives raw SQL text, while the other calls pass a stored
         ' procedure name with mode 4.
         msql = "SELECT sum(gross_weight) as gross_weight, sum(net_weight) as net_weight, sum(cif_value) as cif_value FROM data_entry_items where entry_no = @mentry_no"
-        Dim dataset As DataSet = generic_dataset(1, msql, mparam_names, mparam_values)
+        Dim dataset As DataSet = generic_dataset(CommandType.Text, msql, mparam_names, mparam_values)
 
         With dataset.Tables(0).Rows(0)
             cif_value = .Item("cif_value")

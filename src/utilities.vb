@@ -38,7 +38,7 @@ Partial Module utilities
         dsnames(1) = "mcurrent_user" : dsvalues(1) = mcurrent_user
         ' The Integer entry number is stored in the string array by implicit conversion.
         dsnames(2) = "mentry_no" : dsvalues(2) = mentry_no
-        ds = generic_dataset(4, "sp_entry_controls", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_entry_controls", dsnames, dsvalues)
         Return ds
     End Function
 
@@ -70,7 +70,7 @@ Partial Module utilities
         dsnames(0) = "moperation" : dsvalues(0) = "SELECTION"
         dsnames(1) = "mcode" : dsvalues(1) = "X"
         dsnames(2) = "mdescription" : dsvalues(2) = "X"
-        ds = generic_dataset(4, "sp_cat_regions", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_cat_regions", dsnames, dsvalues)
         Return ds.Tables(0)
     End Function
 
@@ -82,7 +82,7 @@ Partial Module utilities
         dsnames(1) = "mcode" : dsvalues(1) = "X"
         dsnames(2) = "mdescription" : dsvalues(2) = "X"
         dsnames(3) = "musername" : dsvalues(3) = musername
-        ds = generic_dataset(4, "sp_cat_banks", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_cat_banks", dsnames, dsvalues)
         Return ds.Tables(0)
     End Function
 
@@ -112,7 +112,7 @@ Partial Module utilities
         dsnames(11) = "mstock_number" : dsvalues(11) = mstock_number
         dsnames(12) = "midmode" : dsvalues(12) = midmode
 
-        ds = generic_dataset(4, "sp_cat_tariff_book", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_cat_tariff_book", dsnames, dsvalues)
         Return ds
     End Function
 
@@ -418,7 +418,7 @@ Partial Module utilities
         Dim ds As DataSet, dsvalues() As String, dsnames() As String
         ReDim dsnames(0) : ReDim dsvalues(0)
         dsnames(0) = "mentry_number" : dsvalues(0) = entry_number
-        ds = generic_dataset(4, "sp_weight_adjuster", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_weight_adjuster", dsnames, dsvalues)
         Return ds
     End Function
 
@@ -477,7 +477,7 @@ Partial Module utilities
         ReDim dsnames(1) : ReDim dsvalues(1)
         dsnames(0) = "@mentry_no" : dsvalues(0) = mentry_number
         dsnames(1) = "@mentry_code" : dsvalues(1) = mentry_code
-        ds = generic_dataset(4, "sp_select_entry_body", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_select_entry_body", dsnames, dsvalues)
         Return ds
     End Function
 
@@ -488,7 +488,7 @@ Partial Module utilities
         ReDim dsnames(1) : ReDim dsvalues(1)
         dsnames(0) = "@mentry_no" : dsvalues(0) = mentry_number
         dsnames(1) = "@mentry_code" : dsvalues(1) = mentry_code
-        mds = generic_dataset(1, str_comm, dsnames, dsvalues)
+        mds = generic_dataset(CommandType.Text, str_comm, dsnames, dsvalues)
         ' Returns True if at least one body row has this entry number and entry code.
         If mds.Tables(0).Rows.Count > 0 Then flag = True
         Return flag
@@ -538,7 +538,7 @@ Partial Module utilities
         ReDim dsnames(1) : ReDim dsvalues(1)
         dsnames(0) = "mentry_no" : dsvalues(0) = mentry_number
         dsnames(1) = "moperation_type" : dsvalues(1) = mstatus_type
-        ds = generic_dataset(4, "sp_summary_control", dsnames, dsvalues)
+        ds = generic_dataset(CommandType.StoredProcedure, "sp_summary_control", dsnames, dsvalues)
         dsnames = Nothing
         dsvalues = Nothing
         Return ds

@@ -50,7 +50,7 @@ Public Class DevExpressTests
     <Fact>
     Public Sub Opening_an_entry_leaves_the_worksheet_items_and_search_tabs_in_sight()
         Dim mentry As Integer = Entries.DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", New String() {}, New String() {}).Rows(0)(0)
-        Entries.DataAccessLayer.generic_dataset(1, "insert into data_entryheader (entry_no, transaction_type, default_currency, fob_xch_rate) values (@e, 'ORIGINAL', 'USD', 2)", {"@e"}, {mentry})
+        Entries.DataAccessLayer.generic_dataset(CommandType.Text, "insert into data_entryheader (entry_no, transaction_type, default_currency, fob_xch_rate) values (@e, 'ORIGINAL', 'USD', 2)", {"@e"}, {mentry})
         Using f As New Entries.FrmMain
             f.Show()
             f.load_selection(mentry)
@@ -68,6 +68,6 @@ Public Class DevExpressTests
             GetType(Entries.FormModule).GetMethod("modulesview_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
             f.btnSave.PerformClick()
         End Using
-        Assert.Equal("Help", Entries.DataAccessLayer.generic_dataset(1, "select page from security_modules where module_name = 'BTNHELP'", {}, {}).Tables(0).Rows(0)(0))
+        Assert.Equal("Help", Entries.DataAccessLayer.generic_dataset(CommandType.Text, "select page from security_modules where module_name = 'BTNHELP'", {}, {}).Tables(0).Rows(0)(0))
     End Sub
 End Class

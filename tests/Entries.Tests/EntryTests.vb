@@ -7,7 +7,7 @@ Public Class EntryTests
         Return f.GetType().GetProperty(n, B).GetValue(f)
     End Function
     Private Shared Function sql(ByVal q As String, ByVal mentry As Integer) As DataSet
-        Return DataAccessLayer.generic_dataset(1, q, {"@e"}, {mentry})
+        Return DataAccessLayer.generic_dataset(CommandType.Text, q, {"@e"}, {mentry})
     End Function
 
     ' A header in USD at 2 (ports USMIA / CNSHA), two lines with their tariff rates (line 2 half exempt from sales tax).

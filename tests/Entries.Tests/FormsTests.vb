@@ -19,7 +19,7 @@ Public Class FormsTests
         member(f, "textcode").EditValue = mcode
         member(f, "textdescription").EditValue = "TESTLAND"
         member(f, "btnsave").PerformClick()
-        Dim mrows As DataTable = Entries.DataAccessLayer.generic_dataset(1, "select description from cat_countries where code = @mcode", {"@mcode"}, {mcode}).Tables(0)
+        Dim mrows As DataTable = Entries.DataAccessLayer.generic_dataset(CommandType.Text, "select description from cat_countries where code = @mcode", {"@mcode"}, {mcode}).Tables(0)
         Assert.Equal("TESTLAND", mrows.Rows(0)(0))
         Assert.Single(CType(member(f, "GridControl1").DataSource, DataTable).Select("code = '" & mcode & "'"))
         f.Close()
@@ -72,14 +72,14 @@ Public Class FormsTests
     ' CPCs ▸ Adm. Fee Except.: an exemption under the admin fee AF is listed with that fee's description.
     <Fact>
     Public Sub Admin_fee_exemption_is_listed_with_its_admin_fee()
-        Dim mrecord = Entries.DataAccessLayer.generic_dataset(1, "insert into cat_social_extensions (regime_code, cpc_code, tariff_code, fee_code, date_created, code_type)" &
+        Dim mrecord = Entries.DataAccessLayer.generic_dataset(CommandType.Text, "insert into cat_social_extensions (regime_code, cpc_code, tariff_code, fee_code, date_created, code_type)" &
             " values (@mregime, @mcpc, @mtariff, @mfee, curdate(), @mtype); select last_insert_id()", {"@mregime", "@mcpc", "@mtariff", "@mfee", "@mtype"},
             {"IM4", "4000", "8471.3000", "AF", "ADMIN"}).Tables(0).Rows(0)(0)
         Dim f As New Entries.FormSocialExemptions With {.mcode_type = "ADMIN"}
         f.Show()
         Dim mrows() As DataRow = CType(member(f, "GridControl1").DataSource, DataTable).Select("record_number = " & mrecord)
         f.Close()
-        Entries.DataAccessLayer.generic_dataset(1, "delete from cat_social_extensions where record_number = @mrecord", {"@mrecord"}, {mrecord.ToString})
+        Entries.DataAccessLayer.generic_dataset(CommandType.Text, "delete from cat_social_extensions where record_number = @mrecord", {"@mrecord"}, {mrecord.ToString})
         Assert.Equal("ADMIN FEE", mrows.Single()("description"))
     End Sub
 End Class

@@ -10,7 +10,7 @@ Public Class InventoryTests
         CType(member(f, n), Control).GetType().GetMethod("PerformClick").Invoke(member(f, n), Nothing)
     End Sub
     Private Shared Function sql(ByVal q As String, ParamArray v As Object()) As DataTable
-        Return DataAccessLayer.generic_dataset(1, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
+        Return DataAccessLayer.generic_dataset(CommandType.Text, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
     End Function
     ' Closes each modal box as it opens (the "Record has been Saved" message; any other fails the test instead of hanging it).
     Private Shared Function boxes() As Timer

@@ -9,7 +9,7 @@ Public Class OperationsTests
         f.GetType().GetMethod(n, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing})
     End Sub
     Private Shared Function sql(ByVal q As String, ParamArray v As Object()) As DataTable
-        Return DataAccessLayer.generic_dataset(1, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
+        Return DataAccessLayer.generic_dataset(CommandType.Text, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
     End Function
     ' Mono reads application settings from the entry assembly's config (the runner's): the remote connection is taken from this test's config.
     Shared Sub New()

@@ -9,7 +9,7 @@ Public Class OrdersAndDefaultsTests
         f.GetType().GetMethod(n, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub
     Private Shared Function sql(ByVal q As String, ParamArray v As Object()) As DataTable
-        Return DataAccessLayer.generic_dataset(1, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
+        Return DataAccessLayer.generic_dataset(CommandType.Text, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
     End Function
 
     ' Purchase Orders: Create Order, Save Order, two items added, and the order shows again (header and items) in a new window; its total is 2 x 3 x 12.50.

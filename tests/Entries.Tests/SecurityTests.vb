@@ -12,7 +12,7 @@ Public Class SecurityTests
         f.GetType().GetMethod(n, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub
     Private Shared Function sql(ByVal q As String, ParamArray v As Object()) As DataTable
-        Return DataAccessLayer.generic_dataset(1, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
+        Return DataAccessLayer.generic_dataset(CommandType.Text, q, v.Select(Function(x, i) "@p" & i).ToArray, v.Select(Function(x) CStr(x)).ToArray).Tables.Cast(Of DataTable).FirstOrDefault
     End Function
     ' Closes each modal box as it opens (the "Saved" message).
     Private Shared Function answer_boxes() As Timer
@@ -42,7 +42,7 @@ Public Class SecurityTests
         Dim account As DataRow = SecuritySystem.sp_get_useraccount("USER_ACCOUNT", "ADMIN").Tables(0).Rows(0)
         Assert.NotEqual(FormsAuthentication.HashPasswordForStoringInConfigFile("ADMIN1234X", "MD5"), account("password"))
         Assert.Equal(FormsAuthentication.HashPasswordForStoringInConfigFile("ADMIN12345", "MD5"), account("password"))
-        DataAccessLayer.generic_dataset(1, "insert ignore into security_officers (login_name, group_code) values (@mlogin, 'CLERKS');" &
+        DataAccessLayer.generic_dataset(CommandType.Text, "insert ignore into security_officers (login_name, group_code) values (@mlogin, 'CLERKS');" &
             " insert ignore into security_rights (group_code, module_name, rights_status) values ('CLERKS', 'PRINT_WORKSHEET', 'ACTIVE'), ('CLERKS', 'DELETE_ITEMS', 'INACTIVE')",
             {"@mlogin"}, {"CLERK1"})
         Dim rights As DataTable = SecuritySystem.get_user_group("CLERK1").Tables(1)

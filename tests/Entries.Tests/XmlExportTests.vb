@@ -13,7 +13,7 @@ Public Class XmlExportTests
     Public Sub Generic_xml_read_back_gives_the_same_entry()
         main.musername = "XMLTEST"
         Dim mentry As Integer = DataAccessLayer.generic_selecter(4, "sp_sequence_entrynumber", {}, {}).Rows(0).Item(0)
-        DataAccessLayer.generic_dataset(1, "insert into data_entryheader (entry_no, transaction_type, importer_code, supplier_code, default_currency," &
+        DataAccessLayer.generic_dataset(CommandType.Text, "insert into data_entryheader (entry_no, transaction_type, importer_code, supplier_code, default_currency," &
             " frt_xch_currency, ins_xch_currency, dra_xch_currency, oth_xch_currency, invoice_number, arrival_date, invoice_date, document_date, due_date," &
             " actual_dropoff, departure_date, fob_xch_rate, voyage, total_weight, created_by, used_by, line_count, total_fob, freight, frt_xch_rate)" &
             " values (@e, 'ORIGINAL', 'IMP1', 'SUP1', 'USD', 'USD', 'USD', 'USD', 'USD', 'INV-77', '2024-03-01', '2024-02-20', '2024-03-02', '2024-03-30'," &
@@ -44,8 +44,8 @@ Public Class XmlExportTests
         mform.Dispose()
         Dim mlines As String = "select stock_no, invoice_number, invoice_date, supplier_code, natl_status, entry_group from data_entry_items where entry_no = @e order by entry_group"
         Dim masycuda As Integer = AsycudaXmlExporter.import_generic_xml(mdir & "\ent" & mentry & "-1.xml")
-        Assert.Equal(DataAccessLayer.generic_dataset(1, mlines, {"@e"}, {mentry}).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)),
-                     DataAccessLayer.generic_dataset(1, mlines, {"@e"}, {masycuda}).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Equal(DataAccessLayer.generic_dataset(CommandType.Text, mlines, {"@e"}, {mentry}).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)),
+                     DataAccessLayer.generic_dataset(CommandType.Text, mlines, {"@e"}, {masycuda}).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
         IO.Directory.Delete(mdir, True)
     End Sub
 End Class
