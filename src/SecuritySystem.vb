@@ -9,7 +9,6 @@ Public Class SecuritySystem
     'Security Functions
 
     Public Shared Function manage_users(ByVal moperation As String, ByVal mlogin_name As String, ByVal muser_password As String, ByVal mclosed As String, ByVal mgroup_code As String, ByVal mbranch_code As String, ByVal mcomments As String, ByVal mcashier As String, ByVal mcreated_by As String, ByVal mform_code As String, ByVal mchange_password As String, ByVal mfirst_name As String, ByVal mlast_name As String) As DataSet
-        Dim pstoredprocedure As Integer = 4
         Dim stored_procedure As String = "sp_security_officers"
         Dim parameters_name(12) As String
         parameters_name(0) = "moperation"
@@ -39,7 +38,7 @@ Public Class SecuritySystem
         parameters_values(10) = mchange_password
         parameters_values(11) = mfirst_name
         parameters_values(12) = mlast_name
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
@@ -48,7 +47,6 @@ Public Class SecuritySystem
         If mpassword_string.Trim.Length < 10 Then Return False Else Return True
     End Function
     Public Shared Function manage_modules(ByVal moperation As String, ByVal mmodule_code As String, ByVal mmodule_description As String, ByVal mmodule_type As String, ByVal mpage_code As String) As DataSet
-        Dim pstoredprocedure As Integer = 4
         Dim stored_procedure As String = "sp_security_modules"
         Dim parameters_name(4) As String
         parameters_name(0) = "moperation"
@@ -62,13 +60,12 @@ Public Class SecuritySystem
         parameters_values(2) = mmodule_description
         parameters_values(3) = mmodule_type
         parameters_values(4) = mpage_code
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
     End Function
     Public Shared Function get_audit_trail(ByVal moperation As String, ByVal mstarting_date As Date, ByVal mending_date As Date) As DataSet
-        Dim pstoredprocedure As Integer = 4
         Dim stored_procedure As String = "sp_display_audit_trail"
         Dim parameters_name(2) As String
         parameters_name(0) = "moperation"
@@ -78,13 +75,12 @@ Public Class SecuritySystem
         parameters_values(0) = moperation
         parameters_values(1) = utilities.convert_date_to_string(mstarting_date)
         parameters_values(2) = utilities.convert_date_to_string(mending_date)
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
     End Function
     Public Shared Function get_user_account(ByVal musername As String, ByVal mworkstation As String) As DataSet
-        Dim pstoredprocedure As Integer = 1
         Dim sql As String
         sql = "select o.user_password, o.closed, o.group_code, o.branch_code, o.cashier, "
         sql += " o.change_password, g.description as group_description, o.access_all "
@@ -102,7 +98,7 @@ Public Class SecuritySystem
         Dim parameters_values(1) As String
         parameters_values(0) = musername
         parameters_values(1) = mworkstation
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, sql, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.Text, sql, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
@@ -126,17 +122,15 @@ Public Class SecuritySystem
         Return access_granted
     End Function
     Private Shared Sub sp_security_modules(ByVal current_module As String)
-        Dim pstoredprocedure As Integer = 4
         Dim parameters_name(0) As String
         parameters_name(0) = "mmodule_name"
         Dim parameters_values(0) As String
         parameters_values(0) = current_module
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, "sp_security_modules", parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, "sp_security_modules", parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
     End Sub
     Public Shared Function sp_security_attempts(ByVal moperation As String, ByVal musername As String, ByVal mstarting_date As Date, ByVal mending_date As Date, ByVal mip_address As String, ByVal mworkstation As String) As DataSet
-        Dim pstoredprocedure As Integer = 4
         Dim stored_procedure As String = "sp_security_attempts"
         Dim parameters_name(5) As String
         parameters_name(0) = "moperation"
@@ -152,13 +146,12 @@ Public Class SecuritySystem
         parameters_values(3) = utilities.convert_date_to_string(mending_date)
         parameters_values(4) = mip_address
         parameters_values(5) = mworkstation
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
     End Function
     Public Shared Function sp_get_useraccount(ByVal moperation As String, ByVal musername As String) As DataSet
-        Dim pstoredprocedure As Integer = 4
         Dim stored_procedure As String = "sp_get_useraccount"
         Dim parameters_name(1) As String
         parameters_name(0) = "moperation"
@@ -166,13 +159,12 @@ Public Class SecuritySystem
         Dim parameters_values(1) As String
         parameters_values(0) = moperation
         parameters_values(1) = musername
-        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, stored_procedure, parameters_name, parameters_values)
+        Dim _usersTable As DataSet = DataAccessLayer.generic_dataset(CommandType.StoredProcedure, stored_procedure, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return _usersTable
     End Function
     Public Shared Function get_user_group(ByVal mlogin_name As String) As DataSet
-        Dim pstoredprocedure As Integer = 1
         Dim sql As String = "select group_code, district_code, show_all from security_officers where login_name = @mlogin_name; "
         sql += " SELECT login_name, s.group_code, upper(module_Name) as module_name FROM security_officers s, security_rights r"
         sql += " where (s.group_code = r.group_code) and rights_status = 'ACTIVE' and login_name = @mlogin_name;"
@@ -181,7 +173,7 @@ Public Class SecuritySystem
         parameters_name(0) = "mlogin_name"
         Dim parameters_values(0) As String
         parameters_values(0) = mlogin_name
-        Dim groupsTable As DataSet = DataAccessLayer.generic_dataset(pstoredprocedure, sql, parameters_name, parameters_values)
+        Dim groupsTable As DataSet = DataAccessLayer.generic_dataset(CommandType.Text, sql, parameters_name, parameters_values)
         parameters_name = Nothing
         parameters_values = Nothing
         Return groupsTable
