@@ -275,8 +275,8 @@ Public Class FormStatistics
         msql = msql & dateselection & ";"
         ' Each branch of the union yields one row (label, max, min, avg) for one interval column.
         ' Together they form the second result set, which becomes Tables(1) for the subreport.
-        msql &= " SELECT 'Completion Time' as trans_type, max(interval_approval) as maximum_rec, min(interval_approval) as minimum_rec, "
-        msql = msql & " avg(interval_approval) as average_rec FROM(view_data_entry_performance) " & dateselection
+        msql &= " SELECT 'Completion Time' as trans_type, max(interval_process) as maximum_rec, min(interval_process) as minimum_rec, "
+        msql = msql & " avg(interval_process) as average_rec FROM(view_data_entry_performance) " & dateselection
         msql &= " union all "
         msql &= " SELECT 'Arrival to Submission Interval' as trans_type, max(interval_submission) as maximum_rec, min(interval_submission) as minimum_rec, "
         msql = msql & " avg(interval_submission) as average_rec FROM(view_data_entry_performance) " & dateselection

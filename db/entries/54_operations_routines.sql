@@ -578,8 +578,8 @@ CREATE OR REPLACE VIEW view_data_entry_performance AS
     IFNULL(DATE_FORMAT(h.cargo_delivery, '%m/%d/%Y'), '') AS cargo_delivery, h.entry_assessed,
     IFNULL(h.actual_dropoff, TIMESTAMP '0001-01-01 00:00:00') AS actual_dropoff, h.created_by,
     IFNULL(DATE_FORMAT(h.document_date, '%m/%d/%Y'), '') AS document_date, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_process,
-    IFNULL(DATEDIFF(h.entry_assessed, h.date_created), 0) AS interval_approval, IFNULL(DATEDIFF(h.date_created, h.arrival_date), 0) AS interval_submission,
-    IFNULL(DATEDIFF(h.cargo_delivery, h.date_created), 0) AS interval_delivery
+    IFNULL(DATEDIFF(h.entry_assessed, h.actual_dropoff), 0) AS interval_approval, IFNULL(DATEDIFF(h.actual_dropoff, h.arrival_date), 0) AS interval_submission,
+    IFNULL(DATEDIFF(h.cargo_delivery, h.actual_dropoff), 0) AS interval_delivery
   FROM data_entryheader h LEFT JOIN cat_suppliers s ON s.code = h.supplier_code //
 
 CREATE OR REPLACE PROCEDURE sp_payment_statistics(moperation VARCHAR(255), mstarting_date VARCHAR(255), mending_date VARCHAR(255))
