@@ -73,10 +73,6 @@ Partial Public Class FrmMain
         End If
 
 
-        ' Existing bodies for the entry are cleared here, before the charge and tariff checks.
-        ' They are rebuilt later by the grouping and build_entry_body steps.
-        delete_entry_bodies(mentryNumber)
-
         btnmodifyentryheader.Enabled = False
         btnexportxml.Enabled = False
         mtotal_invoice_fobs = 0
@@ -203,6 +199,10 @@ Partial Public Class FrmMain
 
             Exit Sub
         End If
+
+        ' Existing bodies for the entry are cleared here, after the charge and tariff checks.
+        ' They are rebuilt later by the grouping and build_entry_body steps.
+        delete_entry_bodies(mentryNumber)
 
         ' The wait dialog is closed on both the completed and the approved paths below.
         Dim frms As New DevExpress.Utils.WaitDialogForm(main.gprograme_name)
