@@ -210,9 +210,9 @@ Partial Public Class FrmMain
             Exit Sub
         End If
 
-        save_entry(True, cbo_cat_suppliers.EditValue)
+        Dim mentry_saved As Integer = save_entry(True, cbo_cat_suppliers.EditValue)
         btnsummarize.Enabled = True
-        moperation_header = "MODIFY"
+        If mentry_saved <> 0 Then moperation_header = "MODIFY"
         BarStaticItem8.Caption = moperation_header
 
 
@@ -250,11 +250,11 @@ Partial Public Class FrmMain
             ' Arrival and date received must fall on or after the invoice date, and an equal date
             ' passes. For example, an invoice dated 10 March with arrival on 9 March is refused.
             ' Bond entries skip both checks.
-            If CDate(DtArrival_Date.Text) < CDate(dtInvoice_date.Text) Then
+            If marrival_date < minvoice_date Then
                 MessageBox.Show("Arrival date falls before the Invoice Date", "Invalid Date Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return mentry_saved
             End If
-            If CDate(dtDocument_received.Text) < CDate(dtInvoice_date.Text) Then
+            If mdocument_received < minvoice_date Then
                 MessageBox.Show("Date received falls before the Invoice Date", "Invalid Date Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return mentry_saved
             End If
