@@ -291,12 +291,12 @@ Partial Module utilities
         'update the weights
         Dim update_sql As String = "update data_entry_items set gross_weight = gross_weight + @mdifference, net_weight = net_weight + @mdifference where record_number = @mrecord"
 
-        ' Both branches divide by a summed total: a zero sum throws DivideByZeroException in
-        ' Decimal division, and an entry with no items gives DBNull sums, which fail the Decimal
-        ' assignment above.
-        If mcalculate_by_cif Then
+        ' Items with no gross weight yet are spread by their CIF value instead, and a zero CIF
+        ' total leaves the ratio 0, so the whole target goes to the last record below. An entry
+        ' with no items gives DBNull sums, which fail the Decimal assignment above.
+        If mcalculate_by_cif Or gross_weight = 0 Then
             'adopt the cif value to distribute the weights
-            weight_ratio = mtotal_weight / cif_value
+            If cif_value <> 0 Then weight_ratio = mtotal_weight / cif_value
             ' Each item's weight becomes proportional to its CIF value, and net is set equal to
             ' gross. Example: target 500, CIF total 1000, ratio 0.5, so an item with CIF 200 gets
             ' 100.
@@ -306,7 +306,7 @@ Partial Module utilities
             ' update keeps each item's net/gross proportion, so net ends up as net × ratio.
             weight_ratio = 1 + ((mtotal_weight - gross_weight) / gross_weight)
             'use the weight instead
-            msql = "update data_entry_items set net_weight = gross_weight * @mweight_ratio * (net_weight / gross_weight), gross_weight = gross_weight * @mweight_ratio where entry_no = @mentry_no"
+            msql = "update data_entry_items set net_weight = net_weight * @mweight_ratio, gross_weight = gross_weight * @mweight_ratio where entry_no = @mentry_no"
         End If
 
         Dim connection As New MySqlConnection(get_connection_string)
