@@ -16,13 +16,13 @@ Public Class OperationsTests
         Dim msettings As Configuration.ApplicationSettingsBase = GetType(FormAlreNoMain).Assembly.GetType("Entries.My.MySettings").GetProperty("Default").GetValue(Nothing)
         msettings("rotationConnectionString") = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/Entries.My.MySettings"), Configuration.ClientSettingsSection).Settings.Get("rotationConnectionString").Value.ValueXml.InnerText
     End Sub
-    ' Closes every modal window (message boxes, print previews) as it opens, keeping its texts in mtext where one is given;
+    ' Closes every modal window (message boxes, print previews) as it opens, keeping its caption and texts in mtext where one is given;
     ' a confirmation so closed is not "No", so the job goes on.
     Private Shared Function answer_boxes(Optional ByVal mtext As Text.StringBuilder = Nothing) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
-                                   mtext?.AppendLine(String.Join(vbLf, f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                   mtext?.AppendLine(f.Text & vbLf & String.Join(vbLf, f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                    f.Close()
                                Next
                            End Sub
@@ -295,5 +295,88 @@ Public Class OperationsTests
         member(f, "btnadditional").PerformClick()
         t.Stop() : f.Close()
         Assert.Equal({10D, 30D, 20D}, sql("select additional_charge from data_entry_items where entry_no = @p0 order by line_number", e).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+    End Sub
+
+    ' Statistics ▾ Performance Report for March 2001: arrived on the 1st, begun on the 11th, submitted on the 13th, approved on the 14th,
+    ' delivered on the 20th. Each summary row gives its own interval: 10, 12, 1 and 7 days.
+    <Fact>
+    Public Sub Performance_report_summarizes_each_interval_of_the_period()
+        Dim e = new_entry()
+        sql("update data_entryheader set arrival_date = '2001-03-01', date_created = '2001-03-11', actual_dropoff = '2001-03-13'," &
+            " entry_assessed = '2001-03-14', cargo_delivery = '2001-03-20' where entry_no = @p0", e)
+        Dim f As New FormStatistics, mtext As New Text.StringBuilder
+        f.Show()
+        member(f, "datestarting").EditValue = #3/1/2001# : member(f, "dateending").EditValue = #3/31/2001#
+        Dim t = answer_boxes(mtext)
+        f.GetType().GetMethod("performance_report", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        t.Stop() : f.Close()
+        Assert.Matches("Completion Time +10\.0000 +10 +10\s", mtext.ToString)
+        Assert.Matches("Arrival to Submission Interval +12\.0000 +12 +12\s", mtext.ToString)
+        Assert.Matches("Submit/Approval Interval +1\.0000 +1 +1\s", mtext.ToString)
+        Assert.Matches("Submit/Delivery Date +7\.0000 +7 +7\s", mtext.ToString)
+    End Sub
+
+    ' Build Entry Summary on an entry whose part is approved: it is refused, and the approved part stays.
+    <Fact>
+    Public Sub Summary_of_an_approved_entry_is_refused_and_its_part_stays()
+        Dim e = new_entry()
+        sql("insert into data_entry_bodies (entry_no, entry_code, assessment_status) values (@p0, 1, 'APPROVED')", e)
+        Dim f = entry_form(e), mtext As New Text.StringBuilder, t = answer_boxes(mtext)
+        member(f, "cbogroupingmode").EditValue = "TARIFF GROUPING"
+        member(f, "texttotalfob").EditValue = 400D
+        handler(f, "btnsummarize_Click")
+        t.Stop() : f.Close()
+        Assert.StartsWith("Entry previously approved.", mtext.ToString)
+        Assert.Equal("1", sql("select count(*) from data_entry_bodies where entry_no = @p0", e).Rows(0)(0).ToString)
+    End Sub
+
+    ' New entry (F2), its arrival date box left blank and saved with F3, then, filled in, an arrival the day before the invoice saved
+    ' with Save: each is refused as falling before the invoice date, and the entry stays new.
+    <Fact>
+    Public Sub Entry_dates_before_the_invoice_date_are_refused_and_the_entry_stays_new()
+        main.musergroup = "ADMINISTRATOR"
+        Dim f As New FrmMain, mtext As New Text.StringBuilder
+        f.Show()
+        Dim t = answer_boxes(mtext)
+        Dim key = Sub(k As Keys) GetType(FrmMain).GetMethod("FrmMain_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, New KeyEventArgs(k)})
+        Dim mode = Function() GetType(FrmMain).GetField("moperation_header", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        key(Keys.F2)
+        member(f, "DtArrival_Date").Text = ""
+        key(Keys.F3)
+        Assert.StartsWith("Invalid Date Information", mtext.ToString)
+        For Each n In {"textmanifest_reference", "textInvoice_number", "textdocumentnumber", "textreference_number", "textdischargePlace"}
+            member(f, n).Text = "T-" & n
+        Next
+        For Each n In {"lookupfreights", "lookuptypes", "lookupnatures"}
+            Dim l = member(f, n)
+            l.EditValue = CType(l.Properties.DataSource, DataTable).Rows(0)(l.Properties.ValueMember)
+        Next
+        member(f, "texttotal_packages").EditValue = 1
+        member(f, "DtArrival_Date").EditValue = Today.AddDays(-1)
+        mtext.Clear()
+        member(f, "BtnSave").PerformClick()
+        t.Stop() : f.Close()
+        Assert.StartsWith("Invalid Date Information", mtext.ToString)
+        Assert.Equal("ADDITION", mode())
+    End Sub
+
+    ' Entry ▾ Adjust Weights, 40 by weight: over lines that have no gross weight yet it is spread by their CIF, 10 and 30; where only
+    ' line 1 has one (10), line 1 takes the 40.
+    <Fact>
+    Public Sub Weights_are_adjusted_over_lines_that_have_none_yet()
+        Dim e = new_entry(), t = answer_boxes()
+        Dim adjust = Function(mgross_weights As String)
+                         sql("update data_entry_items set gross_weight = elt(line_number, " & mgross_weights & "), net_weight = gross_weight where entry_no = @p0", e)
+                         Dim f As New frmWeightAdjuster With {.mentry_number = e}
+                         f.Show()
+                         member(f, "textweight").EditValue = 40D
+                         member(f, "chkCIFValue").Checked = False
+                         member(f, "btnweight").PerformClick()
+                         f.Close()
+                         Return sql("select gross_weight from data_entry_items where entry_no = @p0 order by line_number", e).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray
+                     End Function
+        Assert.Equal({10D, 30D}, adjust("0, 0"))
+        Assert.Equal({40D, 0D}, adjust("10, 0"))
+        t.Stop()
     End Sub
 End Class
